@@ -1,0 +1,66 @@
+Partial Class frm3CEB
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents CboCAName As System.Windows.Forms.ComboBox
+    Friend WithEvents txtdate As System.Windows.Forms.MaskedTextBox
+    Friend WithEvents txtCAaddr As System.Windows.Forms.TextBox
+    Friend WithEvents txtPlace As System.Windows.Forms.TextBox
+    Friend WithEvents txtmembership As System.Windows.Forms.TextBox
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents btnCheckWithValidator As System.Windows.Forms.Button
+    Friend WithEvents btnClose As System.Windows.Forms.Button
+    Friend WithEvents btnImportXML As System.Windows.Forms.Button
+    Friend WithEvents btnGenerateXML As System.Windows.Forms.Button
+    Friend WithEvents btnSave As System.Windows.Forms.Button
+    Friend WithEvents lblSaves As System.Windows.Forms.Label
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents lblForm As System.Windows.Forms.Label
+    Friend WithEvents TabControl1 As System.Windows.Forms.TabControl
+    Friend WithEvents TabPage1 As System.Windows.Forms.TabPage
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents TextBox1 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox2 As System.Windows.Forms.TextBox
+    Friend WithEvents txtPAN As System.Windows.Forms.TextBox
+    Friend WithEvents txtName As System.Windows.Forms.TextBox
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents Label10 As System.Windows.Forms.Label
+    Friend WithEvents Label11 As System.Windows.Forms.Label
+    Friend WithEvents Label12 As System.Windows.Forms.Label
+    Friend WithEvents Label13 As System.Windows.Forms.Label
+    Friend WithEvents Label21 As System.Windows.Forms.Label
+    Friend WithEvents Label22 As System.Windows.Forms.Label
+    Friend WithEvents cbo1 As System.Windows.Forms.ComboBox
+    Friend WithEvents Label24 As System.Windows.Forms.Label
+    Friend WithEvents TabPage2 As System.Windows.Forms.TabPage
+    Friend WithEvents Label26 As System.Windows.Forms.Label
+    Friend WithEvents TabPage3 As System.Windows.Forms.TabPage
+    Friend WithEvents txtPart2Total111 As System.Windows.Forms.TextBox
+    Friend WithEvents Label40 As System.Windows.Forms.Label
+    Friend WithEvents cboPartB13 As System.Windows.Forms.ComboBox
+    Friend WithEvents cboPartB12 As System.Windows.Forms.ComboBox
+    Friend WithEvents cboPartB11B As System.Windows.Forms.ComboBox
+    Friend WithEvents sprPartB11A As FarPoint.Win.Spread.FpSpread
+    Friend WithEvents sprPartB11A_Sheet1 As FarPoint.Win.Spread.SheetView
+    Friend WithEvents sprPartB10 As FarPoint.Win.Spread.FpSpread
+    Friend WithEvents txtPart2Total112 As System.Windows.Forms.TextBox
+    Friend WithEvents Label36 As System.Windows.Forms.Label
+    Friend WithEvents sprPartB11B As FarPoint.Win.Spread.FpSpread
+    Friend WithEvents sprPartB11B_Sheet1 As FarPoint.Win.Spread.SheetView
+    Friend WithEvents sprPartB11C As FarPoint.Win.Spread.FpSpread
+    Friend WithEvents sprPartB11C_Sheet1 As FarPoint.Win.Spread.SheetView
+    Friend WithEvents Label38 As System.Windows.Forms.Label
+    Friend WithEvents Label39 As System.Windows.Forms.Label
+    Friend WithEvents txtPart2Total11B2 As System.Windows.Forms.TextBox
+    Friend WithEvents txtPart2Total11B1 As System.Windows.Forms.TextBox
+    Friend WithEvents Label37 As System.Windows.Forms.Label
+    Friend WithEvents cboPartB11C As System.Windows.Forms.ComboBox
+    Friend WithEvents txtPart2Total11C2 As System.Windows.Forms.TextBox
+    Friend WithEvents txtPart2Total11C1 As System.Windows.Forms.TextBox
+    Friend WithEvents Label52 As System.Windows.Forms.Label
+    Friend WithEvents Label41 As System.Windows.Forms.Label
+    Friend WithEvents sprPartB12 As FarPoint.Win.Spread.FpSpread
+    Friend WithEvents sprPartB12_Sheet1 As FarPoint.Win.Spread.SheetView
+    Friend WithEvents sprPartB10_Sheet1 As FarPoint.Win.Spread.SheetView
+
+End Class
