@@ -1,0 +1,2 @@
+Module Placeholder
+End Module
