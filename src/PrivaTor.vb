@@ -260,5 +260,27 @@ Module PrivaTor
     Public strAssesseeNo As String = Nothing
     Public blnStart3CB3CD As Boolean = False
 
+#Region "Error Log"
+
+    Private strErrorsToReport As String = ""
+    ''' <summary>
+    ''' Records the current error (Err) with its context and time in ErrorLog.txt beside the program,
+    ''' and keeps it for ReportErrors.
+    ''' </summary>
+    Public Sub LogError(ByVal strContext As String)
+        Dim strEntry As String = Now.ToString & " " & strContext & ": Error " & Err.Number & " - " & Err.Description
+        System.IO.File.AppendAllText(System.IO.Path.Combine(Application.StartupPath, "ErrorLog.txt"), strEntry & vbCrLf)
+        strErrorsToReport = strErrorsToReport & strEntry & vbCrLf
+    End Sub
+    ''' <summary>
+    ''' Shows the errors recorded by LogError since the last report.
+    ''' </summary>
+    Public Sub ReportErrors()
+        MsgBox(strErrorsToReport, MsgBoxStyle.Exclamation)
+        strErrorsToReport = ""
+    End Sub
+
+#End Region
+
 
 End Module

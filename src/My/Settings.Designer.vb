@@ -43,6 +43,24 @@ Namespace My
                 Return defaultInstance
             End Get
         End Property
+
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("suggestion@localhost")>  _
+        Public ReadOnly Property SuggestionMailTo() As String
+            Get
+                Return CType(Me("SuggestionMailTo"),String)
+            End Get
+        End Property
+
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("Mail")>  _
+        Public ReadOnly Property MailPickupFolder() As String
+            Get
+                Return CType(Me("MailPickupFolder"),String)
+            End Get
+        End Property
     End Class
 End Namespace
 

@@ -1,0 +1,57 @@
+''' <summary>
+''' Web Utility > Upload Form (CA Login): the CA's user ID, password and date of birth, and Upload,
+''' which opens the portal's login page in the browser with those fields filled, as the Add CA
+''' menu does with the assessee's.
+''' </summary>
+Public Class frmUploadReturn
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents txtUserID As System.Windows.Forms.TextBox
+    Friend WithEvents txtPassword As System.Windows.Forms.TextBox
+    Friend WithEvents txtDOB As System.Windows.Forms.TextBox
+    Friend WithEvents btnUpload As System.Windows.Forms.Button
+
+    Public Sub New()
+        Dim i As Integer
+        Dim strCaptions() As String = {"User ID", "Password", "Date of Birth (dd/mm/yyyy)"}
+        Me.txtUserID = New System.Windows.Forms.TextBox
+        Me.txtPassword = New System.Windows.Forms.TextBox
+        Me.txtDOB = New System.Windows.Forms.TextBox
+        Me.btnUpload = New System.Windows.Forms.Button
+        Me.txtPassword.PasswordChar = "*"c
+        For Each txt As System.Windows.Forms.TextBox In New System.Windows.Forms.TextBox() {Me.txtUserID, Me.txtPassword, Me.txtDOB}
+            Dim lbl As New System.Windows.Forms.Label
+            lbl.Text = strCaptions(i)
+            lbl.Location = New System.Drawing.Point(12, 15 + i * 30)
+            lbl.Size = New System.Drawing.Size(160, 20)
+            txt.Location = New System.Drawing.Point(175, 12 + i * 30)
+            txt.Size = New System.Drawing.Size(180, 20)
+            Me.Controls.Add(lbl)
+            Me.Controls.Add(txt)
+            i = i + 1
+        Next
+        Me.btnUpload.Location = New System.Drawing.Point(175, 105)
+        Me.btnUpload.Size = New System.Drawing.Size(100, 23)
+        Me.btnUpload.Text = "&Upload"
+        Me.Controls.Add(Me.btnUpload)
+        Me.ClientSize = New System.Drawing.Size(370, 140)
+        Me.Name = "frmUploadReturn"
+        Me.Text = "Upload Form (CA Login)"
+    End Sub
+
+    Private Sub btnUpload_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnUpload.Click
+        ' As the Add CA menu: a page without the Login form or a field leaves it unfilled.
+        On Error Resume Next
+        Dim counter As Integer
+        Dim web As Object = CreateObject("InternetExplorer.Application")
+        web.Visible = True
+        web.navigate("https://incometaxindiaefiling.gov.in/e-Filing/UserLogin/LoginHome.html?nextPage=efile")
+        ' Waits, as the Add CA menu does, until the browser is free and the page has loaded.
+        Do While (web.Busy Or web.readyState <> 4) And counter <= 150000
+            counter = counter + 1
+        Loop
+        web.document.Forms("Login").elements("userName").Value = LCase(txtUserID.Text)
+        web.document.Forms("Login").elements("password").Value = txtPassword.Text
+        web.document.Forms("Login").elements("dob").Value = txtDOB.Text
+    End Sub
+End Class
