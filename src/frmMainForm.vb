@@ -15,6 +15,8 @@ Public Class frmMainForm
         ' At least three arguments are required. The third argument equal to 1 selects 3CA; any
         ' other value selects 3CB.
         If My.Application.CommandLineArgs.Count > 2 Then
+            strYear = My.Application.CommandLineArgs(0)
+            strAssesseeNo = My.Application.CommandLineArgs(1)
             If My.Application.CommandLineArgs(2) = 1 Then
                 strForm = "3CA"
             Else
