@@ -285,6 +285,7 @@ Partial Public Class frm29B
     End Sub
 
     Private Sub cboEngBusiness2_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboEngBusiness2.SelectedIndexChanged
+        Dim code As String
         ' Index 0 is the "Select" placeholder. It leaves the code as the sector handler left it,
         ' which is blank, or "1001" for sector 10.
         If cboEngBusiness2.SelectedIndex >= 1 And cboEngBusiness2.SelectedIndex < 10 Then
