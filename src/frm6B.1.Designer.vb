@@ -973,9 +973,12 @@ Partial Public Class frm6B
         Me.txtOAddress.Size = New System.Drawing.Size(700, 41)
         Me.txtOAddress.TabIndex = 76
         '
-        'Label65
+        'frm6B
         '
         Me.Text = "Form 6B"
+        '
+        'Label65
+        '
         Call InitializeComponentPart2()
         Call InitializeComponentPart3()
         Call InitializeComponentPart4()
