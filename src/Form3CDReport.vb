@@ -1,0 +1,5 @@
+' Report layout of Form 3CD: the plainest form of the missing .rpt layout. The program only declares this
+' report (PrivaTor.vb); no code fills it yet, so it names no objects.
+Public Class Form3CDReport
+    Inherits CrystalDecisions.CrystalReports.Engine.ReportDocument
+End Class
