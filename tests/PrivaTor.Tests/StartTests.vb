@@ -1,0 +1,35 @@
+Imports Global.PrivaTor.My.MyProject
+
+<Collection("Program")>
+Public Class StartTests
+
+    <Fact>
+    Public Sub Start_OpensMainWindowAndForm3CA()
+        ProgramFixture.SetCommandLine("2014", "1", "1")
+        Forms.frmMainForm.Show()
+        Try
+            Assert.StartsWith("GalreRen Audit Report Ver ", Forms.frmMainForm.Text)
+            Assert.True(Forms.frm3CB3CD.Visible)
+            Assert.Same(Forms.frmMainForm, Forms.frm3CB3CD.MdiParent)
+            Assert.Equal("Form 3CA/3CD", Forms.frm3CB3CD.Text)
+            Assert.Equal("2014", strYear)
+            Assert.Equal("1", strAssesseeNo)
+        Finally
+            Forms.frmMainForm.Close()
+            Forms.frmMainForm = Nothing
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub Start_WithFewerThanThreeArguments_SaysSoAndCloses()
+        ProgramFixture.SetCommandLine("2014", "1")
+        Using d As New Dialogs
+            Forms.frmMainForm.Show()
+            Application.DoEvents()
+            Assert.Equal({"Some parameter missing"}, d.Messages)
+        End Using
+        Assert.False(Forms.frmMainForm.Visible)
+        Forms.frmMainForm = Nothing
+        ProgramFixture.SetCommandLine("2014", "1", "1")
+    End Sub
+End Class
