@@ -1,2 +1,0 @@
-Module Placeholder
-End Module
