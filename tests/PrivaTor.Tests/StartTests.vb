@@ -1,4 +1,4 @@
-Imports Global.PrivaTor.My.MyProject
+Imports PrivaTor.My.MyProject
 
 <Collection("Program")>
 Public Class StartTests
@@ -23,12 +23,16 @@ Public Class StartTests
     <Fact>
     Public Sub Start_WithFewerThanThreeArguments_SaysSoAndCloses()
         ProgramFixture.SetCommandLine("2014", "1")
+        Dim frm = Forms.frmMainForm
         Using d As New Dialogs
-            Forms.frmMainForm.Show()
-            Application.DoEvents()
+            Try
+                frm.Show()
+            Catch ex As ObjectDisposedException
+                ' Mono's way of showing a form that closed itself in Load.
+            End Try
             Assert.Equal({"Some parameter missing"}, d.Messages)
         End Using
-        Assert.False(Forms.frmMainForm.Visible)
+        Assert.True(frm.IsDisposed)
         Forms.frmMainForm = Nothing
         ProgramFixture.SetCommandLine("2014", "1", "1")
     End Sub
