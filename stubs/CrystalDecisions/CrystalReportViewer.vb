@@ -4,7 +4,6 @@
 ' button writes the same text to a file the user picks. The other properties are the designer's and
 ' change nothing here.
 Imports System.IO
-Imports System.Text
 Imports CrystalDecisions.CrystalReports.Engine
 
 Namespace CrystalDecisions.Windows.Forms
@@ -49,6 +48,7 @@ Namespace CrystalDecisions.Windows.Forms
                 Else
                     mPage.Text = report.ReportText()
                 End If
+                mPage.Select(0, 0)
             End Set
         End Property
 
@@ -91,7 +91,7 @@ Namespace CrystalDecisions.Windows.Forms
                 dlg.Filter = "Text files (*.txt)|*.txt|All files (*.*)|*.*"
                 dlg.FileName = report.GetType().Name & ".txt"
                 If dlg.ShowDialog(Me) = DialogResult.OK Then
-                    File.WriteAllText(dlg.FileName, report.ReportText(), Encoding.UTF8)
+                    File.WriteAllText(dlg.FileName, report.ReportText())
                 End If
             End Using
         End Sub

@@ -45,7 +45,7 @@ Namespace CrystalDecisions.CrystalReports.Engine
                 If i > 1 Then sb.Append(vbFormFeed)
                 sb.Append(ReportText())
             Next
-            File.WriteAllText(fileName, sb.ToString(), Encoding.UTF8)
+            File.WriteAllText(fileName, sb.ToString())
             Console.WriteLine("Printed to " & fileName)
         End Sub
 
