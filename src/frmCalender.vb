@@ -15,8 +15,8 @@ Public Class frmCalender
     Private Sub btnToday_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnToday.Click
         ' ThisButton is kept as text in the same pattern as the tooltips, so it can be compared in
         ' Build_Calendar and sliced in ChkDate.
-        ThisButton = Format(Now(), "dd/mm/yyyy")
-        cboMonth.Text = Format(Now, "mmmm")
+        ThisButton = Format(Now(), "dd/MM/yyyy")
+        cboMonth.Text = Format(Now, "MMMM")
         cboYear.Text = Format(Now, "yyyy")
         lbldate.Text = ThisButton
 
@@ -41,23 +41,23 @@ Public Class frmCalender
                 ' Wednesday (4), cell 1 is 3 days earlier, cell 4 is the 1st, and cells before 4
                 ' show the last days of the previous month.
                 If i < Weekday(CDate(1 & "/" & cboMonth.Text & "/" & cboYear.Text), FirstDayOfWeek.Sunday) Then
-                    Me.Controls.Item("D" & i).Text = Format(DateAdd("d", i - Weekday(CDate(1 & "/" & cboMonth.Text & "/" & cboYear.Text), FirstDayOfWeek.Sunday), 1 & "/" & cboMonth.Text & "/" & cboYear.Text), "d")
-                    ToolTip1.SetToolTip(Me.Controls.Item("D" & i), Format(DateAdd("d", i - Weekday(CDate(1 & "/" & cboMonth.Text & "/" & cboYear.Text), FirstDayOfWeek.Sunday), 1 & "/" & cboMonth.Text & "/" & cboYear.Text), "dd/mm/yyyy"))
+                    Panel1.Controls.Item("D" & i).Text = Format(DateAdd("d", i - Weekday(CDate(1 & "/" & cboMonth.Text & "/" & cboYear.Text), FirstDayOfWeek.Sunday), 1 & "/" & cboMonth.Text & "/" & cboYear.Text), "%d")
+                    ToolTip1.SetToolTip(Panel1.Controls.Item("D" & i), Format(DateAdd("d", i - Weekday(CDate(1 & "/" & cboMonth.Text & "/" & cboYear.Text), FirstDayOfWeek.Sunday), 1 & "/" & cboMonth.Text & "/" & cboYear.Text), "dd/MM/yyyy"))
                 ElseIf i >= Weekday(CDate(1 & "/" & cboMonth.Text & "/" & cboYear.Text), FirstDayOfWeek.Sunday) Then
-                    Me.Controls.Item("D" & i).Text = Format(DateAdd("d", i - Weekday(CDate(1 & "/" & cboMonth.Text & "/" & cboYear.Text), FirstDayOfWeek.Sunday), 1 & "/" & cboMonth.Text & "/" & cboYear.Text), "d")
-                    ToolTip1.SetToolTip(Me.Controls.Item("D" & i), Format(DateAdd("d", i - Weekday(CDate(1 & "/" & cboMonth.Text & "/" & cboYear.Text), FirstDayOfWeek.Sunday), 1 & "/" & cboMonth.Text & "/" & cboYear.Text), "dd/mm/yyyy"))
+                    Panel1.Controls.Item("D" & i).Text = Format(DateAdd("d", i - Weekday(CDate(1 & "/" & cboMonth.Text & "/" & cboYear.Text), FirstDayOfWeek.Sunday), 1 & "/" & cboMonth.Text & "/" & cboYear.Text), "%d")
+                    ToolTip1.SetToolTip(Panel1.Controls.Item("D" & i), Format(DateAdd("d", i - Weekday(CDate(1 & "/" & cboMonth.Text & "/" & cboYear.Text), FirstDayOfWeek.Sunday), 1 & "/" & cboMonth.Text & "/" & cboYear.Text), "dd/MM/yyyy"))
                 End If
                 ' The cell's month name is compared with the combo text to tell days of the shown
                 ' month from leading and trailing days.
-                If Format(DateAdd("d", i - Weekday(CDate(1 & "/" & cboMonth.Text & "/" & cboYear.Text), FirstDayOfWeek.Sunday), 1 & "/" & cboMonth.Text & "/" & cboYear.Text), "mmmm") = cboMonth.Text Then
-                    If Me.Controls.Item("D" & i).BackColor <> Color.WhiteSmoke Then Me.Controls.Item("D" & i).BackColor = Color.DimGray
+                If Format(DateAdd("d", i - Weekday(CDate(1 & "/" & cboMonth.Text & "/" & cboYear.Text), FirstDayOfWeek.Sunday), 1 & "/" & cboMonth.Text & "/" & cboYear.Text), "MMMM") = cboMonth.Text Then
+                    If Panel1.Controls.Item("D" & i).BackColor <> Color.WhiteSmoke Then Panel1.Controls.Item("D" & i).BackColor = Color.DimGray
                     ' Focus goes to the cell whose date matches ThisButton, so the chosen day
                     ' stays marked after the grid is rebuilt.
-                    If Format(DateAdd("d", i - Weekday(CDate(1 & "/" & cboMonth.Text & "/" & cboYear.Text), FirstDayOfWeek.Sunday), 1 & "/" & cboMonth.Text & "/" & cboYear.Text), "dd/mm/yyyy") = Format(ThisButton, "dd/mm/yyyy") Then
-                        Me.Controls.Item("D" & i).Focus()
+                    If Format(DateAdd("d", i - Weekday(CDate(1 & "/" & cboMonth.Text & "/" & cboYear.Text), FirstDayOfWeek.Sunday), 1 & "/" & cboMonth.Text & "/" & cboYear.Text), "dd/MM/yyyy") = Format(ThisButton, "dd/MM/yyyy") Then
+                        Panel1.Controls.Item("D" & i).Focus()
                     End If
                 Else
-                    If Me.Controls.Item("D" & i).BackColor <> Color.DimGray Then Me.Controls.Item("D" & i).BackColor = Color.Coral
+                    If Panel1.Controls.Item("D" & i).BackColor <> Color.DimGray Then Panel1.Controls.Item("D" & i).BackColor = Color.Coral
                 End If
             Next i
         End If
@@ -357,13 +357,13 @@ Public Class frmCalender
     End Sub
     Private Sub frmCalender_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ThisDay = Now()
-        ThisMth = Format(ThisDay, "mm")
+        ThisMth = Format(ThisDay, "MM")
         ThisYear = Format(ThisDay, "yyyy")
         For i = 1 To 12
             ' The day and month are both i, so the date means the same thing whether the culture
             ' reads the day or the month first. Items go in January to December order, which
             ' ChkDate relies on for its index.
-            cboMonth.Items.Add(Format((i & "/" & i & "/") & ThisYear, "mmmm"))
+            cboMonth.Items.Add(Format(CDate((i & "/" & i & "/") & ThisYear), "MMMM"))
         Next
 
         ' This adds 101 years. Entry i is the current year plus i minus 1, from 91 years back to 9
@@ -382,9 +382,8 @@ Public Class frmCalender
         ' ThisButton holds a Date here and text after any click, which is why it is declared As
         ' Object.
         ThisButton = ThisDay
-        Call Build_Calendar()
         ' The Today handler runs last so the label shows today's date and the combo boxes point at
-        ' the current month and year.
+        ' the current month and year; choosing them builds the calendar.
         Call btnToday_Click(sender, e)
     End Sub
 

@@ -11,6 +11,7 @@ Public Class ProgramFixture
     Public Shared ReadOnly RepoRoot As String = IO.Path.GetFullPath(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", "..", "..", "..", ".."))
     Public Shared DataDir As String
     Private ReadOnly strOldPath As String
+    Private ReadOnly Links As New List(Of String)
 
     Public Sub New()
         strOldPath = GetKeyValue("Software\Chartered Information System\Shared", "TPDBPath")
@@ -22,7 +23,40 @@ Public Class ProgramFixture
         Execute("TPAdmin", "INSERT INTO AuditorInfo VALUES ('Meena Shah', '123456', '5 Camp, Pune', '112233W')")
         SetCommandLine("2014", "1", "1")
         CreateConnection()
+        ' The program starts its helpers and opens its template from Application.StartupPath, which
+        ' in a test is the test host's folder: they are linked there while the tests run.
+        For Each strName In {"GalreRen XML Validator.exe", "GalreRenAuditDetails.exe", "GalreRen 3CB-3CD.xls"}
+            Dim strLink = IO.Path.Combine(Application.StartupPath, strName)
+            If Not IO.File.Exists(strLink) Then
+                Process.Start(New ProcessStartInfo("ln", "-s """ & IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, strName) & """ """ & strLink & """") With {.UseShellExecute = False}).WaitForExit()
+                Links.Add(strLink)
+            End If
+        Next
     End Sub
+
+    ''' <summary>
+    ''' Whether a program whose command line holds strText was started within ten seconds; it is
+    ''' then ended.
+    ''' </summary>
+    Public Shared Function EndStarted(ByVal strText As String) As Boolean
+        For i = 1 To 40
+            Dim blnFound As Boolean = False
+            For Each strDir In IO.Directory.GetDirectories("/proc")
+                Dim strCmd As String = ""
+                Try
+                    strCmd = IO.File.ReadAllText(IO.Path.Combine(strDir, "cmdline")).Replace(ChrW(0), " ")
+                Catch ex As Exception
+                End Try
+                If strCmd.Contains(strText) AndAlso Not strCmd.Contains("dotnet") Then
+                    blnFound = True
+                    Process.GetProcessById(CInt(IO.Path.GetFileName(strDir))).Kill()
+                End If
+            Next
+            If blnFound Then Return True
+            Threading.Thread.Sleep(250)
+        Next
+        Return False
+    End Function
 
     ''' <summary>Runs one statement on a database of the data folder, with ? parameters.</summary>
     Public Shared Sub Execute(ByVal strDb As String, ByVal strSql As String, ByVal ParamArray values() As Object)
@@ -46,6 +80,9 @@ Public Class ProgramFixture
 
     Public Sub Dispose() Implements IDisposable.Dispose
         SetKeyValue("Software\Chartered Information System\Shared", "TPDBPath", strOldPath)
+        For Each strLink In Links
+            IO.File.Delete(strLink)
+        Next
     End Sub
 End Class
 
