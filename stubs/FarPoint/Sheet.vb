@@ -320,7 +320,7 @@ Namespace FarPoint.Win.Spread
     ''' <summary>The header column left of the rows (designer looks only).</summary>
     Public Class RowHeader
         Friend Sub New(ByVal sheet As SheetView)
-            Me.Columns = New Columns(New List(Of Column) From {New Column(sheet)}, New Column(sheet))
+            Me.Columns = New Columns(New List(Of Column) From {New Column(sheet) With {.Width = 36.0!}}, New Column(sheet))
         End Sub
 
         Public ReadOnly Property Columns As Columns
@@ -329,6 +329,7 @@ Namespace FarPoint.Win.Spread
 
     ''' <summary>A sheet: rows and columns of cells with a column header.</summary>
     Public Class SheetView
+        Implements System.ComponentModel.ISupportInitialize
         Friend Shared ReadOnly GeneralType As BaseCellType = New TextCellType
 
         Friend ReadOnly RowList As New List(Of Row)
@@ -358,6 +359,27 @@ Namespace FarPoint.Win.Spread
         Public Property Columns As Columns
         Public Property ActiveRowIndex As Integer
         Public Property ActiveColumnIndex As Integer
+
+        ''' <summary>The cell at (row, column) when one was made, else Nothing (an empty cell of its column's kind).</summary>
+        Friend Function CellAt(ByVal row As Integer, ByVal column As Integer) As Cell
+            Dim c As Cell = Nothing
+            RowList(row).Cells.TryGetValue(column, c)
+            Return c
+        End Function
+
+        ''' <summary>The kind of the cell at (row, column).</summary>
+        Friend Function CellTypeAt(ByVal row As Integer, ByVal column As Integer) As BaseCellType
+            Dim c = CellAt(row, column)
+            If c IsNot Nothing Then Return c.EffectiveCellType
+            Return If(ColumnList(column).CellType, GeneralType)
+        End Function
+
+        ''' <summary>The designer brackets its settings with BeginInit and EndInit (nothing to do here).</summary>
+        Public Sub BeginInit() Implements System.ComponentModel.ISupportInitialize.BeginInit
+        End Sub
+
+        Public Sub EndInit() Implements System.ComponentModel.ISupportInitialize.EndInit
+        End Sub
 
         ''' <summary>Back to an empty sheet with its default parts.</summary>
         Public Sub Reset()
