@@ -164,10 +164,11 @@ Namespace FarPoint.Win.Spread
                 Dim editing = If(_grid.IsCurrentCellInEditMode, _grid.CurrentCell, Nothing)
                 For r As Integer = 0 To sh.RowCount - 1
                     Dim gr = _grid.Rows(r)
-                    gr.Height = Math.Max(2, CInt(sh.RowList(r).Height))
+                    gr.Height = Math.Max(gr.MinimumHeight, CInt(sh.RowList(r).Height))
                     gr.HeaderCell.Value = (r + 1).ToString()
                     For c As Integer = 0 To sh.ColumnCount - 1
                         Dim gcell = gr.Cells(c)
+                        If gcell Is editing Then Continue For
                         Dim combo = TryCast(sh.CellTypeAt(r, c), ComboBoxCellType)
                         If combo IsNot Nothing Then
                             Dim list = TryCast(gcell, DataGridViewComboBoxCell)
@@ -184,7 +185,6 @@ Namespace FarPoint.Win.Spread
                             gcell = New DataGridViewTextBoxCell
                             gr.Cells(c) = gcell
                         End If
-                        If gcell Is editing Then Continue For
                         Dim cell = sh.CellAt(r, c)
                         Dim shown As String = If(cell Is Nothing, "", cell.Text)
                         Dim value As Object = If(shown = "", Nothing, shown)
