@@ -28,7 +28,7 @@ Public Class ProgramFixture
         For Each strName In {"GalreRen XML Validator.exe", "GalreRenAuditDetails.exe", "GalreRen 3CB-3CD.xls"}
             Dim strLink = IO.Path.Combine(Application.StartupPath, strName)
             If Not IO.File.Exists(strLink) Then
-                Process.Start(New ProcessStartInfo("ln", "-s """ & IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, strName) & """ """ & strLink & """") With {.UseShellExecute = False}).WaitForExit()
+                Process.Start(New ProcessStartInfo("ln", "-sf """ & IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, strName) & """ """ & strLink & """") With {.UseShellExecute = False}).WaitForExit()
                 Links.Add(strLink)
             End If
         Next
@@ -47,7 +47,7 @@ Public Class ProgramFixture
                     strCmd = IO.File.ReadAllText(IO.Path.Combine(strDir, "cmdline")).Replace(ChrW(0), " ")
                 Catch ex As Exception
                 End Try
-                If strCmd.Contains(strText) AndAlso Not strCmd.Contains("dotnet") Then
+                If strCmd.Contains(strText) AndAlso Not strCmd.Contains("testhost") Then
                     blnFound = True
                     Process.GetProcessById(CInt(IO.Path.GetFileName(strDir))).Kill()
                 End If
