@@ -8,7 +8,7 @@ Partial Public Class frm6B
     ''' Index 0 blanks every pronoun box, 1 fills the singular forms and 2 the plural ones. Any
     ''' other index, including -1 when nothing is selected, leaves the boxes as they are.
     ''' </summary>
-    Private Sub cboi_we1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cboi_we1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboi_we1.SelectedIndexChanged
         If cboi_we1.SelectedIndex = 0 Then
             txtI_we1.Text = ""
 
@@ -68,7 +68,7 @@ Partial Public Class frm6B
     ''' The report file is only created once a PAN is typed. Other missing fields do not block it,
     ''' because validate is not called here.
     ''' </summary>
-    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnGenerateXMl.Click
         ' Only an empty string is refused; a PAN of spaces passes.
         If txtPAN.Text = "" Then
             MessageBox.Show("PAN is mandatroy")

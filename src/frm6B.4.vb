@@ -15,7 +15,7 @@ Partial Public Class frm6B
     ''' such as -1 when nothing is selected, changes nothing. Every matching run clears txt2ii, so
     ''' text filled before the selection changes is lost.
     ''' </summary>
-    Private Sub cbo2ii_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cbo2ii_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cbo2ii.SelectedIndexChanged
         If cbo2ii.SelectedIndex = 1 Then
             txt2ii.Enabled = True
             txt2ii.Text = ""
@@ -29,7 +29,7 @@ Partial Public Class frm6B
     ''' cbo3ii controls txt3iii. It follows the same rules as cbo2ii, and the text is cleared
     ''' whenever index 0, 1 or 2 is chosen.
     ''' </summary>
-    Private Sub cbo3ii_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cbo3ii_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cbo3ii.SelectedIndexChanged
         If cbo3ii.SelectedIndex = 1 Then
             txt3iii.Enabled = True
             txt3iii.Text = ""
@@ -43,7 +43,7 @@ Partial Public Class frm6B
     ''' Unlike the other handlers, every index other than 1, including -1, disables and clears
     ''' txt15b.
     ''' </summary>
-    Private Sub cbo15b_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cbo15b_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cbo15b.SelectedIndexChanged
         If cbo15b.SelectedIndex = 1 Then
             txt15b.Text = ""
             txt15b.Enabled = True
@@ -52,7 +52,7 @@ Partial Public Class frm6B
             txt15b.Enabled = False
         End If
     End Sub
-    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnImportXML.Click
         Dim importFile As New OpenFileDialog()
         importFile.DefaultExt = ".xml"
         importFile.Filter = "XML File (*.xml)|*.xml"

@@ -128,7 +128,7 @@ Partial Public Class frm6B
         Next
     End Sub
 
-    Private Sub cbo8_SelectedIndexChanged(sender As Object, e As EventArgs)
+    Private Sub cbo8_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cbo8.SelectedIndexChanged
         ' Answers 0 and 2 disable both sub-questions and 1 enables them. The sub-grids are not
         ' cleared here; only their own combos clear them.
         If cbo8.SelectedIndex = 0 Or cbo8.SelectedIndex = 2 Then
@@ -142,7 +142,7 @@ Partial Public Class frm6B
     End Sub
 
 
-    Private Sub btnValidate_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub btnValidate_Click(sender As System.Object, e As System.EventArgs) Handles btnValidate.Click
         Dim c As String
         ' Only "2014" selects the 2014-15 schema. Any other year falls back to 2013-14.
         If strYear = "2014" Then
@@ -173,7 +173,7 @@ Partial Public Class frm6B
         spr14iv.Enabled = False
     End Sub
 
-    Private Sub cbo7_SelectedIndexChanged(sender As Object, e As EventArgs)
+    Private Sub cbo7_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cbo7.SelectedIndexChanged
         ' Only answer 1 enables the grid. Any other answer disables it and clears the data of
         ' every row up to NonEmptyRowCount, so switching away loses the entered rows.
         If cbo7.SelectedIndex = 1 Then
@@ -184,7 +184,7 @@ Partial Public Class frm6B
         End If
     End Sub
 
-    Private Sub cbo8i_SelectedIndexChanged(sender As Object, e As EventArgs)
+    Private Sub cbo8i_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cbo8i.SelectedIndexChanged
         If cbo8i.SelectedIndex = 1 Then
             spr8i.Enabled = True
         Else
@@ -193,7 +193,7 @@ Partial Public Class frm6B
         End If
     End Sub
 
-    Private Sub cbo8ii_SelectedIndexChanged(sender As Object, e As EventArgs)
+    Private Sub cbo8ii_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cbo8ii.SelectedIndexChanged
         If cbo8ii.SelectedIndex = 1 Then
             spr8ii.Enabled = True
         Else
@@ -202,7 +202,7 @@ Partial Public Class frm6B
         End If
     End Sub
 
-    Private Sub cbo10_SelectedIndexChanged(sender As Object, e As EventArgs)
+    Private Sub cbo10_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cbo10.SelectedIndexChanged
         If cbo10.SelectedIndex = 1 Then
             spr10.Enabled = True
         Else
@@ -211,7 +211,7 @@ Partial Public Class frm6B
         End If
     End Sub
 
-    Private Sub cbo12_SelectedIndexChanged(sender As Object, e As EventArgs)
+    Private Sub cbo12_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cbo12.SelectedIndexChanged
         If cbo12.SelectedIndex = 1 Then
             spr12.Enabled = True
         Else
@@ -220,7 +220,7 @@ Partial Public Class frm6B
         End If
     End Sub
 
-    Private Sub cbo13_SelectedIndexChanged(sender As Object, e As EventArgs)
+    Private Sub cbo13_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cbo13.SelectedIndexChanged
         If cbo13.SelectedIndex = 1 Then
             spr13.Enabled = True
         Else
@@ -229,7 +229,7 @@ Partial Public Class frm6B
         End If
     End Sub
 
-    Private Sub cbo14_SelectedIndexChanged(sender As Object, e As EventArgs)
+    Private Sub cbo14_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cbo14.SelectedIndexChanged
         ' This section opens on answer 2, not 1 as the other sections do. Any other answer clears
         ' all four grids.
         If cbo14.SelectedIndex = 2 Then
@@ -285,67 +285,67 @@ Partial Public Class frm6B
         ValidatePAN = flg
     End Function
 
-    Private Sub txtPAN_Leave(sender As Object, e As EventArgs)
+    Private Sub txtPAN_Leave(sender As Object, e As EventArgs) Handles txtPAN.Leave
         ValidatePAN(txtPAN.Text)
     End Sub
 
-    Private Sub spr14i_LeaveCell(sender As Object, e As FarPoint.Win.Spread.LeaveCellEventArgs)
+    Private Sub spr14i_LeaveCell(sender As Object, e As FarPoint.Win.Spread.LeaveCellEventArgs) Handles spr14i.LeaveCell
         If e.Column = 1 Then
             ValidatePAN(spr14i_Sheet1.Cells(e.Row, e.Column).Text)
         End If
     End Sub
 
-    Private Sub spr14ii_LeaveCell(sender As Object, e As FarPoint.Win.Spread.LeaveCellEventArgs)
+    Private Sub spr14ii_LeaveCell(sender As Object, e As FarPoint.Win.Spread.LeaveCellEventArgs) Handles spr14ii.LeaveCell
         If e.Column = 1 Then
             ValidatePAN(spr14ii_Sheet1.Cells(e.Row, e.Column).Text)
         End If
     End Sub
 
-    Private Sub spr14iii_LeaveCell(sender As Object, e As FarPoint.Win.Spread.LeaveCellEventArgs)
+    Private Sub spr14iii_LeaveCell(sender As Object, e As FarPoint.Win.Spread.LeaveCellEventArgs) Handles spr14iii.LeaveCell
         If e.Column = 1 Then
             ValidatePAN(spr14iii_Sheet1.Cells(e.Row, e.Column).Text)
         End If
     End Sub
 
-    Private Sub spr14iv_LeaveCell(sender As Object, e As FarPoint.Win.Spread.LeaveCellEventArgs)
+    Private Sub spr14iv_LeaveCell(sender As Object, e As FarPoint.Win.Spread.LeaveCellEventArgs) Handles spr14iv.LeaveCell
         If e.Column = 1 Then
             ValidatePAN(spr14iv_Sheet1.Cells(e.Row, e.Column).Text)
         End If
     End Sub
 
-    Private Sub spr12_LeaveCell(sender As Object, e As FarPoint.Win.Spread.LeaveCellEventArgs)
+    Private Sub spr12_LeaveCell(sender As Object, e As FarPoint.Win.Spread.LeaveCellEventArgs) Handles spr12.LeaveCell
         ' In this grid the PAN is in column 2. The section 14 grids keep it in column 1.
         If e.Column = 2 Then
             ValidatePAN(spr12_Sheet1.Cells(e.Row, e.Column).Text)
         End If
     End Sub
 
-    Private Sub btnSave_Click(sender As Object, e As EventArgs)
-        blnSave = True
+    Private Sub btnSave_Click(sender As Object, e As EventArgs) Handles btnSave.Click
         ' Saving stops before any XML is written while the PAN box is empty. The format of a
         ' filled PAN is checked on Leave, not here.
         If txtPAN.Text = "" Then
             MessageBox.Show("PAN is mandatory")
             Exit Sub
         End If
+        blnSave = True
         GenerateXMLFile()
     End Sub
 
-    Private Sub sprDeleteRow_Click(sender As Object, e As EventArgs)
+    Private Sub sprDeleteRow_Click(sender As Object, e As EventArgs) Handles sprDeleteRow.Click
         ' This acts on whichever control has focus, so the grid must be focused when the command
         ' is chosen.
         DeleteRows(Me.ActiveControl)
     End Sub
 
-    Private Sub sprAddRow_Click(sender As Object, e As EventArgs)
+    Private Sub sprAddRow_Click(sender As Object, e As EventArgs) Handles sprAddRow.Click
         InsertRows(Me.ActiveControl)
     End Sub
 
-    Private Sub sprPreviewsheet_Click(sender As Object, e As EventArgs)
+    Private Sub sprPreviewsheet_Click(sender As Object, e As EventArgs) Handles sprPreviewsheet.Click
         PrintSpreadSheet(Me.ActiveControl, "", "GalreRen Audit Report")
     End Sub
 
-    Private Sub spr11b_LeaveCell(sender As Object, e As FarPoint.Win.Spread.LeaveCellEventArgs)
+    Private Sub spr11b_LeaveCell(sender As Object, e As FarPoint.Win.Spread.LeaveCellEventArgs) Handles spr11b.LeaveCell
         ' If an entry like "abcd" reaches Substring, Val gives 0, so the next year is "1" and too
         ' short. Resume Next skips that error, and the cell keeps what was typed.
         On Error Resume Next
@@ -361,22 +361,22 @@ Partial Public Class frm6B
         End If
     End Sub
 
-    Private Sub TabControl1_TabIndexChanged(sender As Object, e As EventArgs)
+    Private Sub TabControl1_TabIndexChanged(sender As Object, e As EventArgs) Handles TabControl1.TabIndexChanged
 
     End Sub
 
-    Private Sub TabControl1_SelectedIndexChanged(sender As Object, e As EventArgs)
+    Private Sub TabControl1_SelectedIndexChanged(sender As Object, e As EventArgs) Handles TabControl1.SelectedIndexChanged
         ' Selecting tab 8 runs validate() every time it is chosen.
         If TabControl1.SelectedIndex = 8 Then
             Call validate()
         End If
     End Sub
 
-    Private Sub btnClose_Click(sender As Object, e As EventArgs)
+    Private Sub btnClose_Click(sender As Object, e As EventArgs) Handles btnClose.Click
         Me.Close()
     End Sub
 
-    Private Sub btnPreview_Click(sender As Object, e As EventArgs)
+    Private Sub btnPreview_Click(sender As Object, e As EventArgs) Handles btnPreview.Click
         cr6B = Nothing
         ' A new report object is made for each preview, so data from an earlier preview is not
         ' carried over.

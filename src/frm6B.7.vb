@@ -18,7 +18,7 @@ Partial Public Class frm6B
         SetCrText(cr6B, "txtaddress", txtaddress.Text)
         SetCrText(cr6B, "txtPAN", txtPAN.Text)
         SetCrText(cr6B, "txtoffice", txtoffice.Text)
-        SetCrText(cr6B, "txtBranch", txtI_we1.Text)
+        SetCrText(cr6B, "txtBranch", txtBranch.Text)
         SetCrText(cr6B, "txtI_we1", cboi_we1.Text)
         SetCrText(cr6B, "txtmy_our1", txtmy_our1.Text)
         SetCrText(cr6B, "txtMy_our2", txtMy_our2.Text)

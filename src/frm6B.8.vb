@@ -4,9 +4,14 @@ Imports VB = Microsoft.VisualBasic
 Partial Public Class frm6B
     Inherits System.Windows.Forms.Form
 
-    ''' <summary>
-    ''' Body is empty, so any click routed here prints nothing.
-    ''' </summary>
-    Private Sub btnPrint_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+    Private Sub btnPrint_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles btnPrint.Click
+        Cursor.Current = Cursors.WaitCursor
+        Dim frmP As New frmPrint
+        cr6B = Nothing
+        cr6B = New Form6B
+        Populate6B()
+        strFormToPrint = "6B"
+        frmP.Show()
+        Cursor.Current = Cursors.Default
     End Sub
 End Class
