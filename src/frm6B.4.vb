@@ -79,9 +79,8 @@ Partial Public Class frm6B
         For intCntr = 0 To docs.DocumentElement.ChildNodes.Count - 1
             Node1 = docs.DocumentElement.ChildNodes(intCntr)
             If Node1.Equals(Nothing) Then Exit Sub
-            ' intCntr1 is never assigned, so this always tests the first child of Node1. Nodes
-            ' whose first child has no child nodes skip straight to the next top-level node.
-            If docs.DocumentElement.ChildNodes(intCntr).ChildNodes(intCntr1).ChildNodes.Count = 0 Then
+            ' A node with no child nodes skips straight to the next top-level node.
+            If Node1.ChildNodes.Count = 0 Then
                 GoTo NextnodeAfillingdata
             End If
             ' Strips the 4-character "ns2:" or "ns3:" prefix, so "ns2:Declaration" becomes
@@ -204,6 +203,7 @@ NextnodeAfillingdata:
                 Case "ProfitOrLossAffected" : txt3iii.Text = root.ChildNodes(i).InnerText
                 Case "QuntitativeDetails" : LoadQuantitativeDetails(document, root.ChildNodes(i))
                 Case "PhysicalVerConducted" : If root.ChildNodes(i).InnerText = "Y" Then cbo5i.SelectedIndex = 1 Else cbo5i.SelectedIndex = 2
+                    If root.ChildNodes(i).InnerText = "X" Then cbo5i.SelectedIndex = 3
                 Case "Descrepancies" : txt5ii.Text = root.ChildNodes(i).InnerText
                 Case "Expenditure" : LoadExpenditure(document, root.ChildNodes(i))
                 Case "IsFirm" : If root.ChildNodes(i).InnerText = "Y" Then cbo7.SelectedIndex = 1 Else cbo7.SelectedIndex = 2
