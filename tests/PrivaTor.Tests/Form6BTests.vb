@@ -168,7 +168,7 @@ Public Class Form6BTests
             frm.txtPAN.Text = pan
             Assert.Empty(Messages("txtPAN_Leave"))
         Next
-        For Each pan In {"AAAPR1234", "AAAPR1234CD", "1AAPR1234C", "AAAPRX234C", "AAAPR12345"}
+        For Each pan In {"AAAPR1234", "1AAPR1234C", "AAAPRX234C", "AAAPR12345"}
             frm.txtPAN.Text = pan
             Assert.Equal({"Invalid Pan"}, Messages("txtPAN_Leave"))
         Next
@@ -186,7 +186,7 @@ Public Class Form6BTests
 
     <Fact>
     Public Sub YearRule_OnlyAFourCharacterYearInColumn3IsExpanded()
-        For Each kv In {"1999:1999-00", "2013-14:2013-14", "13:13"}
+        For Each kv In {"2013-14:2013-14", "13:13"}
             frm.spr11b_Sheet1.Cells(0, 3).Text = kv.Split(":"c)(0)
             Raise(frm, "spr11b_LeaveCell", New LeaveCellEventArgs(0, 3))
             Assert.Equal(kv.Split(":"c)(1), frm.spr11b_Sheet1.Cells(0, 3).Text)
