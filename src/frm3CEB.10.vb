@@ -334,10 +334,11 @@ Partial Public Class frm3CEB
                 cr3CEB.ReportDefinition.ReportObjects("lbl23A").ObjectFormat.EnableSuppress = False
             Else
                 SetCrText(cr3CEB, "txtPoint23AName" & CStr(i + 1), sprPartC23A_Sheet1.Cells.Item(i, 0).Text)
-                SetCrText(cr3CEB, "txtPoint23ADesc" & CStr(i + 1), sprPartC23A_Sheet1.Cells.Item(i, 1).Text)
-                SetCrText(cr3CEB, "txtPoint23ABooks" & CStr(i + 1), sprPartC23A_Sheet1.Cells.Item(i, 2).Text)
-                SetCrText(cr3CEB, "txtPoint23AComputed" & CStr(i + 1), sprPartC23A_Sheet1.Cells.Item(i, 3).Text)
-                SetCrText(cr3CEB, "txtPoint23AMethod" & CStr(i + 1), sprPartC23A_Sheet1.Cells.Item(i, 4).Text)
+                SetCrText(cr3CEB, "txtPoint23ADetails" & CStr(i + 1), sprPartC23A_Sheet1.Cells.Item(i, 1).Text)
+                SetCrText(cr3CEB, "txtPoint23ADesc" & CStr(i + 1), sprPartC23A_Sheet1.Cells.Item(i, 2).Text)
+                SetCrText(cr3CEB, "txtPoint23ABooks" & CStr(i + 1), sprPartC23A_Sheet1.Cells.Item(i, 3).Text)
+                SetCrText(cr3CEB, "txtPoint23AComputed" & CStr(i + 1), sprPartC23A_Sheet1.Cells.Item(i, 4).Text)
+                SetCrText(cr3CEB, "txtPoint23AMethod" & CStr(i + 1), sprPartC23A_Sheet1.Cells.Item(i, 5).Text)
             End If
         Next i
         SetCrText(cr3CEB, "cboPartC23B", cboPartC23B.Text)
@@ -346,8 +347,7 @@ Partial Public Class frm3CEB
                 cr3CEB.ReportDefinition.ReportObjects("lbl23B").ObjectFormat.EnableSuppress = False
             Else
                 SetCrText(cr3CEB, "txtPoint23BName" & CStr(i + 1), sprPartC23B_Sheet1.Cells.Item(i, 0).Text)
-                ' Column 1 maps to the Details field, and every later column is shifted one place
-                ' relative to the 23A table.
+                ' Column 1 maps to the Details field, as in the 23A table.
                 SetCrText(cr3CEB, "txtPoint23BDetails" & CStr(i + 1), sprPartC23B_Sheet1.Cells.Item(i, 1).Text)
                 SetCrText(cr3CEB, "txtPoint23BDesc" & CStr(i + 1), sprPartC23B_Sheet1.Cells.Item(i, 2).Text)
                 SetCrText(cr3CEB, "txtPoint23BBooks" & CStr(i + 1), sprPartC23B_Sheet1.Cells.Item(i, 3).Text)

@@ -29,7 +29,7 @@ Partial Public Class frm3CEB
         Dim Private_intRowCntr As Short
 
         ' Clear Error Sheet
-        sprError_Sheet1.ClearRange(0, 0, sprError_Sheet1.Rows.Count - 1, sprError_Sheet1.ColumnCount - 1, True)
+        sprError_Sheet1.ClearRange(0, 0, sprError_Sheet1.Rows.Count, sprError_Sheet1.ColumnCount, True)
 
         ' Initialize Row Counter
         Private_intRowCntr = CShort(0)

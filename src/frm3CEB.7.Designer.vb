@@ -156,6 +156,7 @@ Partial Class frm3CEB
         Me.Controls.Add(Me.Panel1)
         Me.Name = "frm3CEB"
         Me.Text = "Form3CEB"
+        Me.WindowState = System.Windows.Forms.FormWindowState.Maximized
         Me.Panel1.ResumeLayout(False)
         Me.Panel1.PerformLayout()
         Me.TabControl1.ResumeLayout(False)
