@@ -58,6 +58,9 @@ Partial Public Class frm3CEB
                 End With
 
             Case 1
+                ' The column 0 step is run again for this row, so the prefix is this row's
+                ' sector even after another row's sector or a second sub-sector was picked.
+                PopulateSubSector(RowIndex, 0)
                 With sprPartABusiness_Sheet1
                     ' Chooses the sub-sector table from the two-digit prefix left by the column 0
                     ' step. A prefix outside "01" to "09" appends nothing.

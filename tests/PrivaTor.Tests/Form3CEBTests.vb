@@ -133,17 +133,21 @@ Public Class Form3CEBTests
 
     <Fact>
     Public Sub BusinessGrid_SectorGivesItsSubSectors_AndTheSubSectorTheCode()
-        With frm.sprPartABusiness_Sheet1
-            .Cells(0, 0).Text = "Service Sector"
-            .ActiveRowIndex = 0
-            .ActiveColumnIndex = 0
-            Raise(frm, "sprPartABusiness_ComboCloseUp", New EditorNotifyEventArgs(0, 0))
-            Assert.Equal(14, CType(.Cells(0, 1).CellType, ComboBoxCellType).Items.Length)
-            .Cells(0, 1).Text = "Hotels"
-            .ActiveColumnIndex = 1
-            Raise(frm, "sprPartABusiness_ComboCloseUp", New EditorNotifyEventArgs(0, 1))
-            Assert.Equal("0708", .Cells(0, 2).Text)
-        End With
+        Dim sh = frm.sprPartABusiness_Sheet1
+        Dim Pick = Sub(r As Integer, c As Integer, strItem As String)
+                       sh.Cells(r, c).Text = strItem
+                       sh.ActiveRowIndex = r
+                       sh.ActiveColumnIndex = c
+                       Raise(frm, "sprPartABusiness_ComboCloseUp", New EditorNotifyEventArgs(r, c))
+                   End Sub
+        Pick(0, 0, "Service Sector")
+        Assert.Equal(14, CType(sh.Cells(0, 1).CellType, ComboBoxCellType).Items.Length)
+        Pick(0, 1, "Hotels")
+        Assert.Equal("0708", sh.Cells(0, 2).Text)
+        ' A second row's sector, then another sub-sector on the first row.
+        Pick(1, 0, "Trading")
+        Pick(0, 1, "Transporters")
+        Assert.Equal("0712", sh.Cells(0, 2).Text)
     End Sub
 
     <Fact>
@@ -223,7 +227,7 @@ Public Class Form3CEBTests
         sh.Cells(0, 0).Text = "Lanka Traders"
         Dim dtStart = Date.Now.AddSeconds(-1)
         Raise(frm, "sprPreviewsheet_Click")
-        Dim strPrinted = IO.Directory.GetFiles(IO.Path.GetTempPath(), "GalreRen Audit Report - sprPartB10 *.txt").Single(Function(f) IO.File.GetLastWriteTime(f) >= dtStart)
+        Dim strPrinted = IO.Directory.GetFiles(IO.Path.GetTempPath(), "sprPartB10 *.txt").Single(Function(f) IO.File.GetLastWriteTime(f) >= dtStart)
         Assert.Contains("Lanka Traders", IO.File.ReadAllText(strPrinted))
         IO.File.Delete(strPrinted)
     End Sub
