@@ -384,4 +384,12 @@ Public Class Form3CEBTests
             Forms.frmRepPreview.Close()
         End Try
     End Sub
+
+    <Fact>
+    Public Sub Close_EndsTheProgram()
+        ' Application.Exit closes every form; the test process goes on.
+        Raise(frm, "btnClose_Click")
+        Assert.True(frm.IsDisposed)
+        Assert.True(main.IsDisposed)
+    End Sub
 End Class
