@@ -225,10 +225,10 @@ Partial Public Class frm10B
         End If
         If cboPart23.SelectedIndex = 1 Then
             Writer.WriteElementString("PaymntMade", "Y")
-            For i = 0 To sprPart22_Sheet1.NonEmptyRowCount - 1
+            For i = 0 To sprPart23_Sheet1.NonEmptyRowCount - 1
                 Writer.WriteStartElement("PaymntMadeDtl")
-                Writer.WriteElementString("PaymntMadeDtls", sprPart22_Sheet1.Cells(i, 0).Text)
-                Writer.WriteElementString("PaymntMadeAmt", sprPart22_Sheet1.Cells(i, 1).Text)
+                Writer.WriteElementString("PaymntMadeDtls", sprPart23_Sheet1.Cells(i, 0).Text)
+                Writer.WriteElementString("PaymntMadeAmt", sprPart23_Sheet1.Cells(i, 1).Text)
                 Writer.WriteEndElement()
             Next
         Else
@@ -434,7 +434,7 @@ Partial Public Class frm10B
             blnStatus = True
             iErrors = iErrors + 1
         End If
-        If txtdate.Text = "" Then
+        If txtdate.Text = "  /  /" Then
             sprError_Sheet1.Cells(iErrors, 0).Text = "Please enter the valid date of signing of the report."
             blnStatus = True
             iErrors = iErrors + 1

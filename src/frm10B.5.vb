@@ -69,6 +69,8 @@ Partial Public Class frm10B
                                         txtmembership.Text = root.ChildNodes(i).ChildNodes(j).InnerText
                                     Case "Address"
                                         txtCAaddr.Text = root.ChildNodes(i).ChildNodes(j).InnerText
+                                    Case "FirmRegNum"
+                                        txtFirmRegNo.Text = root.ChildNodes(i).ChildNodes(j).InnerText
                                 End Select
                             Next
                         End If
