@@ -201,6 +201,9 @@ Partial Public Class frm10B
                 CType(ctrl, MaskedTextBox).Text = ""
             End If
         Next
+        ' The grids are not DataGridViews: the other tabs' grids are cleared by their combos going
+        ' back to "Select", and Annexure III's, which has no combo, is cleared here.
+        sprPart3_Sheet1.ClearRange(0, 0, sprPart3_Sheet1.NonEmptyRowCount, sprPart3_Sheet1.ColumnCount, True)
     End Sub
 
     Private Sub btnSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
