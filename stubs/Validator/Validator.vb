@@ -7,7 +7,7 @@ Module Validator
     Sub Main(ByVal args() As String)
         Dim strXsd As String = Join(args, " ").Trim(""""c).Replace("\", "/")
         Dim strForm As String = System.IO.Path.GetFileNameWithoutExtension(strXsd)
-        If Not System.IO.Path.IsPathRooted(strXsd) Then strXsd = System.IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, strXsd)
+        If Not System.IO.Path.IsPathRooted(strXsd) Then strXsd = System.IO.Path.Combine(System.IO.Path.GetDirectoryName(System.Reflection.Assembly.GetEntryAssembly().Location.Replace("\", "/")), strXsd)
         If Not System.IO.File.Exists(strXsd) Then
             MsgBox("Schema not found: " & strXsd & vbCrLf & "The XML is checked for form only.", MsgBoxStyle.Exclamation, "XML Validator")
         End If
