@@ -6,6 +6,10 @@
 Public Class frm3CB3CD
     Inherits System.Windows.Forms.Form
 
+    Public Sub New()
+        Me.WindowState = FormWindowState.Maximized
+    End Sub
+
     Private Sub frm3CB3CD_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.MdiParent = frmMainForm
         Me.WindowState = FormWindowState.Maximized

@@ -976,6 +976,7 @@ Partial Public Class frm6B
         'frm6B
         '
         Me.Text = "Form 6B"
+        Me.WindowState = System.Windows.Forms.FormWindowState.Maximized
         '
         'Label65
         '
