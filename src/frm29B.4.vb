@@ -79,12 +79,12 @@ Partial Public Class frm29B
                                                         txtEngBusinessCode.Text = _node.ChildNodes(k).ChildNodes(l).InnerText
                                                         If _node.ChildNodes(k).ChildNodes(l).InnerText <> "" Then
                                                             ' The text must be at least four characters long for
-                                                            ' these Substring calls. For a value like "B205",
-                                                            ' the character at index 1 ("2") selects index 2 in
-                                                            ' the first list, and characters 2-3 ("05") select
-                                                            ' index 5 in the second.
-                                                            cboEngBusiness1.SelectedIndex = Val(_node.ChildNodes(k).ChildNodes(l).InnerText.Substring(1, 1))
-                                                            cboEngBusiness2.SelectedIndex = Val(_node.ChildNodes(k).ChildNodes(l).InnerText.Substring(2, 2))
+                                                            ' these Substring calls. For a value like "0205",
+                                                            ' characters 0-1 ("02") select index 2 in the first
+                                                            ' list, and characters 2-3 ("05") select index 5 in
+                                                            ' the second; sector 10 ("1001") has no sub-sector to pick.
+                                                            cboEngBusiness1.SelectedIndex = Val(_node.ChildNodes(k).ChildNodes(l).InnerText.Substring(0, 2))
+                                                            If cboEngBusiness1.SelectedIndex < 10 Then cboEngBusiness2.SelectedIndex = Val(_node.ChildNodes(k).ChildNodes(l).InnerText.Substring(2, 2))
                                                         End If
                                                     Case Is = "Year"
                                                         cboYear.Text = _node.ChildNodes(k).ChildNodes(l).InnerText
@@ -101,6 +101,7 @@ Partial Public Class frm29B
                                                 End If
                                                 Select Case _KName
                                                     Case Is = "I_We"
+                                                        cboI.Text = _node.ChildNodes(k).ChildNodes(l).InnerText
                                                         txtI.Text = _node.ChildNodes(k).ChildNodes(l).InnerText
                                                     Case Is = "AssessmentYear"
                                                         txtAY.Text = _node.ChildNodes(k).ChildNodes(l).InnerText

@@ -43,7 +43,6 @@ Partial Public Class frm29B
     Private Sub frm29B_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.MdiParent = frmMainForm
         Me.WindowState = FormWindowState.Maximized
-        cboYear.Text = strYear
         ' Each SelectedIndex assignment raises its SelectedIndexChanged handler, so the dependent
         ' text boxes get their initial state here.
         cboI.SelectedIndex = 0
@@ -61,6 +60,7 @@ Partial Public Class frm29B
             LoadAuditorDetails()
             LoadMasterData()
         End If
+        cboYear.Text = strYear
         ' The file name joins PAN, year and assessee number with hyphens after "29B". PAN P, year
         ' 2013 and assessee 5 give "PrivaTor\29BP-2013-5.xml" under DBPath. Without a saved file,
         ' the fields keep what the master data load put in them.
