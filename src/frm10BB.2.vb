@@ -98,6 +98,155 @@ Partial Class frm10BB
             Next
         End If
     End Sub
+
+    ''' <summary>
+    ''' Reads a file that Generate XML or Save wrote back into the form: Declaration through
+    ''' LoadDeclaration and Annexture through LoadAnnexture. Any other section is passed over.
+    ''' </summary>
+    Private Sub btnImportXML_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnImportXML.Click
+        ' As in the other forms' imports, a statement that fails is passed over, so one bad
+        ' section does not stop the sections after it.
+        On Error Resume Next
+        Dim ObjDialog As New OpenFileDialog
+        Dim XDoc As New Xml.XmlDocument
+        Dim I As Integer
+        Dim ChildNodeName As String
+
+        ObjDialog.DefaultExt = ".xml"
+        ObjDialog.Filter = "XML File (*.xml)|*.xml"
+        If ObjDialog.ShowDialog() = Windows.Forms.DialogResult.Cancel Then Exit Sub
+
+        XDoc.XmlResolver = Nothing
+        XDoc.Load(ObjDialog.FileName)
+        For I = 0 To XDoc.DocumentElement.ChildNodes.Count - 1
+            If XDoc.DocumentElement.ChildNodes(I).Name.StartsWith("ns2:") Or XDoc.DocumentElement.ChildNodes(I).Name.StartsWith("ns3:") Then
+                ChildNodeName = XDoc.DocumentElement.ChildNodes(I).Name.Substring(4, XDoc.DocumentElement.ChildNodes(I).Name.Length - 4)
+            Else
+                ChildNodeName = XDoc.DocumentElement.ChildNodes(I).Name
+            End If
+            Select Case ChildNodeName
+                Case "Declaration"
+                    LoadDeclaration(XDoc, XDoc.DocumentElement.ChildNodes(I))
+                Case "Annexture"
+                    LoadAnnexture(XDoc, XDoc.DocumentElement.ChildNodes(I))
+            End Select
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' Fills Annexure parts A, B and C from the children of partA, partB and partC under root. Each
+    ''' Notification fills the next row of the point 6 grid and each OthervoluntryContribnDtl the
+    ''' next row of the point 15 grid. A "Y" flag selects "Yes" and anything else "No"; the flag
+    ''' comes before its detail, so the detail box is enabled when its text is set.
+    ''' </summary>
+    Private Sub LoadAnnexture(ByRef document As Xml.XmlDocument, ByRef root As Xml.XmlNode)
+        Dim I As Integer, J As Integer, K As Integer
+        Dim iRow6 As Integer, iRow15 As Integer
+        Dim Node As Xml.XmlNode
+        Dim SubChildNodeName As String
+        Dim LeafName As String
+        For I = 0 To root.ChildNodes.Count - 1
+            ' The element names of the three parts differ, so the part itself need not be named.
+            For J = 0 To root.ChildNodes(I).ChildNodes.Count - 1
+                Node = root.ChildNodes(I).ChildNodes(J)
+                If Node.Name.StartsWith("ns2:") Or Node.Name.StartsWith("ns3:") Then
+                    SubChildNodeName = Node.Name.Substring(4, Node.Name.Length - 4)
+                Else
+                    SubChildNodeName = Node.Name
+                End If
+                Select Case SubChildNodeName
+                    Case "Address", "Notification", "OthervoluntryContribnDtl"
+                        For K = 0 To Node.ChildNodes.Count - 1
+                            If Node.ChildNodes(K).Name.StartsWith("ns2:") Or Node.ChildNodes(K).Name.StartsWith("ns3:") Then
+                                LeafName = Node.ChildNodes(K).Name.Substring(4, Node.ChildNodes(K).Name.Length - 4)
+                            Else
+                                LeafName = Node.ChildNodes(K).Name
+                            End If
+                            Select Case LeafName
+                                Case "FlatDoorBuildng"
+                                    txtAnnexAAdd1.Text = Node.ChildNodes(K).InnerText
+                                Case "Premises"
+                                    txtAnnexAAdd2.Text = Node.ChildNodes(K).InnerText
+                                Case "Street"
+                                    txtAnnexAAdd3.Text = Node.ChildNodes(K).InnerText
+                                Case "Area"
+                                    txtAnnexAAdd4.Text = Node.ChildNodes(K).InnerText
+                                Case "Town"
+                                    txtAnnexAAdd5.Text = Node.ChildNodes(K).InnerText
+                                Case "State"
+                                    ' "99" is the last item, State outside India; any other code is
+                                    ' the item's index.
+                                    If Node.ChildNodes(K).InnerText = "99" Then cboState.SelectedIndex = 36 Else cboState.SelectedIndex = CInt(Node.ChildNodes(K).InnerText)
+                                Case "Pincode"
+                                    txtAnnexAAdd6.Text = Node.ChildNodes(K).InnerText
+                                Case "NoOfApprval"
+                                    sprPoint6_Sheet1.Cells(iRow6, 0).Text = Node.ChildNodes(K).InnerText
+                                Case "DateOfApprval"
+                                    sprPoint6_Sheet1.Cells(iRow6, 1).Value = CDate(Node.ChildNodes(K).InnerText)
+                                Case "NatureInvestmnt"
+                                    sprPoint15b_Sheet1.Cells(iRow15, 0).Text = Node.ChildNodes(K).InnerText
+                                Case "AmountInvstd"
+                                    sprPoint15b_Sheet1.Cells(iRow15, 1).Text = Node.ChildNodes(K).InnerText
+                                Case "PeriodInvstmnt"
+                                    sprPoint15b_Sheet1.Cells(iRow15, 2).Text = Node.ChildNodes(K).InnerText
+                            End Select
+                        Next
+                        If SubChildNodeName = "Notification" Then iRow6 = iRow6 + 1
+                        If SubChildNodeName = "OthervoluntryContribnDtl" Then iRow15 = iRow15 + 1
+                    Case "AssYear"
+                        cboAY.Text = Node.InnerText
+                    Case "SubClause"
+                        cboPoint5.SelectedIndex = CInt(Node.InnerText)
+                    Case "TrustNature"
+                        txtPoint7.Text = Node.InnerText
+                    Case "TotalIncome"
+                        txtPoint8.Text = Node.InnerText
+                    Case "IncomePreviousYear"
+                        txtPoint9.Text = Node.InnerText
+                    Case "IncomePYNot15percnt"
+                        txtPoint10.Text = Node.InnerText
+                    Case "IncomePYExceeds15percnt"
+                        txtPoint11.Text = Node.InnerText
+                    Case "NotExc15Percnt"
+                        If Node.InnerText = "Y" Then cboPoint12a.SelectedIndex = 1 Else cboPoint12a.SelectedIndex = 2
+                    Case "NotExc15PercntDtl"
+                        txtPoint12b.Text = Node.InnerText
+                    Case "Exceed15Percnt"
+                        If Node.InnerText = "Y" Then cboPoint13a.SelectedIndex = 1 Else cboPoint13a.SelectedIndex = 2
+                    Case "Exceed15PercntDtl"
+                        txtPoint13b.Text = Node.InnerText
+                    Case "Accumltd1023C"
+                        If Node.InnerText = "Y" Then cboPoint14a.SelectedIndex = 1 Else cboPoint14a.SelectedIndex = 2
+                    Case "Accumltd1023CDtl"
+                        txtPoint14b.Text = Node.InnerText
+                    Case "OthervoluntryContribn"
+                        If Node.InnerText = "Y" Then cboPoint15a.SelectedIndex = 1 Else cboPoint15a.SelectedIndex = 2
+                    Case "Incidental"
+                        If Node.InnerText = "Y" Then cboPoint16a.SelectedIndex = 1 Else cboPoint16a.SelectedIndex = 2
+                    Case "BooksForAccnt"
+                        If Node.InnerText = "Y" Then cboPoint16b.SelectedIndex = 1 Else cboPoint16b.SelectedIndex = 2
+                    Case "AmountIncBook"
+                        txtPoint16c.Text = Node.InnerText
+                    Case "UnderSection12AA"
+                        If Node.InnerText = "Y" Then cboPoint17a.SelectedIndex = 1 Else cboPoint17a.SelectedIndex = 2
+                    Case "IncomePaidOrCredit"
+                        txtPoint17b.Text = Node.InnerText
+                    Case "OtherVoluntary"
+                        If Node.InnerText = "Y" Then cboPoint18a.SelectedIndex = 1 Else cboPoint18a.SelectedIndex = 2
+                    Case "OtherVoluntaryDtl"
+                        txtPoint18b.Text = Node.InnerText
+                    Case "Anonymous"
+                        If Node.InnerText = "Y" Then cboPoint19a.SelectedIndex = 1 Else cboPoint19a.SelectedIndex = 2
+                    Case "AnonymousDtl"
+                        txtPoint19b.Text = Node.InnerText
+                    Case "dateofSign"
+                        txtPartCDate.Text = Format(CDate(Node.InnerText), "dd/MM/yyyy")
+                    Case "placeofSign"
+                        txtPartCPlace.Text = Node.InnerText
+                End Select
+            Next
+        Next
+    End Sub
     Private Sub cboPoint15a_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboPoint15a.TextChanged
         ' The match is exact. Any text other than "Yes", including blank, clears and locks the
         ' grid.
@@ -235,7 +384,7 @@ Partial Class frm10BB
         End If
     End Sub
 
-    Private Sub btnCheckWithValidator_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnCheckWithValidator_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCheckWithValidator.Click
         Dim sAppFilePath As String
 
         ' Only the exact text "2014" selects the 2014-15 schema. Any other year, or a blank box,
@@ -248,6 +397,54 @@ Partial Class frm10BB
         ' Shell starts the validator and returns at once without waiting for it to finish.
         Shell(Application.StartupPath & "\GalreRen XML Validator.exe " & sAppFilePath, AppWinStyle.MaximizedFocus)
 
+    End Sub
+
+    Private Sub btnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClose.Click
+        Me.Close()
+    End Sub
+
+    ''' <summary>
+    ''' The point 6 grid's buttons act on its active row: Add puts an empty row below it, Delete asks
+    ''' and removes it (or the selected rows), Copy puts a copy of it below it.
+    ''' </summary>
+    Private Sub btnAdd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAdd.Click
+        InsertRows(sprPoint6)
+    End Sub
+
+    Private Sub btnDelete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDelete.Click
+        DeleteRows(sprPoint6)
+    End Sub
+
+    Private Sub btnCopy_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCopy.Click
+        Dim iRow As Integer = sprPoint6_Sheet1.ActiveRowIndex
+        InsertRows(sprPoint6)
+        For iCol As Integer = 0 To sprPoint6_Sheet1.ColumnCount - 1
+            sprPoint6_Sheet1.Cells(iRow + 1, iCol).Value = sprPoint6_Sheet1.Cells(iRow, iCol).Value
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' Signatory fields are copied one way into Annexure C's read-only boxes, which the XML's
+    ''' partC signing date and place are written from.
+    ''' </summary>
+    Private Sub CboCAName_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CboCAName.TextChanged
+        txtPartCName.Text = CboCAName.Text
+    End Sub
+
+    Private Sub txtdate_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtdate.TextChanged
+        txtPartCDate.Text = txtdate.Text
+    End Sub
+
+    Private Sub txtPlace_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtPlace.TextChanged
+        txtPartCPlace.Text = txtPlace.Text
+    End Sub
+
+    Private Sub txtCAaddr_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtCAaddr.TextChanged
+        txtPartCAddress.Text = txtCAaddr.Text
+    End Sub
+
+    Private Sub txtmembership_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtmembership.TextChanged
+        txtPartCMembershipNo.Text = txtmembership.Text
     End Sub
 
     'UPGRADE_WARNING: Event cboPoint16b.SelectedIndexChanged may fire when form is initialized.
@@ -277,7 +474,7 @@ Partial Class frm10BB
     End Sub
 
     'UPGRADE_WARNING: Event brnPreview.Click may fire when form is initialized.
-    Private Sub brnPreview_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub brnPreview_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles brnPreview.Click
         ' A new report object is made for every preview, so values set for an earlier preview do
         ' not carry over.
         PrivaTor.cr10BB = Nothing

@@ -3,7 +3,7 @@ Option Explicit On
 Partial Public Class frm10BB
     Inherits System.Windows.Forms.Form
 #Region "PRINT"
-    Private Sub btnPrint_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnPrint_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPrint.Click
         Cursor.Current = Cursors.WaitCursor
         Dim frmPrint10 As New frmPrint
         PrivaTor.cr10BB = Nothing

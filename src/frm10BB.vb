@@ -4,6 +4,24 @@ Partial Public Class frm10BB
 
 #Region "Form Events"
 
+    ''' <summary>
+    ''' Opens as a maximised child of the main window and keeps the PAN of assessee strAssesseeNo, which
+    ''' Save compares with the PAN on the form.
+    ''' </summary>
+    Private Sub frm10BB_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Dim rs As New DataSet
+        Dim ad As OleDb.OleDbDataAdapter
+
+        Me.MdiParent = frmMainForm
+        Me.WindowState = FormWindowState.Maximized
+
+        If cnAssessee.State = ConnectionState.Closed Then cnAssessee.Open()
+        ad = New OleDb.OleDbDataAdapter("SELECT PAN from AssesseeInfo where AssesseeNo = ?", cnAssessee)
+        ad.SelectCommand.Parameters.AddWithValue("?", strAssesseeNo)
+        ad.Fill(rs, "AssesseeInformation")
+        If rs.Tables(0).Rows.Count <> 0 Then strPAN = rs.Tables(0).Rows(0)("PAN").ToString
+    End Sub
+
 #Region "Validations"
     ''' <summary>
     ''' Lists every missing or invalid entry as its own row in sprError and returns True if at least
@@ -261,7 +279,7 @@ Partial Public Class frm10BB
             cnt = cnt + 1
         End If
 
-        If txtPoint16c.Enabled = True Then
+        If txtPoint16c.Enabled = True And txtPoint16c.Text = "" Then
             sprError_Sheet1.Cells(cnt, 0).Text = "Please enter the details in point 16(c) of Annexure Part C."
             blnErrorFound = True
             cnt = cnt + 1
@@ -331,6 +349,10 @@ Partial Public Class frm10BB
 #End Region
 
 #Region "Generate XML"
+    Private Sub btnGenerateXML_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnGenerateXML.Click
+        GenerateXMLFile()
+    End Sub
+
     ''' <summary>
     ''' Writes the form as UTF-8, indented XML in one of two modes. With blnSave set, it writes
     ''' silently to a fixed file; otherwise it asks for a file name, confirms the export, validates
@@ -543,8 +565,8 @@ Partial Public Class frm10BB
                         Else
                             xmlFile.WriteElementString("AmountInvstd", "")
                         End If
-                        If sprPoint15b_Sheet1.Cells(i, 1).Text <> "" Then
-                            xmlFile.WriteElementString("PeriodInvstmnt", sprPoint15b_Sheet1.Cells(i, 1).Text)
+                        If sprPoint15b_Sheet1.Cells(i, 2).Text <> "" Then
+                            xmlFile.WriteElementString("PeriodInvstmnt", sprPoint15b_Sheet1.Cells(i, 2).Text)
                         Else
                             xmlFile.WriteElementString("PeriodInvstmnt", "")
                         End If
