@@ -449,7 +449,7 @@ Partial Class frm10BB
 
     'UPGRADE_WARNING: Event cboPoint16b.SelectedIndexChanged may fire when form is initialized.
     Private Sub cboPoint16b_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboPoint16b.SelectedIndexChanged
-        If cboPoint16b.Text = "Yes" Then
+        If cboPoint16a.Text = "No" And cboPoint16b.Text = "No" Or cboPoint16a.Text = "Yes" And cboPoint16b.Text = "No" Or cboPoint16a.Text = "No" And cboPoint16b.Text = "Yes" Then
             txtPoint16c.Enabled = True
         Else
             txtPoint16c.Enabled = False
