@@ -15,7 +15,7 @@ Partial Public Class frm6B
     ''' such as -1 when nothing is selected, changes nothing. Every matching run clears txt2ii, so
     ''' text filled before the selection changes is lost.
     ''' </summary>
-    Private Sub cbo2ii_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cbo2ii_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cbo2ii.SelectedIndexChanged
         If cbo2ii.SelectedIndex = 1 Then
             txt2ii.Enabled = True
             txt2ii.Text = ""
@@ -29,7 +29,7 @@ Partial Public Class frm6B
     ''' cbo3ii controls txt3iii. It follows the same rules as cbo2ii, and the text is cleared
     ''' whenever index 0, 1 or 2 is chosen.
     ''' </summary>
-    Private Sub cbo3ii_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cbo3ii_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cbo3ii.SelectedIndexChanged
         If cbo3ii.SelectedIndex = 1 Then
             txt3iii.Enabled = True
             txt3iii.Text = ""
@@ -43,7 +43,7 @@ Partial Public Class frm6B
     ''' Unlike the other handlers, every index other than 1, including -1, disables and clears
     ''' txt15b.
     ''' </summary>
-    Private Sub cbo15b_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cbo15b_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cbo15b.SelectedIndexChanged
         If cbo15b.SelectedIndex = 1 Then
             txt15b.Text = ""
             txt15b.Enabled = True
@@ -52,7 +52,7 @@ Partial Public Class frm6B
             txt15b.Enabled = False
         End If
     End Sub
-    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnImportXML.Click
         Dim importFile As New OpenFileDialog()
         importFile.DefaultExt = ".xml"
         importFile.Filter = "XML File (*.xml)|*.xml"
@@ -79,9 +79,8 @@ Partial Public Class frm6B
         For intCntr = 0 To docs.DocumentElement.ChildNodes.Count - 1
             Node1 = docs.DocumentElement.ChildNodes(intCntr)
             If Node1.Equals(Nothing) Then Exit Sub
-            ' intCntr1 is never assigned, so this always tests the first child of Node1. Nodes
-            ' whose first child has no child nodes skip straight to the next top-level node.
-            If docs.DocumentElement.ChildNodes(intCntr).ChildNodes(intCntr1).ChildNodes.Count = 0 Then
+            ' A node with no child nodes skips straight to the next top-level node.
+            If Node1.ChildNodes.Count = 0 Then
                 GoTo NextnodeAfillingdata
             End If
             ' Strips the 4-character "ns2:" or "ns3:" prefix, so "ns2:Declaration" becomes
@@ -204,6 +203,7 @@ NextnodeAfillingdata:
                 Case "ProfitOrLossAffected" : txt3iii.Text = root.ChildNodes(i).InnerText
                 Case "QuntitativeDetails" : LoadQuantitativeDetails(document, root.ChildNodes(i))
                 Case "PhysicalVerConducted" : If root.ChildNodes(i).InnerText = "Y" Then cbo5i.SelectedIndex = 1 Else cbo5i.SelectedIndex = 2
+                    If root.ChildNodes(i).InnerText = "X" Then cbo5i.SelectedIndex = 3
                 Case "Descrepancies" : txt5ii.Text = root.ChildNodes(i).InnerText
                 Case "Expenditure" : LoadExpenditure(document, root.ChildNodes(i))
                 Case "IsFirm" : If root.ChildNodes(i).InnerText = "Y" Then cbo7.SelectedIndex = 1 Else cbo7.SelectedIndex = 2
