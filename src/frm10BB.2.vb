@@ -247,7 +247,7 @@ Partial Class frm10BB
             Next
         Next
     End Sub
-    Private Sub cboPoint15a_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboPoint15a.TextChanged
+    Private Sub cboPoint15a_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboPoint15a.TextChanged, cboPoint15a.SelectedIndexChanged
         ' The match is exact. Any text other than "Yes", including blank, clears and locks the
         ' grid.
         If cboPoint15a.Text = "Yes" Then
@@ -263,7 +263,7 @@ Partial Class frm10BB
     End Sub
 
     'UPGRADE_WARNING: Event cboPoint16b.TextChanged may fire when form is initialized.
-    Private Sub cboPoint16b_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboPoint16b.TextChanged
+    Private Sub cboPoint16b_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboPoint16b.TextChanged, cboPoint16b.SelectedIndexChanged
         ' In VB, And binds tighter than Or. The box is enabled for No/No, Yes/No and No/Yes. It is
         ' cleared and disabled for Yes/Yes and for any blank or other text. The same rule is
         ' repeated in the 16a handler, so changing either combo checks it again.
@@ -276,7 +276,7 @@ Partial Class frm10BB
     End Sub
 
     'UPGRADE_WARNING: Event cboPoint16a.TextChanged may fire when form is initialized.
-    Private Sub cboPoint16a_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboPoint16a.TextChanged
+    Private Sub cboPoint16a_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboPoint16a.TextChanged, cboPoint16a.SelectedIndexChanged
         If cboPoint16a.Text = "No" And cboPoint16b.Text = "No" Or cboPoint16a.Text = "Yes" And cboPoint16b.Text = "No" Or cboPoint16a.Text = "No" And cboPoint16b.Text = "Yes" Then
             txtPoint16c.Enabled = True
         Else
@@ -286,7 +286,7 @@ Partial Class frm10BB
     End Sub
 
     'UPGRADE_WARNING: Event cboPoint17a.TextChanged may fire when form is initialized.
-    Private Sub cboPoint17a_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboPoint17a.TextChanged
+    Private Sub cboPoint17a_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboPoint17a.TextChanged, cboPoint17a.SelectedIndexChanged
         ' When the answer is not Yes, the follow-up text is cleared before the box is disabled, so
         ' stale text is not printed.
         If cboPoint17a.Text = "Yes" Then
@@ -298,7 +298,7 @@ Partial Class frm10BB
     End Sub
 
     'UPGRADE_WARNING: Event cboPoint18a.TextChanged may fire when form is initialized.
-    Private Sub cboPoint18a_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboPoint18a.TextChanged
+    Private Sub cboPoint18a_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboPoint18a.TextChanged, cboPoint18a.SelectedIndexChanged
         If cboPoint18a.Text = "Yes" Then
             txtPoint18b.Enabled = True
         Else
@@ -308,7 +308,7 @@ Partial Class frm10BB
     End Sub
 
     'UPGRADE_WARNING: Event cboPoint19a.TextChanged may fire when form is initialized.
-    Private Sub cboPoint19a_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboPoint19a.TextChanged
+    Private Sub cboPoint19a_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboPoint19a.TextChanged, cboPoint19a.SelectedIndexChanged
         If cboPoint19a.Text = "Yes" Then
             txtPoint19b.Enabled = True
         Else
@@ -331,7 +331,7 @@ Partial Class frm10BB
     End Sub
 
     'UPGRADE_WARNING: Event cboPoint12a.TextChanged may fire when form is initialized.
-    Private Sub cboPoint12a_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboPoint12a.TextChanged
+    Private Sub cboPoint12a_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboPoint12a.TextChanged, cboPoint12a.SelectedIndexChanged
 
 
         If cboPoint12a.Text = "Yes" Then
@@ -343,7 +343,7 @@ Partial Class frm10BB
     End Sub
 
     'UPGRADE_WARNING: Event cboPoint13a.TextChanged may fire when form is initialized.
-    Private Sub cboPoint13a_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboPoint13a.TextChanged
+    Private Sub cboPoint13a_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboPoint13a.TextChanged, cboPoint13a.SelectedIndexChanged
 
         If cboPoint13a.Text = "Yes" Then
             txtPoint13b.Enabled = True
@@ -354,7 +354,7 @@ Partial Class frm10BB
     End Sub
 
     'UPGRADE_WARNING: Event cboPoint14a.TextChanged may fire when form is initialized.
-    Private Sub cboPoint14a_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboPoint14a.TextChanged
+    Private Sub cboPoint14a_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboPoint14a.TextChanged, cboPoint14a.SelectedIndexChanged
 
         If cboPoint14a.Text = "Yes" Then
             txtPoint14b.Enabled = True
