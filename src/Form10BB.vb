@@ -47,6 +47,8 @@ Public Class Form10BB
         AddTextObject("txtpoint12b")
         AddTextObject("cbopoint13a")
         AddTextObject("txtpoint13b")
+        AddTextObject("cbopoint14a")
+        AddTextObject("txtpoint14b")
         AddTextObject("cbopoint15a")
         AddTextObject("cbopoint16a")
         AddTextObject("cbopoint16b")

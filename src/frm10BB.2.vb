@@ -555,8 +555,8 @@ Partial Class frm10BB
         PrivaTor.SetCrText(PrivaTor.cr10BB, "txtpoint13b", txtPoint13b.Text)
 
 
-        PrivaTor.SetCrText(PrivaTor.cr10BB, "cbopoint13a", cboPoint13a.Text)
-        PrivaTor.SetCrText(PrivaTor.cr10BB, "txtpoint13b", txtPoint13b.Text)
+        PrivaTor.SetCrText(PrivaTor.cr10BB, "cbopoint14a", cboPoint14a.Text)
+        PrivaTor.SetCrText(PrivaTor.cr10BB, "txtpoint14b", txtPoint14b.Text)
         PrivaTor.SetCrText(PrivaTor.cr10BB, "cbopoint15a", cboPoint15a.Text)
 
 

@@ -222,10 +222,13 @@ Public Class Form10BBTests
     <Fact>
     Public Sub PreviewAndPrint_ShowTheFormsReport()
         frm.txtPoint7.Text = "Education"
+        frm.cboPoint14a.SelectedIndex = 1
+        frm.txtPoint14b.Text = "Accumulated"
         Raise(frm, "brnPreview_Click")
         Assert.True(Forms.frmRepPreview.Visible)
         Assert.Same(cr10BB, Forms.frmRepPreview.crsReportViewer.ReportSource)
-        Assert.Equal("Education", CType(cr10BB.ReportDefinition.ReportObjects("txtpoint7"), CrystalDecisions.CrystalReports.Engine.TextObject).Text)
+        Dim text = Function(strName As String) CType(cr10BB.ReportDefinition.ReportObjects(strName), CrystalDecisions.CrystalReports.Engine.TextObject).Text
+        Assert.Equal({"Education", "Yes", "Accumulated"}, {text("txtpoint7"), text("cbopoint14a"), text("txtpoint14b")})
         frm.txtPoint7.Text = "Relief"
         Raise(frm, "btnPrint_Click")
         Assert.Equal("10BB", strFormToPrint)
