@@ -960,7 +960,6 @@ Partial Class frm10BB
         Me.btnCopy.TabIndex = 132
         Me.btnCopy.Text = "Copy Row"
         Me.btnCopy.UseVisualStyleBackColor = True
-        Me.btnCopy.Visible = False
         '
         'btnDelete
         '
@@ -970,7 +969,6 @@ Partial Class frm10BB
         Me.btnDelete.TabIndex = 131
         Me.btnDelete.Text = "Delete Row"
         Me.btnDelete.UseVisualStyleBackColor = True
-        Me.btnDelete.Visible = False
         '
         'btnAdd
         '
@@ -980,7 +978,6 @@ Partial Class frm10BB
         Me.btnAdd.TabIndex = 130
         Me.btnAdd.Text = "Add Row"
         Me.btnAdd.UseVisualStyleBackColor = True
-        Me.btnAdd.Visible = False
         '
         'cboPoint5
         '
@@ -2249,6 +2246,7 @@ Partial Class frm10BB
         Me.Controls.Add(Me.Panel2)
         Me.Controls.Add(Me.Panel1)
         Me.Name = "frm10BB"
+        Me.WindowState = System.Windows.Forms.FormWindowState.Maximized
         Me.Panel2.ResumeLayout(False)
         Me.TabControl1.ResumeLayout(False)
         Me.TabPage1.ResumeLayout(False)
