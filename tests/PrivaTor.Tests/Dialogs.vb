@@ -25,7 +25,7 @@ Public Class Dialogs
                 frm.DialogResult = Answer
             ElseIf frm.GetType().Name = "DialogForm" AndAlso TypeOf frm.GetType().GetField("owner", Hidden).GetValue(frm) Is FileDialog Then
                 Dim dlg = frm.GetType().GetField("owner", Hidden).GetValue(frm)
-                If FileName Is Nothing Then
+                If FileName Is Nothing OrElse (TypeOf dlg Is OpenFileDialog AndAlso Not IO.File.Exists(FileName)) Then
                     frm.DialogResult = DialogResult.Cancel
                 Else
                     CType(GetType(FileDialog).GetField("fileNameComboBox", Hidden).GetValue(dlg), Control).Text = FileName

@@ -19,14 +19,7 @@ Public Class Form10BBTests
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        For Each f As Form In Application.OpenForms.Cast(Of Form).Where(Function(o) o.Name = "frmPrint" OrElse o.Name = "frmRepPreview").ToArray()
-            f.Close()
-        Next
-        frm.Close()
-        Forms.frmMainForm.Close()
-        Forms.frmMainForm = Nothing
-        Forms.frm10BB = Nothing
-        Forms.frmRepPreview = Nothing
+        CloseProgram()
         Threading.Thread.CurrentThread.CurrentCulture = oldCulture
     End Sub
 

@@ -18,58 +18,16 @@ Public Class Form10BTests
         ' The form's dates are day first with slashes (masks "00/00/0000", Format "dd/MM/yyyy").
         Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("en-GB")
         ProgramFixture.SetCommandLine("2014", "1", "1")
-        Settle()
         main = Forms.frmMainForm
         main.Show()
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        main.Close()
-        Forms.frmMainForm = Nothing
-        Settle()
+        CloseProgram()
         IO.File.Delete(strSaved)
         IO.File.Delete(strFile)
         Threading.Thread.CurrentThread.CurrentCulture = culture
     End Sub
-
-    ''' <summary>
-    ''' Lets the late events of closed windows go by before the next dialog: Mono hands them to the
-    ''' next message box's loop otherwise, which then ends at once.
-    ''' </summary>
-    Private Shared Sub Settle()
-        For i = 1 To 10
-            Threading.Thread.Sleep(20)
-            Try
-                System.Windows.Forms.Application.DoEvents()
-            Catch ex As ObjectDisposedException
-            End Try
-        Next
-    End Sub
-
-    ''' <summary>
-    ''' Whether this test host started, within ten seconds, a program whose command line holds
-    ''' strText; it is then ended. (ProgramFixture.EndStarted passes over any command line that
-    ''' names "dotnet", as the test host's folder does.)
-    ''' </summary>
-    Private Shared Function EndStarted(ByVal strText As String) As Boolean
-        Dim strMe = CStr(Process.GetCurrentProcess().Id)
-        For i = 1 To 40
-            For Each strDir In IO.Directory.GetDirectories("/proc")
-                Dim strCmd = "", strStat = ")  "
-                Try
-                    strCmd = IO.File.ReadAllText(IO.Path.Combine(strDir, "cmdline")).Replace(ChrW(0), " ")
-                    strStat = IO.File.ReadAllText(IO.Path.Combine(strDir, "stat"))
-                Catch ex As Exception
-                End Try
-                If strCmd.Contains(strText) AndAlso strStat.Substring(strStat.LastIndexOf(")"c) + 2).Split(" "c)(1) = strMe Then
-                    Process.GetProcessById(CInt(IO.Path.GetFileName(strDir))).Kill()
-                    Return True
-                End If
-            Next
-            Threading.Thread.Sleep(250)
-        Next
-        Return False
-    End Function
 
     Private Function Open() As frm10B
         Raise(main, "mnu10B_Click")
@@ -296,7 +254,7 @@ Public Class Form10BTests
             Raise(f, "btnGenerateXML_Click_1")
         End Using
         Assert.Empty(Errors(f))
-        Assert.True(EndStarted("GalreRen XML Validator.exe AuditReport2014-15\Form10B.xsd"))
+        Assert.True(ProgramFixture.EndStarted("GalreRen XML Validator.exe AuditReport2014-15\Form10B.xsd"))
     End Sub
 
     <Fact>
@@ -357,11 +315,11 @@ Public Class Form10BTests
     Public Sub CheckWithValidator_StartsItWithTheYearsSchema()
         Dim f = Open()
         Raise(f, "btnCheckWithValidator_Click")
-        Assert.True(EndStarted("GalreRen XML Validator.exe AuditReport2014-15\Form10B.xsd"))
+        Assert.True(ProgramFixture.EndStarted("GalreRen XML Validator.exe AuditReport2014-15\Form10B.xsd"))
         strYear = "2013"
         Raise(f, "btnCheckWithValidator_Click")
         strYear = "2014"
-        Assert.True(EndStarted("GalreRen XML Validator.exe AuditReport2013-14\Form10B.xsd"))
+        Assert.True(ProgramFixture.EndStarted("GalreRen XML Validator.exe AuditReport2013-14\Form10B.xsd"))
     End Sub
 
     <Fact>

@@ -35,8 +35,7 @@ Public Class Form29BTests
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        If Not main.IsDisposed Then main.Close()
-        Forms.frmMainForm = Nothing
+        CloseProgram()
         ClearRows()
         IO.File.Delete(strFile)
         IO.File.Delete(strSaved)
@@ -252,31 +251,9 @@ Public Class Form29BTests
     <Fact>
     Public Sub CheckWithValidator_StartsItWithTheYearsSchema()
         Raise(frm, "btnCheckWithValidator_Click")
-        Assert.True(EndStarted("GalreRen XML Validator.exe AuditReport2014-15\Form29B.xsd"))
+        Assert.True(ProgramFixture.EndStarted("GalreRen XML Validator.exe AuditReport2014-15\Form29B.xsd"))
     End Sub
 
-    ''' <summary>
-    ''' Whether a program whose command line holds strText was started within ten seconds; it is then
-    ''' ended. (ProgramFixture.EndStarted passes over command lines holding "dotnet", and here the
-    ''' test host's folder, where the program starts its helpers, is in the dotnet SDK.)
-    ''' </summary>
-    Private Shared Function EndStarted(ByVal strText As String) As Boolean
-        For i = 1 To 40
-            For Each strDir In IO.Directory.GetDirectories("/proc")
-                Dim strCmd As String = ""
-                Try
-                    strCmd = IO.File.ReadAllText(IO.Path.Combine(strDir, "cmdline")).Replace(ChrW(0), " ")
-                Catch ex As Exception
-                End Try
-                If strCmd.Contains(strText) Then
-                    Process.GetProcessById(CInt(IO.Path.GetFileName(strDir))).Kill()
-                    Return True
-                End If
-            Next
-            Threading.Thread.Sleep(250)
-        Next
-        Return False
-    End Function
 
     <Fact>
     Public Sub PreviewAndPrint_FillTheReportFromTheForm()

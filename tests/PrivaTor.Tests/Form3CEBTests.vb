@@ -48,12 +48,7 @@ Public Class Form3CEBTests
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        Try
-            Application.DoEvents()
-            If Not main.IsDisposed Then main.Close()
-        Finally
-            Forms.frmMainForm = Nothing
-        End Try
+        CloseProgram()
         ProgramFixture.Execute("TPAdmin", "DELETE FROM AuditorInfo WHERE AuditorName = 'Arun Rao'")
         IO.File.Delete(strFile)
         IO.File.Delete(strSaved)

@@ -22,13 +22,7 @@ Public Class Form6BTests
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        For Each f As Form In Application.OpenForms.Cast(Of Form).Where(Function(o) o.Name = "frmPrint" OrElse o.Name = "frmRepPreview").ToArray()
-            f.Close()
-        Next
-        Forms.frmMainForm.Close()
-        Forms.frmMainForm = Nothing
-        Forms.frm6B = Nothing
-        Forms.frmRepPreview = Nothing
+        CloseProgram()
         Threading.Thread.CurrentThread.CurrentCulture = oldCulture
     End Sub
 
@@ -307,35 +301,9 @@ Public Class Form6BTests
 
     <Fact>
     Public Sub CheckWithValidator_StartsItWithTheYearsSchema()
-        Dim strLink = IO.Path.Combine(System.Windows.Forms.Application.StartupPath, "GalreRen XML Validator.exe")
-        Dim blnLinked = Not IO.File.Exists(strLink)
-        If blnLinked Then Process.Start(New ProcessStartInfo("ln", "-s """ & IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "GalreRen XML Validator.exe") & """ """ & strLink & """") With {.UseShellExecute = False}).WaitForExit()
-        Try
-            frm.btnValidate.PerformClick()
-            Assert.True(EndStarted("AuditReport2014-15\Form6B.xsd"))
-        Finally
-            If blnLinked Then IO.File.Delete(strLink)
-        End Try
+        frm.btnValidate.PerformClick()
+        Assert.True(ProgramFixture.EndStarted("GalreRen XML Validator.exe AuditReport2014-15\Form6B.xsd"))
     End Sub
-
-    ''' <summary>Ends the program started with strText in its command line (waiting up to ten seconds); whether there was one.</summary>
-    Private Function EndStarted(ByVal strText As String) As Boolean
-        For i = 1 To 40
-            For Each strDir In IO.Directory.GetDirectories("/proc")
-                Dim strCmd = ""
-                Try
-                    strCmd = IO.File.ReadAllText(IO.Path.Combine(strDir, "cmdline")).Replace(ChrW(0), " ")
-                Catch ex As Exception
-                End Try
-                If strCmd.Contains("GalreRen XML Validator.exe") AndAlso strCmd.Contains(strText) Then
-                    Process.GetProcessById(CInt(IO.Path.GetFileName(strDir))).Kill()
-                    Return True
-                End If
-            Next
-            Threading.Thread.Sleep(250)
-        Next
-        Return False
-    End Function
 
     <Fact>
     Public Sub Preview_ShowsTheReportFilledFromTheForm()

@@ -21,16 +21,23 @@ Public Class GridTests
         frm = Forms.frm3CEB
         frm.cboPartB11A.SelectedIndex = 1
         grid = CType(frm.sprPartB11A.Controls(0), DataGridView)
+        ' The user goes to the point's tab, where the grid is shown.
+        Dim page As Control = frm.sprPartB11A
+        Do Until TypeOf page Is TabPage
+            page = page.Parent
+        Loop
+        CType(page.Parent, TabControl).SelectedTab = CType(page, TabPage)
+        System.Windows.Forms.Application.DoEvents()
         AddHandler frm.sprPartB11A.Change, Sub(s, e) intChanges += 1
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        main.Close()
-        Forms.frmMainForm = Nothing
+        CloseProgram()
     End Sub
 
     ''' <summary>Types into a cell as a user does: select it, edit, leave the edit.</summary>
     Private Sub TypeInto(ByVal intRow As Integer, ByVal intCol As Integer, ByVal strText As String)
+        System.Windows.Forms.Application.DoEvents()
         grid.CurrentCell = grid(intCol, intRow)
         grid.BeginEdit(True)
         grid.EditingControl.Text = strText

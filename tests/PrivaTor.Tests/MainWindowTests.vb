@@ -13,8 +13,7 @@ Public Class MainWindowTests
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        main.Close()
-        Forms.frmMainForm = Nothing
+        CloseProgram()
     End Sub
 
     Private Function Child(ByVal strName As String) As Form

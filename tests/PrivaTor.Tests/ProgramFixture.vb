@@ -16,6 +16,7 @@ Public Class ProgramFixture
     Public Sub New()
         strOldPath = GetKeyValue("Software\Chartered Information System\Shared", "TPDBPath")
         DataDir = IO.Path.Combine(IO.Path.GetTempPath(), "PrivaTor Tests " & Process.GetCurrentProcess().Id)
+        If IO.Directory.Exists(DataDir) Then IO.Directory.Delete(DataDir, True)
         Dim p = Process.Start(New ProcessStartInfo("bash", """" & IO.Path.Combine(RepoRoot, "scripts", "make-data.sh") & """ """ & DataDir & """") With {.UseShellExecute = False})
         p.WaitForExit()
         Assert.Equal(0, p.ExitCode)
@@ -35,24 +36,25 @@ Public Class ProgramFixture
     End Sub
 
     ''' <summary>
-    ''' Whether a program whose command line holds strText was started within ten seconds; it is
-    ''' then ended.
+    ''' Whether this test host started, within ten seconds, a program whose command line holds
+    ''' strText; it is then ended.
     ''' </summary>
     Public Shared Function EndStarted(ByVal strText As String) As Boolean
+        Dim strMe = CStr(Process.GetCurrentProcess().Id)
         For i = 1 To 40
-            Dim blnFound As Boolean = False
             For Each strDir In IO.Directory.GetDirectories("/proc")
-                Dim strCmd As String = ""
+                Dim strCmd = "", strStat = ")  "
                 Try
                     strCmd = IO.File.ReadAllText(IO.Path.Combine(strDir, "cmdline")).Replace(ChrW(0), " ")
+                    strStat = IO.File.ReadAllText(IO.Path.Combine(strDir, "stat"))
                 Catch ex As Exception
                 End Try
-                If strCmd.Contains(strText) AndAlso Not strCmd.Contains("testhost") Then
-                    blnFound = True
+                ' The fourth field of stat is the parent's process id.
+                If strCmd.Contains(strText) AndAlso strStat.Substring(strStat.LastIndexOf(")"c) + 2).Split(" "c)(1) = strMe Then
                     Process.GetProcessById(CInt(IO.Path.GetFileName(strDir))).Kill()
+                    Return True
                 End If
             Next
-            If blnFound Then Return True
             Threading.Thread.Sleep(250)
         Next
         Return False

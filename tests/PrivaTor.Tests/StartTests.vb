@@ -15,8 +15,7 @@ Public Class StartTests
             Assert.Equal("2014", strYear)
             Assert.Equal("1", strAssesseeNo)
         Finally
-            Forms.frmMainForm.Close()
-            Forms.frmMainForm = Nothing
+            CloseProgram()
         End Try
     End Sub
 
@@ -33,7 +32,7 @@ Public Class StartTests
             Assert.Equal({"Some parameter missing"}, d.Messages)
         End Using
         Assert.True(frm.IsDisposed)
-        Forms.frmMainForm = Nothing
+        CloseProgram()
         ProgramFixture.SetCommandLine("2014", "1", "1")
     End Sub
 End Class
