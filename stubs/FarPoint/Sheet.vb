@@ -182,8 +182,10 @@ Namespace FarPoint.Win.Spread
         End Sub
 
         Public Function [Get](ByVal row As Integer, ByVal column As Integer) As Cell
+            ' A cell outside the sheet is kept nowhere: what is written to it is not shown or counted,
+            ' as the forms expect when they write more messages than their error grid has rows.
             If row < 0 OrElse row >= _rows.Count OrElse column < 0 OrElse column >= _sheet.ColumnCount Then
-                Throw New ArgumentOutOfRangeException("row, column", "Cell (" & row & ", " & column & ") is outside the sheet.")
+                Return New Cell(_sheet, Nothing)
             End If
             Dim cells = _rows(row).Cells
             Dim c As Cell = Nothing
