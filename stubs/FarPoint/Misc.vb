@@ -130,47 +130,43 @@ Namespace FarPoint.Win.Spread
         End Function
     End Class
 
-    Public Class ChangeEventArgs
+    ''' <summary>The cell an event is about; the events' arguments below add nothing else.</summary>
+    Public MustInherit Class CellEventArgs
         Inherits EventArgs
         Public ReadOnly Property Row As Integer
         Public ReadOnly Property Column As Integer
 
-        Public Sub New(ByVal row As Integer, ByVal column As Integer)
+        Protected Sub New(ByVal row As Integer, ByVal column As Integer)
             Me.Row = row
             Me.Column = column
+        End Sub
+    End Class
+
+    Public Class ChangeEventArgs
+        Inherits CellEventArgs
+        Public Sub New(ByVal row As Integer, ByVal column As Integer)
+            MyBase.New(row, column)
         End Sub
     End Class
 
     Public Class CellClickEventArgs
-        Inherits EventArgs
-        Public ReadOnly Property Row As Integer
-        Public ReadOnly Property Column As Integer
-
+        Inherits CellEventArgs
         Public Sub New(ByVal row As Integer, ByVal column As Integer)
-            Me.Row = row
-            Me.Column = column
+            MyBase.New(row, column)
         End Sub
     End Class
 
     Public Class LeaveCellEventArgs
-        Inherits EventArgs
-        Public ReadOnly Property Row As Integer
-        Public ReadOnly Property Column As Integer
-
+        Inherits CellEventArgs
         Public Sub New(ByVal row As Integer, ByVal column As Integer)
-            Me.Row = row
-            Me.Column = column
+            MyBase.New(row, column)
         End Sub
     End Class
 
     Public Class EditorNotifyEventArgs
-        Inherits EventArgs
-        Public ReadOnly Property Row As Integer
-        Public ReadOnly Property Column As Integer
-
+        Inherits CellEventArgs
         Public Sub New(ByVal row As Integer, ByVal column As Integer)
-            Me.Row = row
-            Me.Column = column
+            MyBase.New(row, column)
         End Sub
     End Class
 
