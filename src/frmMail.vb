@@ -14,24 +14,13 @@ Public Class frmMail
     Friend WithEvents btnSend As System.Windows.Forms.Button
 
     Public Sub New()
-        Dim i As Integer
         Dim strCaptions() As String = {"Your Name", "Your E-mail", "Subject", "Suggestion"}
         Me.txtName = New System.Windows.Forms.TextBox
         Me.txtEmail = New System.Windows.Forms.TextBox
         Me.txtSubject = New System.Windows.Forms.TextBox
         Me.txtSuggestion = New System.Windows.Forms.TextBox
         Me.btnSend = New System.Windows.Forms.Button
-        For Each txt As System.Windows.Forms.TextBox In New System.Windows.Forms.TextBox() {Me.txtName, Me.txtEmail, Me.txtSubject, Me.txtSuggestion}
-            Dim lbl As New System.Windows.Forms.Label
-            lbl.Text = strCaptions(i)
-            lbl.Location = New System.Drawing.Point(12, 15 + i * 30)
-            lbl.Size = New System.Drawing.Size(100, 20)
-            txt.Location = New System.Drawing.Point(115, 12 + i * 30)
-            txt.Size = New System.Drawing.Size(360, 20)
-            Me.Controls.Add(lbl)
-            Me.Controls.Add(txt)
-            i = i + 1
-        Next
+        AddCaptionedBoxes(Me, strCaptions, New System.Windows.Forms.TextBox() {Me.txtName, Me.txtEmail, Me.txtSubject, Me.txtSuggestion}, 100, 360)
         Me.txtSuggestion.Multiline = True
         Me.txtSuggestion.Size = New System.Drawing.Size(360, 150)
         Me.btnSend.Location = New System.Drawing.Point(115, 260)

@@ -12,24 +12,13 @@ Public Class frmUploadReturn
     Friend WithEvents btnUpload As System.Windows.Forms.Button
 
     Public Sub New()
-        Dim i As Integer
         Dim strCaptions() As String = {"User ID", "Password", "Date of Birth (dd/mm/yyyy)"}
         Me.txtUserID = New System.Windows.Forms.TextBox
         Me.txtPassword = New System.Windows.Forms.TextBox
         Me.txtDOB = New System.Windows.Forms.TextBox
         Me.btnUpload = New System.Windows.Forms.Button
         Me.txtPassword.PasswordChar = "*"c
-        For Each txt As System.Windows.Forms.TextBox In New System.Windows.Forms.TextBox() {Me.txtUserID, Me.txtPassword, Me.txtDOB}
-            Dim lbl As New System.Windows.Forms.Label
-            lbl.Text = strCaptions(i)
-            lbl.Location = New System.Drawing.Point(12, 15 + i * 30)
-            lbl.Size = New System.Drawing.Size(160, 20)
-            txt.Location = New System.Drawing.Point(175, 12 + i * 30)
-            txt.Size = New System.Drawing.Size(180, 20)
-            Me.Controls.Add(lbl)
-            Me.Controls.Add(txt)
-            i = i + 1
-        Next
+        AddCaptionedBoxes(Me, strCaptions, New System.Windows.Forms.TextBox() {Me.txtUserID, Me.txtPassword, Me.txtDOB}, 160, 180)
         Me.btnUpload.Location = New System.Drawing.Point(175, 105)
         Me.btnUpload.Size = New System.Drawing.Size(100, 23)
         Me.btnUpload.Text = "&Upload"

@@ -23,17 +23,7 @@ Public Class frmUploadedReturnLIst
         Me.sprReturnDetails = New FarPoint.Win.Spread.FpSpread
         Me.sprReturnDetails_Sheet1 = New FarPoint.Win.Spread.SheetView
         Me.txtPassword.PasswordChar = "*"c
-        For Each txt As System.Windows.Forms.TextBox In New System.Windows.Forms.TextBox() {Me.txtUserID, Me.txtPassword, Me.txtDOB}
-            Dim lbl As New System.Windows.Forms.Label
-            lbl.Text = strCaptions(i)
-            lbl.Location = New System.Drawing.Point(12, 15 + i * 30)
-            lbl.Size = New System.Drawing.Size(160, 20)
-            txt.Location = New System.Drawing.Point(175, 12 + i * 30)
-            txt.Size = New System.Drawing.Size(180, 20)
-            Me.Controls.Add(lbl)
-            Me.Controls.Add(txt)
-            i = i + 1
-        Next
+        AddCaptionedBoxes(Me, strCaptions, New System.Windows.Forms.TextBox() {Me.txtUserID, Me.txtPassword, Me.txtDOB}, 160, 180)
         Me.btnShow.Location = New System.Drawing.Point(375, 72)
         Me.btnShow.Size = New System.Drawing.Size(150, 23)
         Me.btnShow.Text = "&Show Uploaded Forms"
