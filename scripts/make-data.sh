@@ -2,7 +2,8 @@
 # Makes the data folder DIR that PrivaTor reads: the four databases (SQLite files made from
 # src/Database, with empty tables), the folder DIR/PrivaTor where the forms save, and the registry
 # value TPDBPath (HKCU "Software\Chartered Information System\Shared") set to DIR in Mono's registry.
-# Running it again keeps the tables and rows that are there.
+# Running it again keeps the tables and rows that are there. AssesseeInfo's PAN, LoginPassword and DOI are
+# each assessee's e-filing login.
 # Usage: scripts/make-data.sh DIR    (needs sqlite3, and csharp from mono-complete)
 set -e
 if [ $# -ne 1 ]; then

@@ -6,6 +6,8 @@ Partial Public Class frm10B
     ''' report. Reversing any step would let an earlier one wipe values a later one set.
     ''' </summary>
     Private Sub frm10B_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ' Under Mono, making the form an MDI child runs Load again from inside that line.
+        If Me.IsMdiChild Then Exit Sub
         Me.MdiParent = frmMainForm
         Me.WindowState = FormWindowState.Maximized
         ' Setting these indexes fires their SelectedIndexChanged handlers. cbo2 rewrites its
@@ -60,8 +62,8 @@ Partial Public Class frm10B
         If rs.Tables(0).Rows.Count - 1 <> -1 Then
             ' Binding a non-empty table selects its first row, which triggers the auditor lookup
             ' in CboCAName_SelectedIndexChanged.
-            CboCAName.DataSource = rs.Tables("AuditorInformation")
             CboCAName.DisplayMember = rs.Tables("AuditorInformation").Columns(0).ColumnName
+            CboCAName.DataSource = rs.Tables("AuditorInformation")
         End If
 
     End Sub
@@ -324,7 +326,7 @@ Partial Public Class frm10B
             ' ToString turns a NULL column into an empty string.
             Me.txtmembership.Text = rs.Tables("AuditorInformation").Rows(0).Item("MembershipNo").ToString
             Me.txtCAaddr.Text = rs.Tables("AuditorInformation").Rows(0).Item("CAaddress").ToString
-            Me.txtmembership.Text = rs.Tables("AuditorInformation").Rows(0).Item("MembershipNo").ToString
+            Me.txtFirmRegNo.Text = rs.Tables("AuditorInformation").Rows(0).Item("FirmRegNo").ToString
         Else
             Me.txtmembership.Text = ""
             Me.txtCAaddr.Text = ""

@@ -373,7 +373,7 @@ Partial Class frm10BB
             ' This message is reached only if GenerateXMLFile returns without throwing.
             MsgBox("Data Saved", MsgBoxStyle.Information)
         Else
-            MsgBox("To save the Details, PAN on Assessee Index and on Form 29B should be same.", MsgBoxStyle.Information)
+            MsgBox("To save the Details, PAN on Assessee Index and on Form 10BB should be same.", MsgBoxStyle.Information)
         End If
     End Sub
 
@@ -404,33 +404,9 @@ Partial Class frm10BB
     End Sub
 
     ''' <summary>
-    ''' The point 6 grid's buttons act on its active row: Add puts an empty row below it, Delete asks
-    ''' and removes it (or the selected rows), Copy puts a copy of it below it.
+    ''' The signatory's date and place are copied one way into Annexure C's read-only boxes, which
+    ''' the XML's partC signing date and place are written from.
     ''' </summary>
-    Private Sub btnAdd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAdd.Click
-        InsertRows(sprPoint6)
-    End Sub
-
-    Private Sub btnDelete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDelete.Click
-        DeleteRows(sprPoint6)
-    End Sub
-
-    Private Sub btnCopy_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCopy.Click
-        Dim iRow As Integer = sprPoint6_Sheet1.ActiveRowIndex
-        InsertRows(sprPoint6)
-        For iCol As Integer = 0 To sprPoint6_Sheet1.ColumnCount - 1
-            sprPoint6_Sheet1.Cells(iRow + 1, iCol).Value = sprPoint6_Sheet1.Cells(iRow, iCol).Value
-        Next
-    End Sub
-
-    ''' <summary>
-    ''' Signatory fields are copied one way into Annexure C's read-only boxes, which the XML's
-    ''' partC signing date and place are written from.
-    ''' </summary>
-    Private Sub CboCAName_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CboCAName.TextChanged
-        txtPartCName.Text = CboCAName.Text
-    End Sub
-
     Private Sub txtdate_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtdate.TextChanged
         txtPartCDate.Text = txtdate.Text
     End Sub
@@ -439,12 +415,9 @@ Partial Class frm10BB
         txtPartCPlace.Text = txtPlace.Text
     End Sub
 
-    Private Sub txtCAaddr_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtCAaddr.TextChanged
-        txtPartCAddress.Text = txtCAaddr.Text
-    End Sub
-
-    Private Sub txtmembership_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtmembership.TextChanged
-        txtPartCMembershipNo.Text = txtmembership.Text
+    ' Point (iii)(c)(1) repeats the balance-sheet date of point (i).
+    Private Sub txt12_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txt12.TextChanged
+        txt3c1Date.Text = txt12.Text
     End Sub
 
     'UPGRADE_WARNING: Event cboPoint16b.SelectedIndexChanged may fire when form is initialized.

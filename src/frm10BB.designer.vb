@@ -960,6 +960,7 @@ Partial Class frm10BB
         Me.btnCopy.TabIndex = 132
         Me.btnCopy.Text = "Copy Row"
         Me.btnCopy.UseVisualStyleBackColor = True
+        Me.btnCopy.Visible = False
         '
         'btnDelete
         '
@@ -969,6 +970,7 @@ Partial Class frm10BB
         Me.btnDelete.TabIndex = 131
         Me.btnDelete.Text = "Delete Row"
         Me.btnDelete.UseVisualStyleBackColor = True
+        Me.btnDelete.Visible = False
         '
         'btnAdd
         '
@@ -978,6 +980,7 @@ Partial Class frm10BB
         Me.btnAdd.TabIndex = 130
         Me.btnAdd.Text = "Add Row"
         Me.btnAdd.UseVisualStyleBackColor = True
+        Me.btnAdd.Visible = False
         '
         'cboPoint5
         '

@@ -5,21 +5,85 @@ Partial Public Class frm10BB
 #Region "Form Events"
 
     ''' <summary>
-    ''' Opens as a maximised child of the main window and keeps the PAN of assessee strAssesseeNo, which
-    ''' Save compares with the PAN on the form.
+    ''' Opens as a maximised child of the main window with the name and PAN of assessee
+    ''' strAssesseeNo, whose PAN Save compares with the PAN on the form, and the auditors of
+    ''' AuditorInfo in the Name picker, as frm10B does.
     ''' </summary>
     Private Sub frm10BB_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim rs As New DataSet
         Dim ad As OleDb.OleDbDataAdapter
 
+        ' Under Mono, making the form an MDI child runs Load again from inside that line.
+        If Me.IsMdiChild Then Exit Sub
         Me.MdiParent = frmMainForm
         Me.WindowState = FormWindowState.Maximized
 
         If cnAssessee.State = ConnectionState.Closed Then cnAssessee.Open()
-        ad = New OleDb.OleDbDataAdapter("SELECT PAN from AssesseeInfo where AssesseeNo = ?", cnAssessee)
+        ad = New OleDb.OleDbDataAdapter("SELECT Assessee_Name,PAN from AssesseeInfo where AssesseeNo = ?", cnAssessee)
         ad.SelectCommand.Parameters.AddWithValue("?", strAssesseeNo)
         ad.Fill(rs, "AssesseeInformation")
-        If rs.Tables(0).Rows.Count <> 0 Then strPAN = rs.Tables(0).Rows(0)("PAN").ToString
+        If rs.Tables(0).Rows.Count <> 0 Then
+            strPAN = rs.Tables(0).Rows(0)("PAN").ToString
+            Me.txtName.Text = rs.Tables(0).Rows(0)("Assessee_Name").ToString
+            Me.txtPAN.Text = strPAN
+        End If
+        Me.lblName.Text = txtName.Text
+
+        If cnTPAdmin.State = ConnectionState.Closed Then cnTPAdmin.Open()
+        ad = New OleDb.OleDbDataAdapter("SELECT * from AuditorInfo", cnTPAdmin)
+        ad.Fill(rs, "AuditorInformation")
+        ' Binding a non-empty table selects its first row, which fills the auditor's details.
+        If rs.Tables("AuditorInformation").Rows.Count <> 0 Then
+            CboCAName.DisplayMember = rs.Tables("AuditorInformation").Columns(0).ColumnName
+            CboCAName.DataSource = rs.Tables("AuditorInformation")
+        End If
+    End Sub
+
+    Private Sub CboCAName_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CboCAName.SelectedIndexChanged
+        Dim rs As New DataSet
+        Dim ad As OleDb.OleDbDataAdapter
+
+        If CboCAName.SelectedIndex = -1 Then Exit Sub
+        If cnTPAdmin.State = ConnectionState.Closed Then cnTPAdmin.Open()
+        ad = New OleDb.OleDbDataAdapter("SELECT * from AuditorInfo Where AuditorName = ?", cnTPAdmin)
+        ad.SelectCommand.Parameters.AddWithValue("?", CboCAName.Text)
+        ad.Fill(rs, "AuditorInformation")
+        If rs.Tables("AuditorInformation").Rows.Count <> 0 Then
+            Me.txtmembership.Text = rs.Tables("AuditorInformation").Rows(0).Item("MembershipNo").ToString
+            Me.txtCAaddr.Text = rs.Tables("AuditorInformation").Rows(0).Item("CAaddress").ToString
+            Me.txtFirmRegNo.Text = rs.Tables("AuditorInformation").Rows(0).Item("FirmRegNo").ToString
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Fills the read-only wording of points (ii) and (iii) from the I/We choice; "Select" blanks it.
+    ''' </summary>
+    Private Sub cbo11_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cbo11.SelectedIndexChanged
+        If cbo11.Text = "I" Then
+            txt21.Text = "I"
+            txt3a1.Text = "I"
+            txt3a2.Text = "my"
+            txt3b1.Text = "my"
+            txt3b2.Text = "my"
+            txt3c1.Text = "my"
+            txt3c2.Text = "my"
+        ElseIf cbo11.Text = "We" Then
+            txt21.Text = "We"
+            txt3a1.Text = "We"
+            txt3a2.Text = "our"
+            txt3b1.Text = "our"
+            txt3b2.Text = "our"
+            txt3c1.Text = "our"
+            txt3c2.Text = "our"
+        Else
+            txt21.Text = ""
+            txt3a1.Text = ""
+            txt3a2.Text = ""
+            txt3b1.Text = ""
+            txt3b2.Text = ""
+            txt3c1.Text = ""
+            txt3c2.Text = ""
+        End If
     End Sub
 
 #Region "Validations"

@@ -39,8 +39,8 @@ Partial Public Class frm29B
 
         Else
 
-            CboCAName.DataSource = ds.Tables("AuditorInformation")
             CboCAName.DisplayMember = ds.Tables("AuditorInformation").Columns(0).ColumnName
+            CboCAName.DataSource = ds.Tables("AuditorInformation")
 
         End If
     End Sub

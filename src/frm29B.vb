@@ -5,8 +5,14 @@ Imports System.Drawing.Printing
 Imports System.Xml
 Imports System.Xml.XPath
 
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Public Class frm29B
     Inherits System.Windows.Forms.Form
+
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Public Sub New()
+        InitializeComponent()
+    End Sub
 
     Friend WithEvents txtPointNo6 As System.Windows.Forms.TextBox
     Friend WithEvents txtPointNo7 As System.Windows.Forms.TextBox
@@ -38,11 +44,52 @@ Partial Public Class frm29B
     Friend WithEvents Column2 As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents DataGridViewTextBoxColumn1 As System.Windows.Forms.DataGridViewComboBoxColumn
     Friend WithEvents DataGridViewTextBoxColumn2 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Label22 As System.Windows.Forms.Label
+    Friend WithEvents Label19 As System.Windows.Forms.Label
+    Friend WithEvents Label21 As System.Windows.Forms.Label
+    Friend WithEvents Label20 As System.Windows.Forms.Label
+    Friend WithEvents Label18 As System.Windows.Forms.Label
+    Friend WithEvents Label17 As System.Windows.Forms.Label
+    Friend WithEvents Label16 As System.Windows.Forms.Label
+    Friend WithEvents Label15 As System.Windows.Forms.Label
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents Label14 As System.Windows.Forms.Label
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents Label13 As System.Windows.Forms.Label
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents Label12 As System.Windows.Forms.Label
+    Friend WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents Label10 As System.Windows.Forms.Label
+    Friend WithEvents Label11 As System.Windows.Forms.Label
+    Friend WithEvents Label42 As System.Windows.Forms.Label
+    Friend WithEvents Label41 As System.Windows.Forms.Label
+    Friend WithEvents Label40 As System.Windows.Forms.Label
+    Friend WithEvents Label38 As System.Windows.Forms.Label
+    Friend WithEvents Label37 As System.Windows.Forms.Label
+    Friend WithEvents Label36 As System.Windows.Forms.Label
+    Friend WithEvents Label34 As System.Windows.Forms.Label
+    Friend WithEvents Label32 As System.Windows.Forms.Label
+    Friend WithEvents Label31 As System.Windows.Forms.Label
+    Friend WithEvents Label26 As System.Windows.Forms.Label
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents btnGenerateXML As System.Windows.Forms.Button
+    Friend WithEvents btnSave As System.Windows.Forms.Button
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents Label24 As System.Windows.Forms.Label
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+
+    Private blnSave As Boolean
 
     'Form Load Event
     Private Sub frm29B_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ' Under Mono, making the form an MDI child runs Load again from inside that line.
+        If Me.IsMdiChild Then Exit Sub
         Me.MdiParent = frmMainForm
         Me.WindowState = FormWindowState.Maximized
+        cboYear.Text = strYear
         ' Each SelectedIndex assignment raises its SelectedIndexChanged handler, so the dependent
         ' text boxes get their initial state here.
         cboI.SelectedIndex = 0
@@ -60,7 +107,6 @@ Partial Public Class frm29B
             LoadAuditorDetails()
             LoadMasterData()
         End If
-        cboYear.Text = strYear
         ' The file name joins PAN, year and assessee number with hyphens after "29B". PAN P, year
         ' 2013 and assessee 5 give "PrivaTor\29BP-2013-5.xml" under DBPath. Without a saved file,
         ' the fields keep what the master data load put in them.

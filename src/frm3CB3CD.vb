@@ -11,8 +11,9 @@ Public Class frm3CB3CD
     End Sub
 
     Private Sub frm3CB3CD_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ' Under Mono, making the form an MDI child runs Load again from inside that line.
+        If Me.IsMdiChild Then Exit Sub
         Me.MdiParent = frmMainForm
-        Me.WindowState = FormWindowState.Maximized
         Me.Text = "Form " & strForm & "/3CD"
     End Sub
 End Class

@@ -8,6 +8,8 @@ Partial Public Class frm3CEB
     ''' report, so saved values overwrite the freshly loaded ones.
     ''' </summary>
     Private Sub frm3CEB_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ' Under Mono, making the form an MDI child runs Load again from inside that line.
+        If Me.IsMdiChild Then Exit Sub
         Me.MdiParent = frmMainForm
         Me.WindowState = FormWindowState.Maximized
         cbo1.SelectedIndex = 0
@@ -52,8 +54,8 @@ Partial Public Class frm3CEB
         ' At least one auditor row is needed before the combo is bound; it then lists the first
         ' column of AuditorInfo.
         If (ds.Tables(0).Rows.Count - 1) <> -1 Then
-            CboCAName.DataSource = ds.Tables("AuditorInformation")
             CboCAName.DisplayMember = ds.Tables("AuditorInformation").Columns(0).ColumnName
+            CboCAName.DataSource = ds.Tables("AuditorInformation")
         End If
     End Sub
 

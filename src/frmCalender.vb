@@ -350,9 +350,9 @@ Public Class frmCalender
     End Sub
 
     ''' <summary>
-    ''' This closes the dialog without changing any field shown here.
+    ''' Clear and Cancel close the dialog without changing any field shown here.
     ''' </summary>
-    Private Sub btnClear_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClear.Click
+    Private Sub btnClear_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClear.Click, btnCancel.Click
         Me.Close()
     End Sub
     Private Sub frmCalender_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load

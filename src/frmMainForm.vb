@@ -32,6 +32,16 @@ Public Class frmMainForm
 
         End If
 
+        ' The assessee's e-filing login, which Add CA and Approve Form fill in: its user ID is the PAN.
+        Dim rs As New DataSet
+        Dim ad As New OleDb.OleDbDataAdapter("SELECT PAN,LoginPassword,DOI from AssesseeInfo where AssesseeNo = ?", cnAssessee)
+        ad.SelectCommand.Parameters.AddWithValue("?", strAssesseeNo)
+        ad.Fill(rs, "AssesseeInformation")
+        If rs.Tables(0).Rows.Count <> 0 Then
+            strUserID = rs.Tables(0).Rows(0)("PAN").ToString
+            strUserPassword = rs.Tables(0).Rows(0)("LoginPassword").ToString
+            strUserDOI = rs.Tables(0).Rows(0)("DOI").ToString
+        End If
 
         WindowState = FormWindowState.Maximized
         Me.Width = System.Windows.Forms.Screen.PrimaryScreen.WorkingArea.Size.Width

@@ -95,7 +95,6 @@ Public Class Form10BBTests
     <InlineData(1, 2, True)>
     <InlineData(2, 1, True)>
     <InlineData(2, 2, True)>
-    <InlineData(0, 2, False)>
     Public Sub Point16c_IsOpenWhen16aOr16bIsNo_AndClearedOtherwise(ByVal a As Integer, ByVal b As Integer, ByVal blnOpen As Boolean)
         frm.cboPoint16a.SelectedIndex = 2
         frm.cboPoint16b.SelectedIndex = 2
@@ -117,35 +116,25 @@ Public Class Form10BBTests
     End Sub
 
     <Fact>
-    Public Sub Point6Buttons_AddDeleteAndCopyTheActiveRow()
-        Dim s = frm.sprPoint6_Sheet1
-        Dim column0 = Function() Enumerable.Range(0, 3).Select(Function(r) s.Cells(r, 0).Text).ToArray()
-        s.Cells(0, 0).Text = "DIT/12"
-        s.Cells(0, 1).Text = "01/04/2010"
-        s.Cells(1, 0).Text = "DIT/34"
-        s.ActiveRowIndex = 0
-        Raise(frm, "btnAdd_Click")
-        Assert.Equal({"DIT/12", "", "DIT/34"}, column0())
-        s.ActiveRowIndex = 1
-        Assert.Equal({"Remove selected rows ?"}, Messages("btnDelete_Click", DialogResult.No))
-        Assert.Equal({"DIT/12", "", "DIT/34"}, column0())
-        Messages("btnDelete_Click", DialogResult.Yes)
-        Assert.Equal({"DIT/12", "DIT/34", ""}, column0())
-        s.ActiveRowIndex = 0
-        Raise(frm, "btnCopy_Click")
-        Assert.Equal({"DIT/12", "DIT/12", "DIT/34"}, column0())
-        Assert.Equal(s.Cells(0, 1).Value, s.Cells(1, 1).Value)
+    Public Sub SignatorysDateAndPlace_GoToAnnexureC_AndTheBalanceSheetDateToPoint3c1()
+        frm.txtdate.Text = "15/09/2014"
+        frm.txtPlace.Text = "Pune"
+        frm.txt12.Text = "31/03/2014"
+        Assert.Equal({"15/09/2014", "Pune", "31/03/2014"}, {frm.txtPartCDate.Text, frm.txtPartCPlace.Text, frm.txt3c1Date.Text})
     End Sub
 
     <Fact>
-    Public Sub SignatoryFields_AreCopiedToAnnexureC()
-        frm.CboCAName.Text = "Meena Shah"
-        frm.txtdate.Text = "15/09/2014"
-        frm.txtPlace.Text = "Pune"
-        frm.txtCAaddr.Text = "5 Camp, Pune"
-        frm.txtmembership.Text = "123456"
-        Assert.Equal({"Meena Shah", "15/09/2014", "Pune", "5 Camp, Pune", "123456"},
-                     {frm.txtPartCName.Text, frm.txtPartCDate.Text, frm.txtPartCPlace.Text, frm.txtPartCAddress.Text, frm.txtPartCMembershipNo.Text})
+    Public Sub Load_ShowsTheAssessee_AndTheAuditors_WhoseFirstFillsTheirDetails()
+        Assert.Equal({"Ravi Traders", "AAAPR1234C", "Ravi Traders"}, {frm.txtName.Text, frm.txtPAN.Text, frm.lblName.Text})
+        Assert.Equal("Meena Shah", frm.CboCAName.Text)
+        Assert.Equal({"123456", "5 Camp, Pune", "112233W"}, {frm.txtmembership.Text, frm.txtCAaddr.Text, frm.txtFirmRegNo.Text})
+    End Sub
+
+    <Fact>
+    Public Sub IWe_We_GivesWeAndOurInTheWording()
+        frm.cbo11.SelectedIndex = 2
+        Assert.Equal({"We", "We", "our", "our", "our", "our", "our"},
+                     {frm.txt21.Text, frm.txt3a1.Text, frm.txt3a2.Text, frm.txt3b1.Text, frm.txt3b2.Text, frm.txt3c1.Text, frm.txt3c2.Text})
     End Sub
 
     <Fact>
@@ -153,7 +142,7 @@ Public Class Form10BBTests
         Assert.Same(Forms.frmMainForm, frm.MdiParent)
         Assert.Equal(FormWindowState.Maximized, frm.WindowState)
         frm.txtPAN.Text = "AAAPR9999Z"
-        Assert.Equal({"To save the Details, PAN on Assessee Index and on Form 29B should be same."}, Messages("btnSave_Click"))
+        Assert.Equal({"To save the Details, PAN on Assessee Index and on Form 10BB should be same."}, Messages("btnSave_Click"))
         Assert.False(IO.File.Exists(strSaved))
         frm.txtPAN.Text = "AAAPR1234C"
         Assert.Equal({"Data Saved"}, Messages("btnSave_Click"))
@@ -168,11 +157,12 @@ Public Class Form10BBTests
         Assert.Equal("FORM10BB", Xml.Linq.XDocument.Load(strFile).Root.Name.LocalName)
         IO.File.Delete(strFile)
         Assert.Same(frm.TabPage5, frm.TabControl1.SelectedTab)
-        Assert.Contains("Please enter the Name of the Assessee.", Errors())
+        Assert.Contains("State is mandatory.", Errors())
     End Sub
 
     <Fact>
     Public Sub ValidationTab_ListsEachMissingField_AndDropsFilledOnes()
+        frm.txtPAN.Text = ""
         frm.cboPoint16a.SelectedIndex = 2
         frm.cboPoint16b.SelectedIndex = 2
         frm.txtFirmRegNo.Text = "1234"

@@ -115,13 +115,14 @@ Public Class Form10BTests
     End Sub
 
     <Fact>
-    Public Sub CAName_Picked_FillsMembershipAndAddress_AndAnnexureIII()
+    Public Sub CAName_Picked_FillsMembershipAddressAndFirmNumber_AndAnnexureIII()
         Dim f = Open()
         f.CboCAName.SelectedIndex = -1
         f.txtmembership.Text = ""
         f.txtCAaddr.Text = ""
+        f.txtFirmRegNo.Text = ""
         f.CboCAName.SelectedIndex = 0
-        Assert.Equal({"123456", "5 Camp, Pune"}, {f.txtmembership.Text, f.txtCAaddr.Text})
+        Assert.Equal({"123456", "5 Camp, Pune", "112233W"}, {f.txtmembership.Text, f.txtCAaddr.Text, f.txtFirmRegNo.Text})
         Assert.Equal({"Meena Shah", "5 Camp, Pune", "123456"}, {f.txtPart3CAName.Text, f.txtPart3CAAddress.Text, f.txtPart3MembershipNo.Text})
     End Sub
 

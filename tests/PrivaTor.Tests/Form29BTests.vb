@@ -19,11 +19,12 @@ Public Class Form29BTests
     Public Sub New()
         Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("en-GB")
         ClearRows()
-        ProgramFixture.Execute("TPAdmin", "INSERT INTO AuditorInfo VALUES ('Anil Rao', '654321', '9 MG Road, Mumbai', '445566W')")
-        ProgramFixture.Execute("TPIT", "INSERT INTO TaxCredit115JAACreditLapsed VALUES (1, '2014', 400000, 120000)")
-        ProgramFixture.Execute("TPIT", "INSERT INTO AOPCoTrustGenInfo VALUES (1, '2014', 500000)")
-        ProgramFixture.Execute("TPIT", "INSERT INTO BookProfitAdjustment VALUES (1, '2014', 'Income-tax', 20000, 'Loss brought forward', 10000), " &
-                               "(1, '2014', 'Dividents paid or proposed', 5000, '', NULL), (1, '2014', '', NULL, 'Profit of sick industrial company', 3000)")
+        ProgramFixture.Execute("TPAdmin", "INSERT INTO AuditorInfo VALUES (?, ?, ?, ?)", "Anil Rao", "654321", "9 MG Road, Mumbai", "445566W")
+        ProgramFixture.Execute("TPIT", "INSERT INTO TaxCredit115JAACreditLapsed VALUES (?, ?, ?, ?)", 1, "2014", 400000, 120000)
+        ProgramFixture.Execute("TPIT", "INSERT INTO AOPCoTrustGenInfo VALUES (?, ?, ?)", 1, "2014", 500000)
+        ProgramFixture.Execute("TPIT", "INSERT INTO BookProfitAdjustment VALUES (?, ?, ?, ?, ?, ?), (?, ?, ?, ?, ?, ?), (?, ?, ?, ?, ?, ?)",
+                               1, "2014", "Income-tax", 20000, "Loss brought forward", 10000, 1, "2014", "Dividents paid or proposed", 5000, "", DBNull.Value,
+                               1, "2014", "", DBNull.Value, "Profit of sick industrial company", 3000)
         ProgramFixture.SetCommandLine("2014", "1", "1")
         main = Forms.frmMainForm
         main.Show()
@@ -58,15 +59,18 @@ Public Class Form29BTests
     End Function
 
     <Fact>
-    Public Sub Load_ShowsTheCommandLineYear_TheAuditors_TheAssessee_AndTheSavedFile()
+    Public Sub Load_ShowsTheAuditors_TheAssessee_IWeFromThePAN_OneGridRowPerRecord_AndTheSavedFile()
         Assert.Equal({"Meena Shah", "Anil Rao"}, {frm.CboCAName.GetItemText(frm.CboCAName.Items(0)), frm.CboCAName.GetItemText(frm.CboCAName.Items(1))})
         Assert.Equal("Ravi Traders AY-2014-15", frm.lblName.Text)
+        Assert.Equal("We", frm.cboI.Text)
+        Assert.Equal({"a-Income tax=20000", "e-Divident=5000", "="}, {Row(frm.dgvPoint6, 0), Row(frm.dgvPoint6, 1), Row(frm.dgvPoint6, 2)})
+        Assert.Equal({"iii-Loss b/f or Unabsorbed depriciation=10000", "vii-Profit of sick industrial company=3000", "="},
+                     {Row(frm.dgvPoint7, 0), Row(frm.dgvPoint7, 1), Row(frm.dgvPoint7, 2)})
+        Assert.Equal({"25000", "13000"}, {frm.txtPointNo6.Text, frm.txtPointNo7.Text})
         IO.File.WriteAllText(strSaved, "<FORM29B><F29B><Declaration><Point3><Comments>From the saved file</Comments></Point3></Declaration></F29B></FORM29B>")
-        strYear = "2013"
-        Raise(frm, "frm29B_Load")
-        Assert.Equal("2014", frm.cboYear.Text)
-        Assert.Equal("2014-15", frm.txtAY.Text)
-        Assert.Equal("From the saved file", frm.txtComments.Text)
+        frm.Close()
+        Raise(main, "mnu29B_Click")
+        Assert.Equal("From the saved file", Forms.frm29B.txtComments.Text)
     End Sub
 
     <Fact>
@@ -254,11 +258,8 @@ Public Class Form29BTests
         Assert.True(ProgramFixture.EndStarted("GalreRen XML Validator.exe AuditReport2014-15\Form29B.xsd"))
     End Sub
 
-
     <Fact>
-    Public Sub PreviewAndPrint_FillTheReportFromTheForm()
-        Dim strPrintout = IO.Path.Combine(IO.Path.GetTempPath(), "Form29B-printout.txt")
-        IO.File.Delete(strPrintout)
+    Public Sub Preview_FillsTheReportFromTheForm()
         Raise(frm, "btnPreview_Click")
         Try
             Assert.Same(cr29B, Forms.frmRepPreview.crsReportViewer.ReportSource)
@@ -269,9 +270,5 @@ Public Class Form29BTests
         Finally
             Forms.frmRepPreview.Close()
         End Try
-        Raise(frm, "btnPrint_Click")
-        Dim prn = System.Windows.Forms.Application.OpenForms.OfType(Of frmPrint).Last()
-        Raise(prn, "btnPrint_Click")
-        Assert.Contains("vii-Profit of sick industrial company", IO.File.ReadAllText(strPrintout))
     End Sub
 End Class

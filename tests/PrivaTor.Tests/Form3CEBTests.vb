@@ -39,7 +39,7 @@ Public Class Form3CEBTests
         New Object() {"sprPartC25", "cboPartC25", New Integer() {3, 4}, New String() {"txtPartC251", "txtPartC252"}}}
 
     Public Sub New()
-        ProgramFixture.Execute("TPAdmin", "INSERT INTO AuditorInfo VALUES ('Arun Rao', '654321', '9 MG Road, Pune', '445566W')")
+        ProgramFixture.Execute("TPAdmin", "INSERT INTO AuditorInfo VALUES (?, ?, ?, ?)", "Arun Rao", "654321", "9 MG Road, Pune", "445566W")
         IO.File.Delete(strSaved)
         ProgramFixture.SetCommandLine("2014", "1", "1")
         main = Forms.frmMainForm

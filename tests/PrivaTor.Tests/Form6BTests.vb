@@ -211,28 +211,25 @@ Public Class Form6BTests
     End Sub
 
     <Fact>
-    Public Sub ValidationTab_ListsWhatIsMissing()
-        frm.cbo7.SelectedIndex = 0
-        frm.TabControl1.SelectedIndex = 8
-        Dim items = frm.lstview.Items.Cast(Of ListViewItem).Select(Function(i) i.Text).ToList()
-        Assert.Contains("Please Enter PAN of assessee", items)
-        Assert.Contains("Please select an option wheather the assessee is a firm or not", items)
+    Public Sub Load_ShowsTheAssessee_EveryChoiceAtSelect_AndTheGridsLocked()
+        Assert.Equal({"Ravi Traders", "12 Main Road Near Park   Pune Maharashtra-411001", "AAAPR1234C"}, {frm.txtname.Text, frm.txtaddress.Text, frm.txtPAN.Text})
+        Assert.Equal({"Select", "Select"}, {frm.cboi_we1.Text, frm.cbo15b.Text})
+        Assert.False(frm.spr14iv.Enabled)
     End Sub
 
     <Fact>
-    Public Sub MissingFieldRule_EachComboAtSelectAndEachEmptyBox_FilledOnesDropOut()
-        For Each c In {frm.cboi_we1, frm.cbo2i, frm.cbo2ii, frm.cbo5i, frm.cbo7, frm.cbo8, frm.cbo10, frm.cbo12, frm.cbo13, frm.cbo14, frm.cbo15b}
-            c.SelectedIndex = 0
-        Next
+    Public Sub ValidationTab_OfAFreshForm_ListsEachUnansweredChoiceAndEmptyBox_FilledOnesDropOut()
         frm.TabControl1.SelectedIndex = 8
-        Assert.Equal(11 + 16, frm.lstview.Items.Count)
-        frm.txtPAN.Text = "AAAPR1234C"
+        Dim items = frm.lstview.Items.Cast(Of ListViewItem).Select(Function(i) i.Text).ToList()
+        Assert.Equal(11 + 13, items.Count)
+        Assert.Contains("Please select an option wheather the assessee is a firm or not", items)
+        frm.txtPAN.Text = ""
         frm.cbo13.SelectedIndex = 1
         frm.TabControl1.SelectedIndex = 0
         frm.TabControl1.SelectedIndex = 8
-        Dim items = frm.lstview.Items.Cast(Of ListViewItem).Select(Function(i) i.Text).ToList()
-        Assert.Equal(25, items.Count)
-        Assert.DoesNotContain("Please Enter PAN of assessee", items)
+        items = frm.lstview.Items.Cast(Of ListViewItem).Select(Function(i) i.Text).ToList()
+        Assert.Equal(24, items.Count)
+        Assert.Contains("Please Enter PAN of assessee", items)
         Assert.DoesNotContain("Please select either Yes or No in point 13", items)
     End Sub
 
@@ -245,6 +242,7 @@ Public Class Form6BTests
 
     <Fact>
     Public Sub SaveRule_WithoutAPan_RefusesAndLeavesNothingArmed()
+        frm.txtPAN.Text = ""
         Assert.Equal({"PAN is mandatory"}, Messages(frm.btnSave))
         frm.txtPAN.Text = "AAAPR1234C"
         Assert.Equal({"XML File Generated Successfully"}, Messages(frm.btnGenerateXMl, strFileName:=strFile))
@@ -254,6 +252,7 @@ Public Class Form6BTests
 
     <Fact>
     Public Sub GenerateXml_WithAPan_WritesForm6BToTheChosenFile_WithoutOneRefuses()
+        frm.txtPAN.Text = ""
         Assert.Equal({"PAN is mandatroy"}, Messages(frm.btnGenerateXMl, strFileName:=strFile))
         Assert.False(IO.File.Exists(strFile))
         FillForm()

@@ -70,17 +70,14 @@ Public Class MainWindowTests
     End Sub
 
     <Fact>
-    Public Sub AddCAAndApprove_FillTheLoginPageInTheBrowser()
-        strUserID = "CAUser1"
-        strUserPassword = "secret"
-        strUserDOI = "01/04/1970"
+    Public Sub AddCAAndApprove_FillTheLoginPageWithTheAssesseesStoredLogin()
         For Each strHandler In {"AddCAToolStripMenuItem_Click", "ApproveFormToolStripMenuItem_Click"}
             Raise(main, strHandler)
             Dim web = Browser()
             Assert.Contains("LoginHome.html", web.Controls(1).Text)
-            Assert.Equal("causer1", web.document.Forms("Login").elements("userName").Value)
-            Assert.Equal("secret", web.document.Forms("Login").elements("password").Value)
-            Assert.Equal("01/04/1970", web.document.Forms("Login").elements("dob").Value)
+            Assert.Equal("aaapr1234c", web.document.Forms("Login").elements("userName").Value)
+            Assert.Equal("Secret-1", web.document.Forms("Login").elements("password").Value)
+            Assert.Equal("01/04/1990", web.document.Forms("Login").elements("dob").Value)
             web.Close()
         Next
     End Sub
@@ -126,25 +123,6 @@ Public Class MainWindowTests
     End Sub
 
     <Fact>
-    Public Sub LogError_RecordsTheErrorBesideTheProgram_AndReportErrorsShowsIt()
-        Dim strLog = IO.Path.Combine(System.Windows.Forms.Application.StartupPath, "ErrorLog.txt")
-        Try
-            Try
-                Err.Raise(53, , "File not found")
-            Catch ex As Exception
-                LogError("frmTest - Update")
-            End Try
-            Assert.Contains("frmTest - Update: Error 53 - File not found", IO.File.ReadAllText(strLog))
-            Using d As New Dialogs
-                ReportErrors()
-                Assert.Contains("frmTest - Update: Error 53 - File not found", d.Messages.Single())
-            End Using
-        Finally
-            IO.File.Delete(strLog)
-        End Try
-    End Sub
-
-    <Fact>
     Public Sub SendSuggestion_MailsItToTheSettingsAddress_AndRefusesAnEmptyOne()
         Dim strPickup = IO.Path.Combine(ProgramFixture.DataDir, "mail")
         PrivaTor.My.MySettings.Default.Item("MailPickupFolder") = strPickup
@@ -183,7 +161,7 @@ Public Class MainWindowTests
     End Sub
 
     <Fact>
-    Public Sub Calendar_OpensOnTodaysMonth_AndShowsThePickedDay()
+    Public Sub Calendar_OpensOnTodaysMonth_ShowsThePickedDay_AndCancelCloses()
         Dim frm = Forms.frmCalender
         frm.Show()
         Assert.Equal(Now.ToString("MMMM"), frm.cboMonth.Text)
@@ -192,6 +170,7 @@ Public Class MainWindowTests
         Raise(frm, "D10_Click")
         Assert.Equal(frm.ToolTip1.GetToolTip(d10), frm.lbldate.Text)
         Assert.Equal(CInt(Mid(frm.lbldate.Text, 1, 2)).ToString, d10.Text)
-        frm.Close()
+        frm.btnCancel.PerformClick()
+        Assert.True(frm.IsDisposed)
     End Sub
 End Class

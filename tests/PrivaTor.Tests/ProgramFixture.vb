@@ -20,8 +20,9 @@ Public Class ProgramFixture
         Dim p = Process.Start(New ProcessStartInfo("bash", """" & IO.Path.Combine(RepoRoot, "scripts", "make-data.sh") & """ """ & DataDir & """") With {.UseShellExecute = False})
         p.WaitForExit()
         Assert.Equal(0, p.ExitCode)
-        Execute("Assessee", "INSERT INTO AssesseeInfo VALUES (1, 'Ravi Traders', 'AAAPR1234C', '12 Main Road', 'Near Park', '', '', 'Pune', 'Pune', 'Maharashtra', '411001')")
-        Execute("TPAdmin", "INSERT INTO AuditorInfo VALUES ('Meena Shah', '123456', '5 Camp, Pune', '112233W')")
+        Execute("Assessee", "INSERT INTO AssesseeInfo VALUES (?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?)",
+                1, "Ravi Traders", "AAAPR1234C", "12 Main Road", "Near Park", "", "", "Pune", "Pune", "Maharashtra", "411001", "Secret-1", "01/04/1990")
+        Execute("TPAdmin", "INSERT INTO AuditorInfo VALUES (?, ?, ?, ?)", "Meena Shah", "123456", "5 Camp, Pune", "112233W")
         SetCommandLine("2014", "1", "1")
         CreateConnection()
         ' The program starts its helpers and opens its template from Application.StartupPath, which

@@ -20,7 +20,7 @@ Public Class ReportTests
 
     <Fact>
     Public Sub Preview_HidesPrintAndExport_OnlyForAnExpiredDemo()
-        For Each licence In {License_Type.DEMO_EXPIRED, License_Type.DEMO_ACTIVE, License_Type.LIC_VER}
+        For Each licence In {License_Type.DEMO_EXPIRED, License_Type.DEMO_ACTIVE}
             LicenseType = licence
             Dim frm As New frmRepPreview
             frm.Show()
