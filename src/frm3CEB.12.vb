@@ -83,9 +83,12 @@ Partial Public Class frm3CEB
                         Case Else
                             PointWiseDataWriting(pt(2), pt(3), pt(4))
                     End Select
-                    For k = 0 To pt(5).Length - 1
-                        textWriter.WriteElementString(If(pt(5).Length = 1, "TotalAmount", New String() {"TotalAmountBookOfAccounts", "TotalAmountComputedByAssesse"}(k)), pt(5)(k).Text)
-                    Next
+                    If pt(5).Length = 1 Then
+                        textWriter.WriteElementString("TotalAmount", pt(5)(0).Text)
+                    ElseIf pt(5).Length = 2 Then
+                        textWriter.WriteElementString("TotalAmountBookOfAccounts", pt(5)(0).Text)
+                        textWriter.WriteElementString("TotalAmountComputedByAssesse", pt(5)(1).Text)
+                    End If
                     textWriter.WriteEndElement()
                 End If
             Next
@@ -225,9 +228,12 @@ Partial Public Class frm3CEB
     ''' document order, then its totals.
     ''' </summary>
     Private Sub LoadPoint(ByVal N As XmlNode)
-        Dim pt As Object = Array.Find(PointList(), Function(p) "Point" & p(0).Substring(1) = N.Name)
+        Dim pt As Object = Nothing, p As Object
         Dim C As XmlNode
         Dim r As Integer = 0
+        For Each p In PointList()
+            If pt Is Nothing And "Point" & p(0).Substring(1) = N.Name Then pt = p
+        Next
         If pt Is Nothing Then Exit Sub
         For Each C In N.ChildNodes
             Select Case C.Name
@@ -251,13 +257,18 @@ Partial Public Class frm3CEB
     Private Sub LoadRow(ByVal sheet As SheetView, ByVal arrNames() As String, ByVal N As XmlNode, ByVal r As Integer)
         Dim C As XmlNode
         Dim j As Integer
+        Dim s As String, strItem As String
         If r >= sheet.RowCount Then sheet.RowCount = r + 1
         For Each C In N.ChildNodes
             j = Array.IndexOf(arrNames, C.Name)
             If C.Name = "UniqueId" Then
                 LoadRow(sheet, arrNames, C, r)
             ElseIf j >= 0 And IsLetterColumn(C.Name) Then
-                sheet.Cells(r, j).Text = Array.Find(CType(sheet.Columns(j).CellType, ComboBoxCellType).Items, Function(s) s.StartsWith("(" & C.InnerText & ")"))
+                strItem = Nothing
+                For Each s In CType(sheet.Columns(j).CellType, ComboBoxCellType).Items
+                    If strItem Is Nothing And s.StartsWith("(" & C.InnerText & ")") Then strItem = s
+                Next
+                sheet.Cells(r, j).Text = strItem
             ElseIf j >= 0 Then
                 sheet.Cells(r, j).Text = C.InnerText
             End If
