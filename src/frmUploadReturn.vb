@@ -4,29 +4,6 @@
 ''' menu does with the assessee's.
 ''' </summary>
 Public Class frmUploadReturn
-    Inherits System.Windows.Forms.Form
-
-    Friend WithEvents txtUserID As System.Windows.Forms.TextBox
-    Friend WithEvents txtPassword As System.Windows.Forms.TextBox
-    Friend WithEvents txtDOB As System.Windows.Forms.TextBox
-    Friend WithEvents btnUpload As System.Windows.Forms.Button
-
-    Public Sub New()
-        Dim strCaptions() As String = {"User ID", "Password", "Date of Birth (dd/mm/yyyy)"}
-        Me.txtUserID = New System.Windows.Forms.TextBox
-        Me.txtPassword = New System.Windows.Forms.TextBox
-        Me.txtDOB = New System.Windows.Forms.TextBox
-        Me.btnUpload = New System.Windows.Forms.Button
-        Me.txtPassword.PasswordChar = "*"c
-        AddCaptionedBoxes(Me, strCaptions, New System.Windows.Forms.TextBox() {Me.txtUserID, Me.txtPassword, Me.txtDOB}, 160, 180)
-        Me.btnUpload.Location = New System.Drawing.Point(175, 105)
-        Me.btnUpload.Size = New System.Drawing.Size(100, 23)
-        Me.btnUpload.Text = "&Upload"
-        Me.Controls.Add(Me.btnUpload)
-        Me.ClientSize = New System.Drawing.Size(370, 140)
-        Me.Name = "frmUploadReturn"
-        Me.Text = "Upload Form (CA Login)"
-    End Sub
 
     Private Sub btnUpload_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnUpload.Click
         ' As the Add CA menu: a page without the Login form or a field leaves it unfilled.
