@@ -44,9 +44,9 @@ Public Class Form29BTests
     End Sub
 
     Private Shared Sub ClearRows()
-        ProgramFixture.Execute("TPAdmin", "DELETE FROM AuditorInfo WHERE AuditorName = 'Anil Rao'")
+        ProgramFixture.Execute("TPAdmin", "DELETE FROM AuditorInfo WHERE AuditorName = ?", "Anil Rao")
         For Each strTable In {"TaxCredit115JAACreditLapsed", "AOPCoTrustGenInfo", "BookProfitAdjustment"}
-            ProgramFixture.Execute("TPIT", "DELETE FROM " & strTable & " WHERE AssesseeNo = 1")
+            ProgramFixture.Execute("TPIT", "DELETE FROM " & strTable & " WHERE AssesseeNo = ?", 1)
         Next
     End Sub
 

@@ -49,7 +49,7 @@ Public Class Form3CEBTests
 
     Public Sub Dispose() Implements IDisposable.Dispose
         CloseProgram()
-        ProgramFixture.Execute("TPAdmin", "DELETE FROM AuditorInfo WHERE AuditorName = 'Arun Rao'")
+        ProgramFixture.Execute("TPAdmin", "DELETE FROM AuditorInfo WHERE AuditorName = ?", "Arun Rao")
         IO.File.Delete(strFile)
         IO.File.Delete(strSaved)
     End Sub
