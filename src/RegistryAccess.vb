@@ -52,10 +52,10 @@ Module RegistryAccess
 
         Dim appKey As RegistryKey = Nothing
         Try
-            ' Creating a key under LocalMachine usually needs administrator rights. Without them,
-            ' the exception is not caught here.
+            ' The key is opened read-only, so no administrator rights are needed. A missing key
+            ' gives Nothing, which the NullReferenceException handler turns into "".
             appKey = _
-                Registry.LocalMachine.CreateSubKey(KeyName)
+                Registry.LocalMachine.OpenSubKey(KeyName)
 
             Return appKey.GetValue(SubKeyEntry, "").ToString
 
