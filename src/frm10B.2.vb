@@ -18,7 +18,7 @@ Partial Public Class frm10B
         ' both keep whatever values they already hold.
         If My.Application.CommandLineArgs.Count > 0 Then
             strYear = My.Application.CommandLineArgs(0)
-            strAssesseeNo = My.Application.CommandLineArgs(1)
+            If My.Application.CommandLineArgs.Count > 1 Then strAssesseeNo = My.Application.CommandLineArgs(1)
             ClearDetails()
             LoadMasterData()
             LoadAuditorDetails()
