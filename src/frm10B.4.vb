@@ -257,7 +257,7 @@ Partial Public Class frm10B
                 Exit Sub
             End If
 
-            If XDoc.DocumentElement.ChildNodes(rec).ChildNodes(Level).ChildNodes.Count = 0 Then GoTo Line1
+            If XDoc.DocumentElement.ChildNodes(rec).ChildNodes.Count = 0 Then GoTo Line1
 
             If N.Name.StartsWith("ns2:") Or N.Name.StartsWith("ns3:") Then
                 ' Drops the four-character "ns2:" or "ns3:" prefix so both forms match the same
