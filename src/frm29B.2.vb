@@ -28,6 +28,11 @@ Partial Public Class frm29B
             ObjXmlWrite = New XmlTextWriter(dlgFileDialog.FileName, New UTF8Encoding(False))
 
         End If
+        ' A writer that cannot be made (a missing folder, a locked file) ends the export here.
+        If Err.Number <> 0 Then
+            MsgBox("XML File could not be generated: " & Err.Description)
+            Exit Sub
+        End If
 
         ObjXmlWrite.Formatting = Formatting.Indented
         'Write Editable Fields in XML
@@ -104,9 +109,10 @@ Partial Public Class frm29B
         ObjXmlWrite.WriteElementString("Address", txtCAaddr.Text)
         ObjXmlWrite.WriteElementString("MembershipNo", txtmembership.Text)
         ObjXmlWrite.WriteElementString("Place", txtPlace.Text)
-        ' txtdate is filled as dd/MM/yyyy by LoadMasterData. CDate parses it with the current
-        ' culture before it is rewritten as yyyy-MM-dd.
-        ObjXmlWrite.WriteElementString("Date", Format(CDate(txtdate.Text), "yyyy-MM-dd"))
+        ' txtdate is filled as dd/MM/yyyy by LoadMasterData, with the culture's date separator as
+        ' its mask shows it. It is parsed with that exact format before it is rewritten as
+        ' yyyy-MM-dd.
+        ObjXmlWrite.WriteElementString("Date", Format(Date.ParseExact(txtdate.Text, "dd/MM/yyyy", System.Globalization.CultureInfo.CurrentCulture), "yyyy-MM-dd"))
         ObjXmlWrite.WriteElementString("FirmRegNum", txtFirmRegNo.Text)
 
         ObjXmlWrite.WriteEndElement()
@@ -275,7 +281,7 @@ Partial Public Class frm29B
             End If
             txtAddress.Text = strDataInfo
 
-            ' This format must stay parseable by the CDate call used during export.
+            ' This format must stay parseable by the date parse used during export.
             txtdate.Text = Format(Date.Now, "dd/MM/yyyy")
         End If
 
