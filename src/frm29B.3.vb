@@ -92,9 +92,9 @@ Partial Public Class frm29B
         ' Text shorter than 10 characters leaves cboI as it was. The copy above still runs on
         ' every keystroke.
         If txtPAN.TextLength < 10 Then Exit Sub
-        ' Index 4 is the fifth character. "P" there selects "I", and any other letter selects
+        ' Index 3 is the fourth character. "P" there selects "I", and any other letter selects
         ' "We".
-        If txtPAN.Text.Substring(4, 1).ToString = "P" Then cboI.Text = "I" Else cboI.Text = "We"
+        If txtPAN.Text.Substring(3, 1).ToString = "P" Then cboI.Text = "I" Else cboI.Text = "We"
     End Sub
 
     Private Sub txtAY_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtAY.TextChanged
@@ -136,6 +136,7 @@ Partial Public Class frm29B
 
     Private Sub btnPointNo6_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnPointNo6.Click
         ' The total is recomputed after removal so the deleted row's amount drops out.
+        If dgvPoint6.CurrentRow Is Nothing OrElse dgvPoint6.CurrentRow.IsNewRow Then Exit Sub
         dgvPoint6.Rows.RemoveAt(dgvPoint6.CurrentRow.Index)
         txtPointNo6.Text = 0
         For i As Integer = 0 To dgvPoint6.Rows.Count - 1
@@ -143,6 +144,7 @@ Partial Public Class frm29B
         Next
     End Sub
     Private Sub btnPointNo7_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnPointNo7.Click
+        If dgvPoint7.CurrentRow Is Nothing OrElse dgvPoint7.CurrentRow.IsNewRow Then Exit Sub
         dgvPoint7.Rows.RemoveAt(dgvPoint7.CurrentRow.Index)
         txtPointNo7.Text = 0
         For i As Integer = 0 To dgvPoint7.Rows.Count - 1

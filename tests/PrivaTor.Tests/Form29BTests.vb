@@ -62,7 +62,7 @@ Public Class Form29BTests
     Public Sub Load_ShowsTheAuditors_TheAssessee_IWeFromThePAN_OneGridRowPerRecord_AndTheSavedFile()
         Assert.Equal({"Meena Shah", "Anil Rao"}, {frm.CboCAName.GetItemText(frm.CboCAName.Items(0)), frm.CboCAName.GetItemText(frm.CboCAName.Items(1))})
         Assert.Equal("Ravi Traders AY-2014-15", frm.lblName.Text)
-        Assert.Equal("We", frm.cboI.Text)
+        Assert.Equal("I", frm.cboI.Text)
         Assert.Equal({"a-Income tax=20000", "e-Divident=5000", "="}, {Row(frm.dgvPoint6, 0), Row(frm.dgvPoint6, 1), Row(frm.dgvPoint6, 2)})
         Assert.Equal({"iii-Loss b/f or Unabsorbed depriciation=10000", "vii-Profit of sick industrial company=3000", "="},
                      {Row(frm.dgvPoint7, 0), Row(frm.dgvPoint7, 1), Row(frm.dgvPoint7, 2)})
@@ -96,19 +96,19 @@ Public Class Form29BTests
     End Sub
 
     <Fact>
-    Public Sub IWe_AndThePANsFifthLetter_SetTheWording_AndNameAddressAndAYAreCopiedToTheAnnexure()
+    Public Sub IWe_AndThePANsFourthLetter_SetTheWording_AndNameAddressAndAYAreCopiedToTheAnnexure()
         frm.cboI.Text = "I"
         Assert.Equal({"I", "My", "My", "Me"}, Wording())
         frm.txtPAN.Text = "AAACC1234C"
         Assert.Equal("We", frm.cboI.Text)
         Assert.Equal({"We", "Our", "Our", "Us"}, Wording())
-        frm.txtPAN.Text = "AAACP1234C"
+        frm.txtPAN.Text = "AAAPC1234C"
         Assert.Equal({"I", "I"}, {frm.cboI.Text, frm.txtI.Text})
         frm.cboI.Text = "Select"
         Assert.Equal({"", "", "", ""}, Wording())
         frm.txtName.Text = "Asha Mills"
         frm.txtAddress.Text = "1 Ring Road"
-        Assert.Equal({"Asha Mills", "1 Ring Road", "AAACP1234C", "2014-15"}, {frm.txtName1.Text, frm.txtAddress1.Text, frm.txtPAN1.Text, frm.txtAY1.Text})
+        Assert.Equal({"Asha Mills", "1 Ring Road", "AAAPC1234C", "2014-15"}, {frm.txtName1.Text, frm.txtAddress1.Text, frm.txtPAN1.Text, frm.txtAY1.Text})
     End Sub
 
     <Fact>
