@@ -101,7 +101,7 @@ Partial Public Class frm29B
         dgvPoint7.Rows.Add(5)
         ' The arguments are the year and then the assessee number. Both must be present, because
         ' Item(1) throws if only one is passed.
-        If My.Application.CommandLineArgs.Count > 0 Then
+        If My.Application.CommandLineArgs.Count > 1 Then
             strYear = My.Application.CommandLineArgs.Item(0)
             strAssesseeNo = My.Application.CommandLineArgs.Item(1)
             LoadAuditorDetails()
@@ -349,10 +349,10 @@ Partial Public Class frm29B
     End Sub
 
     Private Sub btnSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSave.Click
-        ' The flag is set before the file is written. If GenerateXMLFile throws, the message below
-        ' is not shown.
+        ' GenerateXMLFile clears the flag once the file is written. A file that could not be made
+        ' leaves it set, and then no message is shown.
         blnSave = True
         GenerateXMLFile()
-        MsgBox("Data Saved", MsgBoxStyle.Information)
+        If blnSave Then blnSave = False Else MsgBox("Data Saved", MsgBoxStyle.Information)
     End Sub
 End Class
