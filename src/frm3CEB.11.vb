@@ -10,6 +10,10 @@ Partial Public Class frm3CEB
 
         ' A fresh report is built for every preview because showLabels only ever clears
         ' suppression. A reused report would keep labels switched on by an earlier preview.
+        If cr3CEB IsNot Nothing Then
+            cr3CEB.Close()
+            cr3CEB.Dispose()
+        End If
         cr3CEB = Nothing
         cr3CEB = New Form3CEB
         putData()

@@ -49,6 +49,13 @@ Namespace CrystalDecisions.CrystalReports.Engine
             Console.WriteLine("Printed to " & fileName)
         End Sub
 
+        ''' <summary>Closes the report; the stand-in holds no engine job or temp file to release.</summary>
+        Public Sub Close()
+        End Sub
+
+        Public Sub Dispose()
+        End Sub
+
         ''' <summary>The text of the unsuppressed objects in layout order, one line each; empty ones take no line.</summary>
         Friend Function ReportText() As String
             Dim sb As New StringBuilder
