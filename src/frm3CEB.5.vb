@@ -48,9 +48,10 @@ Partial Public Class frm3CEB
                             MainSector.Items = New String() {"Cable T.V.productions", "Film distribution", "Film laboratories", "Motion Picture Producers", "Television Channels", "Others"}
                             StrItemCode = "09"
                         ' An unknown or empty sector leaves a single blank sub-sector choice and
-                        ' does not assign StrItemCode.
+                        ' an empty StrItemCode.
                         Case Else
                             MainSector.Items = New String() {""}
+                            StrItemCode = ""
                     End Select
                     ' Replaces the sub-sector dropdown for this row only. Other rows keep the list
                     ' built for their own sector.
