@@ -245,9 +245,9 @@ Partial Public Class frm3CEB
         iYear = CInt(Microsoft.VisualBasic.Right(strYear, 2)) + 1
         ' With strYear "2013" this builds the relative path "AuditReport2013-14\Form3CEB.xsd".
         sString = "AuditReport" & strYear & "-" & iYear.ToString & "\Form3CEB.xsd"
-        ' The schema path is added to the command line as the validator's only argument, without
-        ' quotes.
-        Shell(Application.StartupPath & "\GalreRen XML Validator.exe " & sString, AppWinStyle.MaximizedFocus)
+        ' The program's path is quoted, as it may hold spaces. The schema path is added to the
+        ' command line, without quotes, as the validator's only argument.
+        Shell("""" & Application.StartupPath & "\GalreRen XML Validator.exe"" " & sString, AppWinStyle.MaximizedFocus)
     End Sub
 
     ''' <summary>
@@ -281,13 +281,19 @@ Partial Public Class frm3CEB
             ' twice.
             txtPartC23A1.Text = ""
             txtPartC23A2.Text = ""
-            ' Only rows up to the last non-empty row are summed. Blank rows in between add 0.
-            For iRow As Integer = 0 To sprPartC23A_Sheet1.NonEmptyRowCount - 1
+            ' Only rows up to the last non-empty row or the edited row are summed. Blank rows in
+            ' between add 0.
+            For iRow As Integer = 0 To Math.Max(sprPartC23A_Sheet1.NonEmptyRowCount - 1, e.Row)
+                Dim sAmt3 As String = sprPartC23A_Sheet1.Cells(iRow, 3).Text
+                Dim sAmt4 As String = sprPartC23A_Sheet1.Cells(iRow, 4).Text
+                If iRow = e.Row AndAlso e.EditingControl IsNot Nothing Then
+                    If e.Column = 3 Then sAmt3 = e.EditingControl.Text Else sAmt4 = e.EditingControl.Text
+                End If
                 ' Val reads only the leading number in the text, so "12abc" counts as 12 and a
                 ' non-numeric cell counts as 0. The running sum is written back as text after each
                 ' row, so the next row's Val reads it again.
-                txtPartC23A1.Text = Val(txtPartC23A1.Text) + Val(sprPartC23A_Sheet1.Cells(iRow, 3).Text)
-                txtPartC23A2.Text = Val(txtPartC23A2.Text) + Val(sprPartC23A_Sheet1.Cells(iRow, 4).Text)
+                txtPartC23A1.Text = Val(txtPartC23A1.Text) + Val(sAmt3)
+                txtPartC23A2.Text = Val(txtPartC23A2.Text) + Val(sAmt4)
             Next
         End If
     End Sub

@@ -275,13 +275,12 @@ Namespace FarPoint.Win.Spread
             If Not (Char.IsControl(e.KeyChar) OrElse Char.IsDigit(e.KeyChar) OrElse e.KeyChar = "."c OrElse e.KeyChar = "-"c) Then e.Handled = True
         End Sub
 
-        ''' <summary>While the user types, the cell takes the editor's text and EditChange is raised.</summary>
+        ''' <summary>While the user types, EditChange is raised; the cell takes the editor's text when the edit ends.</summary>
         Private Sub EditBox_TextChanged(ByVal sender As Object, ByVal e As EventArgs) Handles _editBox.TextChanged
             Dim cur = _grid.CurrentCell
             If _syncing OrElse cur Is Nothing OrElse Not _grid.IsCurrentCellInEditMode OrElse _editBox.Text = _editText Then Return
             _editText = _editBox.Text
-            _sheet.Cells(cur.RowIndex, cur.ColumnIndex).Text = _editText
-            RaiseEvent EditChange(Me, New EditorNotifyEventArgs(cur.RowIndex, cur.ColumnIndex))
+            RaiseEvent EditChange(Me, New EditorNotifyEventArgs(cur.RowIndex, cur.ColumnIndex, _editBox))
         End Sub
 
         ''' <summary>When a list cell's list closes, the cell takes the chosen item and ComboCloseUp is raised.</summary>

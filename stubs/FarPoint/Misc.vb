@@ -165,8 +165,12 @@ Namespace FarPoint.Win.Spread
 
     Public Class EditorNotifyEventArgs
         Inherits CellEventArgs
-        Public Sub New(ByVal row As Integer, ByVal column As Integer)
+        ''' <summary>The cell's editor, whose text is not yet the cell's while the edit goes on.</summary>
+        Public ReadOnly Property EditingControl As Control
+
+        Public Sub New(ByVal row As Integer, ByVal column As Integer, Optional ByVal editingControl As Control = Nothing)
             MyBase.New(row, column)
+            Me.EditingControl = editingControl
         End Sub
     End Class
 
