@@ -65,10 +65,10 @@ Partial Public Class frm6B
     End Sub
 
     Private Sub ImportXML(ByVal FileName As String)
-        ' Any runtime error, such as a missing file, bad XML or a date CDate cannot parse, resumes
-        ' at the next statement here. An error inside a called loader ends that loader, so the
-        ' rest of that section is skipped and the next top-level node is processed.
-        On Error Resume Next
+        ' Any runtime error, such as a missing file, bad XML or a date CDate cannot parse, stops
+        ' the import, including one raised inside a called loader, and is reported to the user.
+        ' Fields filled before the error keep their values.
+        On Error GoTo ImportFailed
         Dim docs As New XmlDocument()
         ' External DTDs and entities named in the file are not fetched while loading.
         docs.XmlResolver = Nothing
@@ -105,6 +105,9 @@ Partial Public Class frm6B
             End Select
 NextnodeAfillingdata:
         Next
+        Exit Sub
+ImportFailed:
+        MessageBox.Show("The file could not be imported: " & Err.Description)
     End Sub
     Public Sub LoadDeclaration(ByRef document As XmlDocument, ByRef root As XmlNode)
         Dim i As Integer
