@@ -277,7 +277,7 @@ Partial Public Class frm6B
                 SetCrText(cr6B, "txtnmeofprty" & (i + 1).ToString, spr14ii_Sheet1.Cells(i, 0).Text)
                 SetCrText(cr6B, "txtPAN" & (i + 1).ToString, spr14ii_Sheet1.Cells(i, 1).Text)
                 SetCrText(cr6B, "txtdsectonundrwhchamtdedctble" & (i + 1).ToString, spr14ii_Sheet1.Cells(i, 2).Text)
-                SetCrText(cr6B, "txtamtofshrtdeductn " & (i + 1).ToString, spr14ii_Sheet1.Cells(i, 3).Text)
+                SetCrText(cr6B, "txtamtofshrtdeductn" & (i + 1).ToString, spr14ii_Sheet1.Cells(i, 3).Text)
             Next
         End If
 
