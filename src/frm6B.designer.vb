@@ -490,7 +490,7 @@ Partial Class frm6B
         Me.spr9a_Sheet1.Columns.Get(1).Label = "Date of payment"
         Me.spr9a_Sheet1.Columns.Get(1).Width = 181.0!
         NumberCellType16.DecimalPlaces = 0
-        NumberCellType16.MaximumValue = 10000000.0R
+        NumberCellType16.MaximumValue = 99999999999999.0R
         NumberCellType16.MinimumValue = -10000000.0R
         Me.spr9a_Sheet1.Columns.Get(2).CellType = NumberCellType16
         Me.spr9a_Sheet1.Columns.Get(2).Label = "Amount"
