@@ -110,6 +110,7 @@ Public Class frmMainForm
     End Sub
 
     Private Sub mnuFile_DropDownClosed(ByVal sender As Object, ByVal e As System.EventArgs) Handles mnuFile.DropDownClosed
+        blnFileMenuClick = False
         mnuFile.ForeColor = Color.White
 
     End Sub
