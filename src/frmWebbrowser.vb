@@ -40,12 +40,14 @@ Public Class frmWebbrowser
                 End If
             Next link
 
-            ' If the current page has no form with this name, inputforms is Nothing and the next
-            ' line throws.
+            ' If the current page has no form with this name, inputforms is Nothing and the block
+            ' runs again on the next completed page.
             Dim inputforms As HtmlElement = WebBrowser1.Document.Forms("ViewMyRequestList")
 
-            inputforms.All("opt").SetAttribute("value", 3)
-            blnExit = True
+            If inputforms IsNot Nothing Then
+                inputforms.All("opt").SetAttribute("value", 3)
+                blnExit = True
+            End If
         End If
     End Sub
 
@@ -63,7 +65,8 @@ Public Class frmWebbrowser
             For Each table As HtmlElement In tables
 
                 For Each td2 As HtmlElement In table.All
-                    For Each td1 As HtmlElement In td2.All
+                    For Each td1 As HtmlElement In td2.Children
+                        If Not table.Equals(OwnerTable(td1)) Then Continue For
                         If Trim(td1.InnerText) = "" Then Continue For
 
                         If td1.InnerText = Nothing Then Continue For
@@ -93,7 +96,16 @@ test1:
 
                 Next td2
             Next table
+            frmUploadedReturnLIst.sprReturnDetails_Sheet1.RowCount = rownno
         End If
 
     End Sub
+
+    Private Function OwnerTable(ByVal el As HtmlElement) As HtmlElement
+        Dim p As HtmlElement = el.Parent
+        Do While p IsNot Nothing AndAlso String.Compare(p.TagName, "TABLE", True) <> 0
+            p = p.Parent
+        Loop
+        Return p
+    End Function
 End Class
