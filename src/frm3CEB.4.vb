@@ -14,7 +14,7 @@ Partial Public Class frm3CEB
         Me.WindowState = FormWindowState.Maximized
         cbo1.SelectedIndex = 0
         ' Argument 0 is the assessment year and argument 1 is the client number.
-        If My.Application.CommandLineArgs.Count > 0 Then
+        If My.Application.CommandLineArgs.Count > 1 Then
             strYear = My.Application.CommandLineArgs.Item(0)
             strAssesseeNo = My.Application.CommandLineArgs.Item(1)
             ClearDetails()
