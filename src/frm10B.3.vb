@@ -348,7 +348,7 @@ Partial Public Class frm10B
                     path = "AuditReport2013-14\Form10B.xsd"
                 End If
                 ' The schema path chosen above is passed to the validator as its argument.
-                Call Shell(Application.StartupPath & "\GalreRen XML Validator.exe " & path, AppWinStyle.MaximizedFocus)
+                Call Shell("""" & Application.StartupPath & "\GalreRen XML Validator.exe"" " & path, AppWinStyle.MaximizedFocus)
             End If
         End If
 

@@ -92,7 +92,7 @@ Partial Public Class frm10B
 
         ' Shell starts the validator and returns at once. It does not wait for the check to
         ' finish.
-        Shell(Application.StartupPath & "\GalreRen XML Validator.exe " & xsd, vbMaximizedFocus)
+        Shell("""" & Application.StartupPath & "\GalreRen XML Validator.exe"" " & xsd, vbMaximizedFocus)
     End Sub
 
     Private Sub btnSave_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSave.Click

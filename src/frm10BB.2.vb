@@ -395,7 +395,7 @@ Partial Class frm10BB
             sAppFilePath = "AuditReport2013-14\Form10BB.xsd"
         End If
         ' Shell starts the validator and returns at once without waiting for it to finish.
-        Shell(Application.StartupPath & "\GalreRen XML Validator.exe " & sAppFilePath, AppWinStyle.MaximizedFocus)
+        Shell("""" & Application.StartupPath & "\GalreRen XML Validator.exe"" " & sAppFilePath, AppWinStyle.MaximizedFocus)
 
     End Sub
 

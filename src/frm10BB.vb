@@ -716,7 +716,7 @@ Partial Public Class frm10BB
                 ' Shell returns without waiting, so this method ends while the validator is still
                 ' running. Only the schema's relative path is passed to it, not the name of the
                 ' XML file just written.
-                Shell(Application.StartupPath & "\GalreRen XML Validator.exe " & strXSDFile, AppWinStyle.MaximizedFocus)
+                Shell("""" & Application.StartupPath & "\GalreRen XML Validator.exe"" " & strXSDFile, AppWinStyle.MaximizedFocus)
             End If
         End If
         ' The flag is reset on every completed run, so the next call prompts for a file unless

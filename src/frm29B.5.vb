@@ -27,11 +27,11 @@ Partial Public Class frm29B
     Private Sub btnCheckWithValidator_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCheckWithValidator.Click
         ' Any year other than 2014 or 2012 opens the 2013-14 schema.
         If strYear = "2014" Then
-            Shell(Application.StartupPath & "\GalreRen XML Validator.exe AuditReport2014-15\Form29B.xsd", AppWinStyle.MaximizedFocus)
+            Shell("""" & Application.StartupPath & "\GalreRen XML Validator.exe"" AuditReport2014-15\Form29B.xsd", AppWinStyle.MaximizedFocus)
         ElseIf strYear = "2012" Then
-            Shell(Application.StartupPath & "\GalreRen XML Validator.exe AuditReport2012-13\Form29B.xsd", AppWinStyle.MaximizedFocus)
+            Shell("""" & Application.StartupPath & "\GalreRen XML Validator.exe"" AuditReport2012-13\Form29B.xsd", AppWinStyle.MaximizedFocus)
         Else
-            Shell(Application.StartupPath & "\GalreRen XML Validator.exe AuditReport2013-14\Form29B.xsd", AppWinStyle.MaximizedFocus)
+            Shell("""" & Application.StartupPath & "\GalreRen XML Validator.exe"" AuditReport2013-14\Form29B.xsd", AppWinStyle.MaximizedFocus)
         End If
 
     End Sub
