@@ -184,6 +184,10 @@ Partial Public Class frm10B
         ' A new report each time drops slot values from an earlier run. Rows are only ever
         ' written, never blanked, so a reused report would keep old rows that have since been
         ' removed.
+        If cr10B IsNot Nothing Then
+            cr10B.Close()
+            cr10B.Dispose()
+        End If
         cr10B = Nothing
         cr10B = New Form10B
 
