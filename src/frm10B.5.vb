@@ -100,7 +100,7 @@ Partial Public Class frm10B
         If txtPAN.Text <> "" Then
             blnSave = True
             GenerateXMLFile()
-            MsgBox("Data Saved", MsgBoxStyle.Information)
+            If blnSave Then blnSave = False Else MsgBox("Data Saved", MsgBoxStyle.Information)
         Else
             MsgBox("To save the Details, PAN on Assessee Index and on Form 10B should be same.", MsgBoxStyle.Information)
         End If

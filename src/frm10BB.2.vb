@@ -370,8 +370,9 @@ Partial Class frm10BB
         If txtPAN.Text <> "" And strPAN = txtPAN.Text Then
             blnSave = True
             GenerateXMLFile()
-            ' This message is reached only if GenerateXMLFile returns without throwing.
-            MsgBox("Data Saved", MsgBoxStyle.Information)
+            ' GenerateXMLFile clears the flag once the file is written. A file that could not be
+            ' made leaves it set, and then no message is shown.
+            If blnSave Then blnSave = False Else MsgBox("Data Saved", MsgBoxStyle.Information)
         Else
             MsgBox("To save the Details, PAN on Assessee Index and on Form 10BB should be same.", MsgBoxStyle.Information)
         End If

@@ -446,6 +446,11 @@ Partial Public Class frm10BB
             End If
             xmlFile = New System.Xml.XmlTextWriter(objSaveFileDialog.FileName, System.Text.Encoding.UTF8)
         End If
+        ' A writer that cannot be made (a missing folder, a locked file) ends the export here.
+        If Err.Number <> 0 Then
+            MsgBox("XML File could not be generated: " & Err.Description)
+            Exit Sub
+        End If
         xmlFile.Formatting = System.Xml.Formatting.Indented
 
 

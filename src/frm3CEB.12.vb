@@ -24,6 +24,11 @@ Partial Public Class frm3CEB
             If file.ShowDialog = DialogResult.Cancel Then Exit Sub
             textWriter = New XmlTextWriter(file.FileName, New UTF8Encoding(False))
         End If
+        ' A writer that cannot be made (a missing folder, a locked file) ends the export here.
+        If Err.Number <> 0 Then
+            MsgBox("XML File could not be generated: " & Err.Description)
+            Exit Sub
+        End If
 
         textWriter.Formatting = Formatting.Indented
         textWriter.WriteStartDocument()

@@ -125,9 +125,11 @@ Partial Public Class frm3CEB
             MessageBox.Show("PAN is mandatory")
             Exit Sub
         End If
+        ' GenerateXMLFile clears the flag once the file is written. A file that could not be made
+        ' leaves it set, and then no message is shown.
         blnSave = True
         GenerateXMLFile()
-        MsgBox("Data Saved", MsgBoxStyle.Information)
+        If blnSave Then blnSave = False Else MsgBox("Data Saved", MsgBoxStyle.Information)
 
         Exit Sub
     End Sub

@@ -32,6 +32,12 @@ Partial Public Class frm6B
                 writer = New XmlTextWriter(SFD.FileName, New UTF8Encoding(False))
             End If
         End If
+        ' A writer that cannot be made (a missing folder, a locked file) ends the export here.
+        If Err.Number <> 0 Then
+            MsgBox("XML File could not be generated: " & Err.Description)
+            blnSave = False
+            Exit Sub
+        End If
 
 
         writer.Formatting = Formatting.Indented
