@@ -14,8 +14,8 @@ Partial Public Class frm10B
 
     Private Sub GenerateXMLFile()
 
-        ' Any failing statement is skipped and the next one runs. A date box that CDate cannot
-        ' parse drops only that one element, and the success message still appears.
+        ' Any failing statement is skipped and the next one runs. A date box that cannot be parsed
+        ' drops only that one element, and the success message still appears.
         On Error Resume Next
 
         Dim file As New SaveFileDialog
@@ -88,16 +88,16 @@ Partial Public Class frm10B
         Writer.WriteElementString("IWe1", cboI.SelectedIndex)
         Writer.WriteElementString("TrustName", txtName.Text)
         Writer.WriteElementString("TrustPAN", txtPAN.Text)
-        Writer.WriteElementString("BSPLDate", Format(CDate(txt1.Text), "yyyy-MM-dd"))
+        Writer.WriteElementString("BSPLDate", Format(Date.ParseExact(txt1.Text, "dd/MM/yyyy", System.Globalization.CultureInfo.CurrentCulture), "yyyy-MM-dd"))
         Writer.WriteElementString("TrustInstType", cbo2.SelectedIndex)
         ' Comments is left out entirely when empty rather than written as an empty element.
         If txtComments.Text <> "" Then
             Writer.WriteElementString("Comments", txtComments.Text)
         End If
-        Writer.WriteElementString("BSDate", Format(CDate(txt2.Text), "yyyy-MM-dd"))
-        Writer.WriteElementString("PLACDate", Format(CDate(txt3.Text), "yyyy-MM-dd"))
+        Writer.WriteElementString("BSDate", Format(Date.ParseExact(txt2.Text, "dd/MM/yyyy", System.Globalization.CultureInfo.CurrentCulture), "yyyy-MM-dd"))
+        Writer.WriteElementString("PLACDate", Format(Date.ParseExact(txt3.Text, "dd/MM/yyyy", System.Globalization.CultureInfo.CurrentCulture), "yyyy-MM-dd"))
         Writer.WriteElementString("PlaceofSign", txtPlace.Text)
-        Writer.WriteElementString("DateOfSign", Format(CDate(txtdate.Text), "yyyy-MM-dd"))
+        Writer.WriteElementString("DateOfSign", Format(Date.ParseExact(txtdate.Text, "dd/MM/yyyy", System.Globalization.CultureInfo.CurrentCulture), "yyyy-MM-dd"))
         Writer.WriteElementString("Name", CboCAName.Text)
         Writer.WriteElementString("MembershipNo", txtmembership.Text)
         Writer.WriteElementString("Address", txtCAaddr.Text)
@@ -322,7 +322,7 @@ Partial Public Class frm10B
         ' Written after the loop so the signing place and date follow every InvstmtHeld element
         ' inside Part3.
         Writer.WriteElementString("PlaceofSign", txtPart3Palce.Text)
-        Writer.WriteElementString("DateofSign", Format(CDate(txtPart3Date.Text), "yyyy-MM-dd"))
+        Writer.WriteElementString("DateofSign", Format(Date.ParseExact(txtPart3Date.Text, "dd/MM/yyyy", System.Globalization.CultureInfo.CurrentCulture), "yyyy-MM-dd"))
         Writer.WriteEndElement()
 
 

@@ -108,7 +108,7 @@ Partial Public Class frm10BB
         End If
 
         ' Only this exact text counts as blank, so a partly typed date passes here and can fail
-        ' later at CDate.
+        ' later when it is parsed.
         If txt12.Text = "  /  /" Then
             sprError_Sheet1.Cells(cnt, 0).Text = "Please select the date as on which the B/S and P&L A/c has been prepared."
             blnErrorFound = True
@@ -425,7 +425,7 @@ Partial Public Class frm10BB
     Private Sub GenerateXMLFile()
 
         ' Any statement that throws is skipped and writing carries on. For example, a blank or
-        ' unparsable date box makes CDate fail, and that element is simply left out, so the file
+        ' unparsable date box fails to parse, and that element is simply left out, so the file
         ' can be incomplete with no error shown.
         On Error Resume Next
         Dim objSaveFileDialog As New SaveFileDialog
@@ -490,9 +490,9 @@ Partial Public Class frm10BB
         ' The selected index itself is exported, so the item order of cbo11 fixes the codes in
         ' Point1, Point2 and Point3.
         xmlFile.WriteElementString("IWe1", cbo11.SelectedIndex)
-        ' CDate parses with the current culture. For example, with day-first dates "31/03/2014"
-        ' becomes "2014-03-31".
-        xmlFile.WriteElementString("AcctPrepr", Format(CDate(txt12.Text), "yyyy-MM-dd"))
+        ' The date is read as dd/MM/yyyy, the date boxes' mask, with the culture's separator. For
+        ' example, "31/03/2014" becomes "2014-03-31".
+        xmlFile.WriteElementString("AcctPrepr", Format(Date.ParseExact(txt12.Text, "dd/MM/yyyy", System.Globalization.CultureInfo.CurrentCulture), "yyyy-MM-dd"))
         xmlFile.WriteElementString("TrustName", txtName.Text)
         xmlFile.WriteElementString("TrustPAN", txtPAN.Text)
         xmlFile.WriteEndElement()
@@ -508,9 +508,9 @@ Partial Public Class frm10BB
 
         xmlFile.WriteStartElement("Point3")
         xmlFile.WriteElementString("IWe1", cbo11.SelectedIndex)
-        xmlFile.WriteElementString("AcctPrep", Format(CDate(txt3c1Date.Text), "yyyy-MM-dd"))
+        xmlFile.WriteElementString("AcctPrep", Format(Date.ParseExact(txt3c1Date.Text, "dd/MM/yyyy", System.Globalization.CultureInfo.CurrentCulture), "yyyy-MM-dd"))
         xmlFile.WriteElementString("placeofSign", txtPlace.Text)
-        xmlFile.WriteElementString("dateofSign", Format(CDate(txtdate.Text), "yyyy-MM-dd"))
+        xmlFile.WriteElementString("dateofSign", Format(Date.ParseExact(txtdate.Text, "dd/MM/yyyy", System.Globalization.CultureInfo.CurrentCulture), "yyyy-MM-dd"))
         xmlFile.WriteElementString("MemberShpNo", txtmembership.Text)
         xmlFile.WriteElementString("CAAddress", txtCAaddr.Text)
         If txtComments.Text <> "" Then xmlFile.WriteElementString("Comments", txtComments.Text)
@@ -689,7 +689,7 @@ Partial Public Class frm10BB
             xmlFile.WriteElementString("Anonymous", "N")
         End If
 
-        xmlFile.WriteElementString("dateofSign", Format(CDate(txtPartCDate.Text), "yyyy-MM-dd"))
+        xmlFile.WriteElementString("dateofSign", Format(Date.ParseExact(txtPartCDate.Text, "dd/MM/yyyy", System.Globalization.CultureInfo.CurrentCulture), "yyyy-MM-dd"))
         xmlFile.WriteElementString("placeofSign", txtPartCPlace.Text)
 
         ' These three calls close partC, Annexture and FORM10BB in that order. A missing or extra

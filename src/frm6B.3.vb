@@ -106,8 +106,8 @@ Partial Public Class frm6B
         writer.WriteStartElement("Point2")
 
         writer.WriteElementString("Comments", txtcomments.Text)
-        writer.WriteElementString("BalanceSheetYearEnding", Format(CDate(txtdate2.Text), "yyyy-MM-dd"))
-        writer.WriteElementString("AccYearEnding", Format(CDate(txtdate3.Text), "yyyy-MM-dd"))
+        writer.WriteElementString("BalanceSheetYearEnding", Format(Date.ParseExact(txtdate2.Text, "dd/MM/yyyy", System.Globalization.CultureInfo.CurrentCulture), "yyyy-MM-dd"))
+        writer.WriteElementString("AccYearEnding", Format(Date.ParseExact(txtdate3.Text, "dd/MM/yyyy", System.Globalization.CultureInfo.CurrentCulture), "yyyy-MM-dd"))
 
         writer.WriteEndElement()
         'end Point2-----------------------------------------------------
@@ -118,13 +118,13 @@ Partial Public Class frm6B
 
         writer.WriteElementString("AOName", txtofficer.Text)
         writer.WriteElementString("OrderNo", txtorderNo.Text)
-        writer.WriteElementString("OrderDate", Format(CDate(txtdate4.Text), "yyyy-MM-dd"))
+        writer.WriteElementString("OrderDate", Format(Date.ParseExact(txtdate4.Text, "dd/MM/yyyy", System.Globalization.CultureInfo.CurrentCulture), "yyyy-MM-dd"))
 
         writer.WriteEndElement()
         'end Point3-----------------------------------------------------
 
         writer.WriteElementString("Place", txtPlace.Text)
-        writer.WriteElementString("Date", Format(CDate(txtdate5.Text), "yyyy-MM-dd"))
+        writer.WriteElementString("Date", Format(Date.ParseExact(txtdate5.Text, "dd/MM/yyyy", System.Globalization.CultureInfo.CurrentCulture), "yyyy-MM-dd"))
         writer.WriteElementString("Name", txtCAName.Text)
         writer.WriteElementString("MemNo", txtMembership.Text)
         writer.WriteElementString("Address", txtOAddress.Text)
