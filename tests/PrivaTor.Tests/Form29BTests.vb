@@ -173,10 +173,25 @@ Public Class Form29BTests
         Raise(frm, "btnPointNo7_Click")
         Assert.Equal({"150", "300"}, {frm.txtPointNo6.Text, frm.txtPointNo7.Text})
         Assert.Equal({"50", "2"}, {frm.dgvPoint6(1, 1).Value, frm.dgvPoint6.Rows(1).HeaderCell.Value})
+        ' On the grid's empty new row, Delete removes nothing.
+        Dim intRows = frm.dgvPoint6.Rows.Count
+        frm.dgvPoint6.CurrentCell = frm.dgvPoint6(1, intRows - 1)
+        Raise(frm, "btnPointNo6_Click")
+        Assert.Equal(intRows, frm.dgvPoint6.Rows.Count)
     End Sub
 
     <Fact>
-    Public Sub Save_WritesTheSavedFile_AndSaysDataSaved()
+    Public Sub Save_WritesTheSavedFile_AndSaysDataSaved_ElseSaysItCouldNot()
+        ' A folder in the file's place: the file cannot be made.
+        IO.Directory.CreateDirectory(strSaved)
+        Try
+            Using d As New Dialogs
+                Raise(frm, "btnSave_Click")
+                Assert.StartsWith("XML File could not be generated: ", d.Messages.Single())
+            End Using
+        Finally
+            IO.Directory.Delete(strSaved)
+        End Try
         Using d As New Dialogs
             Raise(frm, "btnSave_Click")
             Assert.Equal({"Data Saved"}, d.Messages)

@@ -172,6 +172,9 @@ Public Class Form3CEBTests
                 Assert.Equal("350", Ctl(pt(3)(k)).Text)
             Next
         Next
+        ' While a 23A amount is typed, its total counts the editor's text, not yet the cell's.
+        Raise(frm, "sprPartC23A_EditChange", New EditorNotifyEventArgs(2, 3, New TextBox With {.Text = "400"}))
+        Assert.Equal("500", frm.txtPartC23A1.Text)
     End Sub
 
     <Fact>
@@ -345,6 +348,17 @@ Public Class Form3CEBTests
         Next
         Return text.ToString()
     End Function
+
+    <Fact>
+    Public Sub Import_OfAFileThatCannotBeRead_SaysSoAndKeepsTheForm()
+        frm.txtPartAInternationalAgg.Text = "500000"
+        IO.File.WriteAllText(strFile, "<FORM3CEB><PartA>")
+        Using d As New Dialogs(DialogResult.OK, strFile)
+            Raise(frm, "btnImportXML_Click")
+            Assert.StartsWith("The selected file could not be read: ", d.Messages.Single())
+        End Using
+        Assert.Equal("500000", frm.txtPartAInternationalAgg.Text)
+    End Sub
 
     <Fact>
     Public Sub CheckWithValidator_StartsItWithTheYearsSchema()

@@ -312,6 +312,7 @@ Public Class Form6BTests
         Assert.True(Forms.frmRepPreview.Visible)
         Dim objects = PrivaTor.cr6B.ReportDefinition.ReportObjects
         Assert.Equal("Nashik", CType(objects.Item("txtBranch"), CrystalDecisions.CrystalReports.Engine.TextObject).Text)
+        Assert.Equal("300", CType(objects.Item("txtamtofshrtdeductn1"), CrystalDecisions.CrystalReports.Engine.TextObject).Text)
     End Sub
 
     <Fact>
