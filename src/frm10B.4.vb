@@ -227,6 +227,13 @@ Partial Public Class frm10B
         ObjDialog.Filter = "XML File (*.xml)|*.xml"
 
         If ObjDialog.ShowDialog() = Windows.Forms.DialogResult.Cancel Then Exit Sub
+        Err.Clear()
+        Dim checkDoc As New XmlDocument()
+        checkDoc.Load(ObjDialog.FileName)
+        If Err.Number <> 0 Then
+            MsgBox("The selected file could not be read: " & Err.Description, MsgBoxStyle.Critical)
+            Exit Sub
+        End If
 
         ' Clearing first keeps earlier entries from mixing with imported values. A cancelled
         ' dialog exits above, so the current data stays.
@@ -257,7 +264,7 @@ Partial Public Class frm10B
                 Exit Sub
             End If
 
-            If XDoc.DocumentElement.ChildNodes(rec).ChildNodes(Level).ChildNodes.Count = 0 Then GoTo Line1
+            If XDoc.DocumentElement.ChildNodes(rec).ChildNodes.Count = 0 Then GoTo Line1
 
             If N.Name.StartsWith("ns2:") Or N.Name.StartsWith("ns3:") Then
                 ' Drops the four-character "ns2:" or "ns3:" prefix so both forms match the same

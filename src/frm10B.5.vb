@@ -92,7 +92,7 @@ Partial Public Class frm10B
 
         ' Shell starts the validator and returns at once. It does not wait for the check to
         ' finish.
-        Shell(Application.StartupPath & "\GalreRen XML Validator.exe " & xsd, vbMaximizedFocus)
+        Shell("""" & Application.StartupPath & "\GalreRen XML Validator.exe"" " & xsd, vbMaximizedFocus)
     End Sub
 
     Private Sub btnSave_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSave.Click
@@ -100,7 +100,7 @@ Partial Public Class frm10B
         If txtPAN.Text <> "" Then
             blnSave = True
             GenerateXMLFile()
-            MsgBox("Data Saved", MsgBoxStyle.Information)
+            If blnSave Then blnSave = False Else MsgBox("Data Saved", MsgBoxStyle.Information)
         Else
             MsgBox("To save the Details, PAN on Assessee Index and on Form 10B should be same.", MsgBoxStyle.Information)
         End If

@@ -118,6 +118,10 @@ Partial Class frm10BB
 
         XDoc.XmlResolver = Nothing
         XDoc.Load(ObjDialog.FileName)
+        If Err.Number <> 0 Then
+            MsgBox("The selected file could not be read: " & Err.Description, MsgBoxStyle.Critical)
+            Exit Sub
+        End If
         For I = 0 To XDoc.DocumentElement.ChildNodes.Count - 1
             If XDoc.DocumentElement.ChildNodes(I).Name.StartsWith("ns2:") Or XDoc.DocumentElement.ChildNodes(I).Name.StartsWith("ns3:") Then
                 ChildNodeName = XDoc.DocumentElement.ChildNodes(I).Name.Substring(4, XDoc.DocumentElement.ChildNodes(I).Name.Length - 4)
@@ -370,8 +374,9 @@ Partial Class frm10BB
         If txtPAN.Text <> "" And strPAN = txtPAN.Text Then
             blnSave = True
             GenerateXMLFile()
-            ' This message is reached only if GenerateXMLFile returns without throwing.
-            MsgBox("Data Saved", MsgBoxStyle.Information)
+            ' GenerateXMLFile clears the flag once the file is written. A file that could not be
+            ' made leaves it set, and then no message is shown.
+            If blnSave Then blnSave = False Else MsgBox("Data Saved", MsgBoxStyle.Information)
         Else
             MsgBox("To save the Details, PAN on Assessee Index and on Form 10BB should be same.", MsgBoxStyle.Information)
         End If
@@ -395,7 +400,7 @@ Partial Class frm10BB
             sAppFilePath = "AuditReport2013-14\Form10BB.xsd"
         End If
         ' Shell starts the validator and returns at once without waiting for it to finish.
-        Shell(Application.StartupPath & "\GalreRen XML Validator.exe " & sAppFilePath, AppWinStyle.MaximizedFocus)
+        Shell("""" & Application.StartupPath & "\GalreRen XML Validator.exe"" " & sAppFilePath, AppWinStyle.MaximizedFocus)
 
     End Sub
 
@@ -450,6 +455,10 @@ Partial Class frm10BB
     Private Sub brnPreview_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles brnPreview.Click
         ' A new report object is made for every preview, so values set for an earlier preview do
         ' not carry over.
+        If PrivaTor.cr10BB IsNot Nothing Then
+            PrivaTor.cr10BB.Close()
+            PrivaTor.cr10BB.Dispose()
+        End If
         PrivaTor.cr10BB = Nothing
         PrivaTor.cr10BB = New Form10BB
         'Fill Data in Crystal Report

@@ -125,9 +125,11 @@ Partial Public Class frm3CEB
             MessageBox.Show("PAN is mandatory")
             Exit Sub
         End If
+        ' GenerateXMLFile clears the flag once the file is written. A file that could not be made
+        ' leaves it set, and then no message is shown.
         blnSave = True
         GenerateXMLFile()
-        MsgBox("Data Saved", MsgBoxStyle.Information)
+        If blnSave Then blnSave = False Else MsgBox("Data Saved", MsgBoxStyle.Information)
 
         Exit Sub
     End Sub
@@ -137,6 +139,13 @@ Partial Public Class frm3CEB
         openFile.DefaultExt = ".xml" 'Default file extension
         openFile.Filter = "XML File (*.xml)|*.xml" 'Filter files by extension
         If openFile.ShowDialog() = DialogResult.Cancel Then
+            Exit Sub
+        End If
+        Err.Clear()
+        Dim checkDoc As New XmlDocument()
+        checkDoc.Load(openFile.FileName)
+        If Err.Number <> 0 Then
+            MsgBox("The selected file could not be read: " & Err.Description, MsgBoxStyle.Critical)
             Exit Sub
         End If
         ' Clearing happens only after a file is chosen, so cancelling keeps the current data.
