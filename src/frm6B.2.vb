@@ -68,7 +68,7 @@ Partial Public Class frm6B
     ''' The report file is only created once a PAN is typed. Other missing fields do not block it,
     ''' because validate is not called here.
     ''' </summary>
-    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnGenerateXMl.Click
+    Private Sub btnGenerateXMl_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnGenerateXMl.Click
         ' Only an empty string is refused; a PAN of spaces passes.
         If txtPAN.Text = "" Then
             MessageBox.Show("PAN is mandatroy")

@@ -52,7 +52,7 @@ Partial Public Class frm6B
             txt15b.Enabled = False
         End If
     End Sub
-    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnImportXML.Click
+    Private Sub btnImportXML_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnImportXML.Click
         Dim importFile As New OpenFileDialog()
         importFile.DefaultExt = ".xml"
         importFile.Filter = "XML File (*.xml)|*.xml"
