@@ -264,7 +264,7 @@ Partial Public Class frm10B
     ''' Every real selection, including index 0, rewrites these labels with the chosen entity word.
     ''' A cleared selection leaves them as they are.
     ''' </summary>
-    Private Sub ComboBox2_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cbo2.SelectedIndexChanged
+    Private Sub cbo2_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cbo2.SelectedIndexChanged
         If cbo2.SelectedIndex = -1 Then
             Exit Sub
         Else
