@@ -94,7 +94,7 @@ Partial Public Class frm29B
         If txtPAN.TextLength < 10 Then Exit Sub
         ' Index 3 is the fourth character. "P" there selects "I", and any other letter selects
         ' "We".
-        If txtPAN.Text.Substring(3, 1).ToString = "P" Then cboI.Text = "I" Else cboI.Text = "We"
+        If txtPAN.Text.Substring(3, 1) = "P" Then cboI.Text = "I" Else cboI.Text = "We"
     End Sub
 
     Private Sub txtAY_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtAY.TextChanged

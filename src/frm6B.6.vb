@@ -356,7 +356,7 @@ Partial Public Class frm6B
                 ' Only a four-character entry is expanded. For example, "2013" becomes "2013-14":
                 ' Val gives 2013, adding 1 gives 2014, and Substring(2, 2) takes "14". Text
                 ' already in "2013-14" form is seven characters long and is left alone.
-                spr11b_Sheet1.Cells(e.Row, 3).Text = spr11b_Sheet1.Cells(e.Row, 3).Text & "-" & (Val(spr11b_Sheet1.Cells(e.Row, 3).Text) + 1).ToString.Substring(2, 2).ToString
+                spr11b_Sheet1.Cells(e.Row, 3).Text = spr11b_Sheet1.Cells(e.Row, 3).Text & "-" & (Val(spr11b_Sheet1.Cells(e.Row, 3).Text) + 1).ToString.Substring(2, 2)
             End If
         End If
     End Sub
