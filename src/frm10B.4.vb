@@ -247,7 +247,7 @@ Partial Public Class frm10B
         On Error Resume Next
 
         Dim XDoc As New XmlDocument, N As XmlNode
-        Dim rec As Integer, Level As Integer
+        Dim rec As Integer
         Dim TagName As String
 
         ' With no resolver, external DTDs and entities referenced by the file are not fetched
