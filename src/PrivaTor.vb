@@ -196,6 +196,24 @@ Module PrivaTor
     End Sub
 
 #End Region
+#Region "Procedure for checking a file before it is imported"
+
+    ''' <summary>
+    ''' Whether the file reads as XML. If it does not, the user is told so, and the form that asked
+    ''' keeps its data.
+    ''' </summary>
+    Public Function IsReadableXml(ByVal strFileName As String) As Boolean
+        Try
+            Dim checkDoc As New Xml.XmlDocument()
+            checkDoc.Load(strFileName)
+            Return True
+        Catch ex As Exception
+            MsgBox("The selected file could not be read: " & ex.Message, MsgBoxStyle.Critical)
+            Return False
+        End Try
+    End Function
+
+#End Region
 #Region "Procedure for populating Unit Codes"
 
     ''' <summary>

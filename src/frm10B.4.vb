@@ -227,13 +227,7 @@ Partial Public Class frm10B
         ObjDialog.Filter = "XML File (*.xml)|*.xml"
 
         If ObjDialog.ShowDialog() = Windows.Forms.DialogResult.Cancel Then Exit Sub
-        Err.Clear()
-        Dim checkDoc As New XmlDocument()
-        checkDoc.Load(ObjDialog.FileName)
-        If Err.Number <> 0 Then
-            MsgBox("The selected file could not be read: " & Err.Description, MsgBoxStyle.Critical)
-            Exit Sub
-        End If
+        If Not IsReadableXml(ObjDialog.FileName) Then Exit Sub
 
         ' Clearing first keeps earlier entries from mixing with imported values. A cancelled
         ' dialog exits above, so the current data stays.

@@ -191,14 +191,8 @@ Partial Public Class frm29B
 
         If opd.ShowDialog() = Windows.Forms.DialogResult.Cancel Then
             Exit Sub
-        End If
-        Err.Clear()
-        Dim checkDoc As New XmlDocument()
-        checkDoc.Load(opd.FileName)
-        If Err.Number <> 0 Then
-            MsgBox("The selected file could not be read: " & Err.Description, MsgBoxStyle.Critical)
-            Exit Sub
         Else
+            If Not IsReadableXml(opd.FileName) Then Exit Sub
             ' Clearing first stops values missing from the file from carrying over.
             ClearDetails()
             ImportXML(opd.FileName)

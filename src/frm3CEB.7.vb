@@ -141,13 +141,7 @@ Partial Public Class frm3CEB
         If openFile.ShowDialog() = DialogResult.Cancel Then
             Exit Sub
         End If
-        Err.Clear()
-        Dim checkDoc As New XmlDocument()
-        checkDoc.Load(openFile.FileName)
-        If Err.Number <> 0 Then
-            MsgBox("The selected file could not be read: " & Err.Description, MsgBoxStyle.Critical)
-            Exit Sub
-        End If
+        If Not IsReadableXml(openFile.FileName) Then Exit Sub
         ' Clearing happens only after a file is chosen, so cancelling keeps the current data.
         ClearDetails()
 
