@@ -116,12 +116,9 @@ Partial Class frm10BB
         ObjDialog.Filter = "XML File (*.xml)|*.xml"
         If ObjDialog.ShowDialog() = Windows.Forms.DialogResult.Cancel Then Exit Sub
 
+        If Not IsReadableXml(ObjDialog.FileName) Then Exit Sub
         XDoc.XmlResolver = Nothing
         XDoc.Load(ObjDialog.FileName)
-        If Err.Number <> 0 Then
-            MsgBox("The selected file could not be read: " & Err.Description, MsgBoxStyle.Critical)
-            Exit Sub
-        End If
         For I = 0 To XDoc.DocumentElement.ChildNodes.Count - 1
             If XDoc.DocumentElement.ChildNodes(I).Name.StartsWith("ns2:") Or XDoc.DocumentElement.ChildNodes(I).Name.StartsWith("ns3:") Then
                 ChildNodeName = XDoc.DocumentElement.ChildNodes(I).Name.Substring(4, XDoc.DocumentElement.ChildNodes(I).Name.Length - 4)
