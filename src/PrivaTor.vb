@@ -195,6 +195,13 @@ Module PrivaTor
         crText.Text = strTextToSet
     End Sub
 
+    ''' <summary>Closes a report that a new one replaces, so the engine releases it.</summary>
+    Public Sub CloseReport(ByVal crReport As CrystalDecisions.CrystalReports.Engine.ReportDocument)
+        If crReport Is Nothing Then Exit Sub
+        crReport.Close()
+        crReport.Dispose()
+    End Sub
+
 #End Region
 #Region "Procedure for checking a file before it is imported"
 

@@ -184,10 +184,7 @@ Partial Public Class frm10B
         ' A new report each time drops slot values from an earlier run. Rows are only ever
         ' written, never blanked, so a reused report would keep old rows that have since been
         ' removed.
-        If cr10B IsNot Nothing Then
-            cr10B.Close()
-            cr10B.Dispose()
-        End If
+        CloseReport(cr10B)
         cr10B = Nothing
         cr10B = New Form10B
 

@@ -452,10 +452,7 @@ Partial Class frm10BB
     Private Sub brnPreview_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles brnPreview.Click
         ' A new report object is made for every preview, so values set for an earlier preview do
         ' not carry over.
-        If PrivaTor.cr10BB IsNot Nothing Then
-            PrivaTor.cr10BB.Close()
-            PrivaTor.cr10BB.Dispose()
-        End If
+        CloseReport(PrivaTor.cr10BB)
         PrivaTor.cr10BB = Nothing
         PrivaTor.cr10BB = New Form10BB
         'Fill Data in Crystal Report

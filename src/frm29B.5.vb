@@ -39,10 +39,7 @@ Partial Public Class frm29B
     Private Sub btnPreview_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPreview.Click
         ' A new report instance is built for each preview so values from an earlier run do not
         ' carry over.
-        If cr29B IsNot Nothing Then
-            cr29B.Close()
-            cr29B.Dispose()
-        End If
+        CloseReport(cr29B)
         cr29B = Nothing
         cr29B = New Form29B
         Call Populate29B()

@@ -10,10 +10,7 @@ Partial Public Class frm3CEB
 
         ' A fresh report is built for every preview because showLabels only ever clears
         ' suppression. A reused report would keep labels switched on by an earlier preview.
-        If cr3CEB IsNot Nothing Then
-            cr3CEB.Close()
-            cr3CEB.Dispose()
-        End If
+        CloseReport(cr3CEB)
         cr3CEB = Nothing
         cr3CEB = New Form3CEB
         putData()

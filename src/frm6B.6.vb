@@ -377,10 +377,7 @@ Partial Public Class frm6B
     End Sub
 
     Private Sub btnPreview_Click(sender As Object, e As EventArgs) Handles btnPreview.Click
-        If cr6B IsNot Nothing Then
-            cr6B.Close()
-            cr6B.Dispose()
-        End If
+        CloseReport(cr6B)
         cr6B = Nothing
         ' A new report object is made for each preview, so data from an earlier preview is not
         ' carried over.
