@@ -25,11 +25,15 @@ Public Class ProgramFixture
         Execute("TPAdmin", "INSERT INTO AuditorInfo VALUES (?, ?, ?, ?)", "Meena Shah", "123456", "5 Camp, Pune", "112233W")
         SetCommandLine("2014", "1", "1")
         CreateConnection()
+        ' Mono's file dialogs open in the folder that the last one used, kept per user; one that is
+        ' gone sends them to the desktop, and a missing desktop folder stops them with a message.
+        GetType(Form).Assembly.GetType("System.Windows.Forms.MWFConfig").GetMethod("SetValue").Invoke(Nothing, {"FileDialog", "LastFolder", DataDir})
         ' The program starts its helpers and opens its template from Application.StartupPath, which
-        ' in a test is the test host's folder: they are linked there while the tests run.
+        ' in a test is the test host's folder: they are linked there while the tests run. A link
+        ' that a stopped run left may point at a checkout that is gone, so links are made anew.
         For Each strName In {"GalreRen XML Validator.exe", "GalreRenAuditDetails.exe", "GalreRen 3CB-3CD.xls"}
             Dim strLink = IO.Path.Combine(Application.StartupPath, strName)
-            If Not IO.File.Exists(strLink) Then
+            If Not IO.File.Exists(strLink) OrElse IO.File.GetAttributes(strLink).HasFlag(IO.FileAttributes.ReparsePoint) Then
                 Process.Start(New ProcessStartInfo("ln", "-sf """ & IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, strName) & """ """ & strLink & """") With {.UseShellExecute = False}).WaitForExit()
                 Links.Add(strLink)
             End If
