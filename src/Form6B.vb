@@ -133,6 +133,9 @@ Public Class Form6B
         AddTextObject("txtquntymanufcturedduringyear5")
         AddTextObject("txtshortaget5")
         AddTextObject("txtpercntgethereof5")
+        AddRows(6, 10, "txtitemnme", "txtunit", "txtopeningstock", "txtpurchseduringyear", "txtsalesduringyear", "txtclosingstock")
+        AddRows(11, 15, "txtitemnme", "txtunit", "txtopeningstock", "txtpurchseduringyear", "txtsalesduringyear", "txtclosingstock")
+        AddRows(6, 10, "txtquntymanufcturedduringyear", "txtshortaget", "txtpercntgethereof")
         AddTextObject("txtpermanenttype1")
         AddTextObject("txtamount1")
         AddTextObject("txtrmksany1")
@@ -168,6 +171,7 @@ Public Class Form6B
         AddTextObject("txtreltiontocmpny5")
         AddTextObject("txttypeofexpenditure5")
         AddTextObject("txtamtofexpenditure5")
+        AddRows(6, 10, "txtrmksany")
         AddTextObject("txtempofasseseeornot1")
         AddTextObject("txtexpndturerespctofassetsofcmpny1")
         AddTextObject("txtempofasseseeornot2")
@@ -178,6 +182,8 @@ Public Class Form6B
         AddTextObject("txtexpndturerespctofassetsofcmpny4")
         AddTextObject("txtempofasseseeornot5")
         AddTextObject("txtexpndturerespctofassetsofcmpny5")
+        AddRows(6, 10, "txtnmeofcmpny", "txtreltiontocmpny")
+        AddRows(11, 15, "txtrmksany")
         AddTextObject("txtparticularpymnt1")
         AddTextObject("txtdteofpymnt1")
         AddTextObject("txtparticularpymnt2")
@@ -188,6 +194,10 @@ Public Class Form6B
         AddTextObject("txtdteofpymnt4")
         AddTextObject("txtparticularpymnt5")
         AddTextObject("txtdteofpymnt5")
+        AddRows(6, 10, "txtamount")
+        AddRows(6, 10, "txtparticularpymnt", "txtdteofpymnt")
+        AddRows(11, 15, "txtamount")
+        AddRows(11, 15, "txtparticularpymnt")
         AddTextObject("txtamnt1")
         AddTextObject("txtamnt2")
         AddTextObject("txtamnt3")
@@ -203,6 +213,8 @@ Public Class Form6B
         AddTextObject("txtwhtercredtedtoprft&lossaccnt4")
         AddTextObject("txtprticlar5")
         AddTextObject("txtwhtercredtedtoprft&lossaccnt5")
+        AddRows(6, 10, "txtamnt")
+        AddRows(16, 20, "txtrmksany")
         AddTextObject("txttype1")
         AddTextObject("txttowhchyearsreltes1")
         AddTextObject("txttype2")
@@ -213,6 +225,9 @@ Public Class Form6B
         AddTextObject("txttowhchyearsreltes4")
         AddTextObject("txttype5")
         AddTextObject("txttowhchyearsreltes5")
+        AddRows(6, 10, "txtprticlar")
+        AddRows(11, 15, "txtamnt")
+        AddRows(16, 20, "txtparticularpymnt", "txtamnt")
         AddTextObject("txtnmeoflender1")
         AddTextObject("txtaddoflender1")
         AddTextObject("txtPANoflender1")
@@ -263,6 +278,7 @@ Public Class Form6B
         AddTextObject("txtnmeofbnk3")
         AddTextObject("txtnmeofbnk4")
         AddTextObject("txtnmeofbnk5")
+        AddRows(6, 10, "txtmaxamtstndngdurngyear", "txtdtalsofsecurty", "txtnme&addofgurantee")
         AddTextObject("txtnmeofprty1")
         AddTextObject("txtPAN1")
         AddTextObject("txtdsectonundrwhchamtdedctble1")
@@ -283,6 +299,7 @@ Public Class Form6B
         AddTextObject("txtPAN5")
         AddTextObject("txtdsectonundrwhchamtdedctble5")
         AddTextObject("txtamt5")
+        AddRows(6, 10, "txtnmeofprty", "txtPAN", "txtdsectonundrwhchamtdedctble")
         AddTextObject("txtamtofshrtdeductn1")
         AddTextObject("txtamtofshrtdeductn2")
         AddTextObject("txtamtofshrtdeductn3")
@@ -298,6 +315,8 @@ Public Class Form6B
         AddTextObject("txtactuldteofdeductn4")
         AddTextObject("txtduedteofdeductn5")
         AddTextObject("txtactuldteofdeductn5")
+        AddRows(11, 15, "txtnmeofprty", "txtPAN", "txtdsectonundrwhchamtdedctble")
+        AddRows(6, 10, "txtamt")
         AddTextObject("txtdteofdeductn1")
         AddTextObject("txtamtdeducted1")
         AddTextObject("txtreasonfrnopaymnt1")
@@ -313,6 +332,7 @@ Public Class Form6B
         AddTextObject("txtdteofdeductn5")
         AddTextObject("txtamtdeducted5")
         AddTextObject("txtreasonfrnopaymnt5")
+        AddRows(16, 20, "txtnmeofprty", "txtPAN", "txtdsectonundrwhchamtdedctble")
         AddTextObject("txtdscrptnoftaxes1")
         AddTextObject("txtpymntdate1")
         AddTextObject("txtamntpaid1")
@@ -328,5 +348,17 @@ Public Class Form6B
         AddTextObject("txtdscrptnoftaxes5")
         AddTextObject("txtpymntdate5")
         AddTextObject("txtamntpaid5")
+    End Sub
+
+    ''' <summary>
+    ''' Numbers intFirst to intLast of each name, row by row: the slots of a grid whose field names an
+    ''' earlier grid also has. Populate6B fills them at the five numbers after the earlier grid's.
+    ''' </summary>
+    Private Sub AddRows(ByVal intFirst As Integer, ByVal intLast As Integer, ByVal ParamArray strNames() As String)
+        For intRow = intFirst To intLast
+            For Each strName In strNames
+                AddTextObject(strName & intRow)
+            Next
+        Next
     End Sub
 End Class

@@ -86,7 +86,8 @@ Partial Public Class frm6B
         If (spr4raw_Sheet1.NonEmptyRowCount <= 5) Then
             SetCrText(cr6B, "txtDetailsAs1", "")
             ' Field names are the base name plus the 1-based row number: grid row 0 fills
-            ' "txtitemnme1" and row 4 fills "txtitemnme5". Column positions are fixed, so
+            ' "txtitemnme1" and row 4 fills "txtitemnme5". A later grid with a field of the same
+            ' name fills the five numbers after the grid before it. Column positions are fixed, so
             ' reordering the grid's columns changes which field each value lands in.
             For i = 0 To spr4raw_Sheet1.NonEmptyRowCount - 1
                 SetCrText(cr6B, "txtitemnme" & (i + 1).ToString, spr4raw_Sheet1.Cells(i, 0).Text)
@@ -102,46 +103,44 @@ Partial Public Class frm6B
             Next
         End If
 
-        ' This grid writes to several of the same names as spr4raw (txtitemnme, txtunit,
-        ' txtopeningstock, txtpurchseduringyear, txtsalesduringyear, txtclosingstock), so for
-        ' those fields the later block wins row by row. For example, spr4raw with 4 rows followed
-        ' by this grid with 2 leaves fields 1 and 2 from this grid and fields 3 and 4 from
-        ' spr4raw. Moving these blocks changes the printed values.
+        ' This grid shares six names with spr4raw (txtitemnme, txtunit, txtopeningstock,
+        ' txtpurchseduringyear, txtsalesduringyear, txtclosingstock), and fills numbers 6 to 10
+        ' of those, so both grids print.
         If (spr4finished_Sheet1.NonEmptyRowCount <= 5) Then
             SetCrText(cr6B, "txtDetailsAs1", "")
             For i = 0 To spr4finished_Sheet1.NonEmptyRowCount - 1
-                SetCrText(cr6B, "txtitemnme" & (i + 1).ToString, spr4finished_Sheet1.Cells(i, 0).Text)
-                SetCrText(cr6B, "txtunit" & (i + 1).ToString, spr4finished_Sheet1.Cells(i, 1).Text)
-                SetCrText(cr6B, "txtopeningstock" & (i + 1).ToString, spr4finished_Sheet1.Cells(i, 2).Text)
-                SetCrText(cr6B, "txtpurchseduringyear" & (i + 1).ToString, spr4finished_Sheet1.Cells(i, 3).Text)
+                SetCrText(cr6B, "txtitemnme" & (i + 6).ToString, spr4finished_Sheet1.Cells(i, 0).Text)
+                SetCrText(cr6B, "txtunit" & (i + 6).ToString, spr4finished_Sheet1.Cells(i, 1).Text)
+                SetCrText(cr6B, "txtopeningstock" & (i + 6).ToString, spr4finished_Sheet1.Cells(i, 2).Text)
+                SetCrText(cr6B, "txtpurchseduringyear" & (i + 6).ToString, spr4finished_Sheet1.Cells(i, 3).Text)
                 SetCrText(cr6B, "txtquntymanufcturedduringyear" & (i + 1).ToString, spr4finished_Sheet1.Cells(i, 4).Text)
-                SetCrText(cr6B, "txtsalesduringyear" & (i + 1).ToString, spr4finished_Sheet1.Cells(i, 5).Text)
-                SetCrText(cr6B, "txtclosingstock" & (i + 1).ToString, spr4finished_Sheet1.Cells(i, 6).Text)
+                SetCrText(cr6B, "txtsalesduringyear" & (i + 6).ToString, spr4finished_Sheet1.Cells(i, 5).Text)
+                SetCrText(cr6B, "txtclosingstock" & (i + 6).ToString, spr4finished_Sheet1.Cells(i, 6).Text)
                 SetCrText(cr6B, "txtshortaget" & (i + 1).ToString, spr4finished_Sheet1.Cells(i, 7).Text)
                 SetCrText(cr6B, "txtpercntgethereof" & (i + 1).ToString, spr4finished_Sheet1.Cells(i, 8).Text)
             Next
         End If
 
-        ' This block uses the same field names and column layout as spr4finished. It runs after
-        ' it, so its rows replace those values for every row number it fills.
+        ' This block uses the same field names and column layout as spr4finished. It fills the
+        ' numbers after that grid's: 11 to 15 of the names spr4raw also has, 6 to 10 of the rest.
         If (spr4by_Sheet1.NonEmptyRowCount <= 5) Then
             SetCrText(cr6B, "txtDetailsAs1", "")
             For i = 0 To spr4by_Sheet1.NonEmptyRowCount - 1
-                SetCrText(cr6B, "txtitemnme" & (i + 1).ToString, spr4by_Sheet1.Cells(i, 0).Text)
-                SetCrText(cr6B, "txtunit" & (i + 1).ToString, spr4by_Sheet1.Cells(i, 1).Text)
-                SetCrText(cr6B, "txtopeningstock" & (i + 1).ToString, spr4by_Sheet1.Cells(i, 2).Text)
-                SetCrText(cr6B, "txtpurchseduringyear" & (i + 1).ToString, spr4by_Sheet1.Cells(i, 3).Text)
-                SetCrText(cr6B, "txtquntymanufcturedduringyear" & (i + 1).ToString, spr4by_Sheet1.Cells(i, 4).Text)
-                SetCrText(cr6B, "txtsalesduringyear" & (i + 1).ToString, spr4by_Sheet1.Cells(i, 5).Text)
-                SetCrText(cr6B, "txtclosingstock" & (i + 1).ToString, spr4by_Sheet1.Cells(i, 6).Text)
-                SetCrText(cr6B, "txtshortaget" & (i + 1).ToString, spr4by_Sheet1.Cells(i, 7).Text)
-                SetCrText(cr6B, "txtpercntgethereof" & (i + 1).ToString, spr4by_Sheet1.Cells(i, 8).Text)
+                SetCrText(cr6B, "txtitemnme" & (i + 11).ToString, spr4by_Sheet1.Cells(i, 0).Text)
+                SetCrText(cr6B, "txtunit" & (i + 11).ToString, spr4by_Sheet1.Cells(i, 1).Text)
+                SetCrText(cr6B, "txtopeningstock" & (i + 11).ToString, spr4by_Sheet1.Cells(i, 2).Text)
+                SetCrText(cr6B, "txtpurchseduringyear" & (i + 11).ToString, spr4by_Sheet1.Cells(i, 3).Text)
+                SetCrText(cr6B, "txtquntymanufcturedduringyear" & (i + 6).ToString, spr4by_Sheet1.Cells(i, 4).Text)
+                SetCrText(cr6B, "txtsalesduringyear" & (i + 11).ToString, spr4by_Sheet1.Cells(i, 5).Text)
+                SetCrText(cr6B, "txtclosingstock" & (i + 11).ToString, spr4by_Sheet1.Cells(i, 6).Text)
+                SetCrText(cr6B, "txtshortaget" & (i + 6).ToString, spr4by_Sheet1.Cells(i, 7).Text)
+                SetCrText(cr6B, "txtpercntgethereof" & (i + 6).ToString, spr4by_Sheet1.Cells(i, 8).Text)
             Next
         End If
 
 
         ' txtamount is also written by spr9a and spr9b, and txtrmksany by spr8i, spr8ii and spr11a
-        ' further down. Those later grids replace these values for the row numbers they fill.
+        ' further down, each at the five numbers after the grid before it.
         If (spr7_Sheet1.NonEmptyRowCount <= 5) Then
             SetCrText(cr6B, "txtDetailsAs1", "")
             For i = 0 To spr7_Sheet1.NonEmptyRowCount - 1
@@ -152,7 +151,7 @@ Partial Public Class frm6B
         End If
 
         ' spr8i and spr8ii share txtnmeofcmpny, txtreltiontocmpny and txtrmksany. spr8ii runs
-        ' second, so it sets those fields for each row it has.
+        ' second, so it fills the five numbers after spr8i's.
         If (spr8i_Sheet1.NonEmptyRowCount <= 5) Then
             SetCrText(cr6B, "txtDetailsAs1", "")
             For i = 0 To spr8i_Sheet1.NonEmptyRowCount - 1
@@ -160,78 +159,78 @@ Partial Public Class frm6B
                 SetCrText(cr6B, "txtreltiontocmpny" & (i + 1).ToString, spr8i_Sheet1.Cells(i, 1).Text)
                 SetCrText(cr6B, "txttypeofexpenditure" & (i + 1).ToString, spr8i_Sheet1.Cells(i, 2).Text)
                 SetCrText(cr6B, "txtamtofexpenditure" & (i + 1).ToString, spr8i_Sheet1.Cells(i, 3).Text)
-                SetCrText(cr6B, "txtrmksany" & (i + 1).ToString, spr8i_Sheet1.Cells(i, 4).Text)
+                SetCrText(cr6B, "txtrmksany" & (i + 6).ToString, spr8i_Sheet1.Cells(i, 4).Text)
             Next
         End If
 
         If (spr8ii_Sheet1.NonEmptyRowCount <= 5) Then
             SetCrText(cr6B, "txtDetailsAs1", "")
             For i = 0 To spr8ii_Sheet1.NonEmptyRowCount - 1
-                SetCrText(cr6B, "txtnmeofcmpny" & (i + 1).ToString, spr8ii_Sheet1.Cells(i, 0).Text)
-                SetCrText(cr6B, "txtreltiontocmpny" & (i + 1).ToString, spr8ii_Sheet1.Cells(i, 1).Text)
+                SetCrText(cr6B, "txtnmeofcmpny" & (i + 6).ToString, spr8ii_Sheet1.Cells(i, 0).Text)
+                SetCrText(cr6B, "txtreltiontocmpny" & (i + 6).ToString, spr8ii_Sheet1.Cells(i, 1).Text)
                 SetCrText(cr6B, "txtempofasseseeornot" & (i + 1).ToString, spr8ii_Sheet1.Cells(i, 2).Text)
                 SetCrText(cr6B, "txtexpndturerespctofassetsofcmpny" & (i + 1).ToString, spr8ii_Sheet1.Cells(i, 3).Text)
-                SetCrText(cr6B, "txtrmksany" & (i + 1).ToString, spr8ii_Sheet1.Cells(i, 4).Text)
+                SetCrText(cr6B, "txtrmksany" & (i + 11).ToString, spr8ii_Sheet1.Cells(i, 4).Text)
             Next
         End If
 
         ' txtparticularpymnt is shared by spr9a, spr9b, spr10 and spr11c, and txtamount by spr9a
-        ' and spr9b. The last grid to fill a given row number sets the printed value.
+        ' and spr9b. Each grid fills the five numbers after the grid before it.
         If (spr9a_Sheet1.NonEmptyRowCount <= 5) Then
             SetCrText(cr6B, "txtDetailsAs1", "")
             For i = 0 To spr9a_Sheet1.NonEmptyRowCount - 1
                 SetCrText(cr6B, "txtparticularpymnt" & (i + 1).ToString, spr9a_Sheet1.Cells(i, 0).Text)
                 SetCrText(cr6B, "txtdteofpymnt" & (i + 1).ToString, spr9a_Sheet1.Cells(i, 1).Text)
-                SetCrText(cr6B, "txtamount" & (i + 1).ToString, spr9a_Sheet1.Cells(i, 2).Text)
+                SetCrText(cr6B, "txtamount" & (i + 6).ToString, spr9a_Sheet1.Cells(i, 2).Text)
             Next
         End If
 
         If (spr9b_Sheet1.NonEmptyRowCount <= 5) Then
             SetCrText(cr6B, "txtDetailsAs1", "")
             For i = 0 To spr9b_Sheet1.NonEmptyRowCount - 1
-                SetCrText(cr6B, "txtparticularpymnt" & (i + 1).ToString, spr9b_Sheet1.Cells(i, 0).Text)
-                SetCrText(cr6B, "txtdteofpymnt" & (i + 1).ToString, spr9b_Sheet1.Cells(i, 1).Text)
-                SetCrText(cr6B, "txtamount" & (i + 1).ToString, spr9b_Sheet1.Cells(i, 2).Text)
+                SetCrText(cr6B, "txtparticularpymnt" & (i + 6).ToString, spr9b_Sheet1.Cells(i, 0).Text)
+                SetCrText(cr6B, "txtdteofpymnt" & (i + 6).ToString, spr9b_Sheet1.Cells(i, 1).Text)
+                SetCrText(cr6B, "txtamount" & (i + 11).ToString, spr9b_Sheet1.Cells(i, 2).Text)
             Next
         End If
         If (spr10_Sheet1.NonEmptyRowCount <= 5) Then
             SetCrText(cr6B, "txtDetailsAs1", "")
             For i = 0 To spr10_Sheet1.NonEmptyRowCount - 1
-                SetCrText(cr6B, "txtparticularpymnt" & (i + 1).ToString, spr10_Sheet1.Cells(i, 0).Text)
+                SetCrText(cr6B, "txtparticularpymnt" & (i + 11).ToString, spr10_Sheet1.Cells(i, 0).Text)
                 SetCrText(cr6B, "txtamnt" & (i + 1).ToString, spr10_Sheet1.Cells(i, 1).Text)
             Next
         End If
 
         ' txtamnt is filled by spr10, spr11a, spr11b and spr11c, and txtprticlar by spr11a and
-        ' spr11b, in that order. The last grid to reach a row number decides the value.
+        ' spr11b, in that order, each grid at the five numbers after the one before it.
         If (spr11a_Sheet1.NonEmptyRowCount <= 5) Then
             SetCrText(cr6B, "txtDetailsAs1", "")
             For i = 0 To spr11a_Sheet1.NonEmptyRowCount - 1
                 SetCrText(cr6B, "txtprticlar" & (i + 1).ToString, spr11a_Sheet1.Cells(i, 0).Text)
                 SetCrText(cr6B, "txtwhtercredtedtoprft&lossaccnt" & (i + 1).ToString, spr11a_Sheet1.Cells(i, 1).Text)
-                SetCrText(cr6B, "txtamnt" & (i + 1).ToString, spr11a_Sheet1.Cells(i, 2).Text)
-                SetCrText(cr6B, "txtrmksany" & (i + 1).ToString, spr11a_Sheet1.Cells(i, 3).Text)
+                SetCrText(cr6B, "txtamnt" & (i + 6).ToString, spr11a_Sheet1.Cells(i, 2).Text)
+                SetCrText(cr6B, "txtrmksany" & (i + 16).ToString, spr11a_Sheet1.Cells(i, 3).Text)
             Next
         End If
         If (spr11b_Sheet1.NonEmptyRowCount <= 5) Then
             SetCrText(cr6B, "txtDetailsAs1", "")
             For i = 0 To spr11b_Sheet1.NonEmptyRowCount - 1
                 SetCrText(cr6B, "txttype" & (i + 1).ToString, spr11b_Sheet1.Cells(i, 0).Text)
-                SetCrText(cr6B, "txtprticlar" & (i + 1).ToString, spr11b_Sheet1.Cells(i, 1).Text)
-                SetCrText(cr6B, "txtamnt" & (i + 1).ToString, spr11b_Sheet1.Cells(i, 2).Text)
+                SetCrText(cr6B, "txtprticlar" & (i + 6).ToString, spr11b_Sheet1.Cells(i, 1).Text)
+                SetCrText(cr6B, "txtamnt" & (i + 11).ToString, spr11b_Sheet1.Cells(i, 2).Text)
                 SetCrText(cr6B, "txttowhchyearsreltes" & (i + 1).ToString, spr11b_Sheet1.Cells(i, 3).Text)
             Next
         End If
         If (spr11c_Sheet1.NonEmptyRowCount <= 5) Then
             SetCrText(cr6B, "txtDetailsAs1", "")
             For i = 0 To spr11c_Sheet1.NonEmptyRowCount - 1
-                SetCrText(cr6B, "txtparticularpymnt" & (i + 1).ToString, spr11c_Sheet1.Cells(i, 0).Text)
-                SetCrText(cr6B, "txtamnt" & (i + 1).ToString, spr11c_Sheet1.Cells(i, 1).Text)
+                SetCrText(cr6B, "txtparticularpymnt" & (i + 16).ToString, spr11c_Sheet1.Cells(i, 0).Text)
+                SetCrText(cr6B, "txtamnt" & (i + 16).ToString, spr11c_Sheet1.Cells(i, 1).Text)
             Next
         End If
         ' spr13 later writes txtmaxamtstndngdurngyear, txtdtalsofsecurty and txtnme&addofgurantee
-        ' from its columns 1, 2 and 3, where this grid uses columns 5, 7 and 8. For the rows spr13
-        ' fills, those fields show spr13 values.
+        ' from its columns 1, 2 and 3, where this grid uses columns 5, 7 and 8. spr13 fills numbers
+        ' 6 to 10 of those fields.
         If (spr12_Sheet1.NonEmptyRowCount <= 5) Then
             SetCrText(cr6B, "txtDetailsAs1", "")
             For i = 0 To spr12_Sheet1.NonEmptyRowCount - 1
@@ -251,16 +250,16 @@ Partial Public Class frm6B
             SetCrText(cr6B, "txtDetailsAs1", "")
             For i = 0 To spr13_Sheet1.NonEmptyRowCount - 1
                 SetCrText(cr6B, "txtnmeofbnk" & (i + 1).ToString, spr13_Sheet1.Cells(i, 0).Text)
-                SetCrText(cr6B, "txtmaxamtstndngdurngyear" & (i + 1).ToString, spr13_Sheet1.Cells(i, 1).Text)
-                SetCrText(cr6B, "txtdtalsofsecurty" & (i + 1).ToString, spr13_Sheet1.Cells(i, 2).Text)
-                SetCrText(cr6B, "txtnme&addofgurantee" & (i + 1).ToString, spr13_Sheet1.Cells(i, 3).Text)
+                SetCrText(cr6B, "txtmaxamtstndngdurngyear" & (i + 6).ToString, spr13_Sheet1.Cells(i, 1).Text)
+                SetCrText(cr6B, "txtdtalsofsecurty" & (i + 6).ToString, spr13_Sheet1.Cells(i, 2).Text)
+                SetCrText(cr6B, "txtnme&addofgurantee" & (i + 6).ToString, spr13_Sheet1.Cells(i, 3).Text)
             Next
         End If
 
         ' The four spr14 grids share txtnmeofprty, txtPAN and txtdsectonundrwhchamtdedctble, and
-        ' spr14i and spr14iii also share txtamt. spr14iv runs last, so it decides the shared
-        ' fields for its rows. The numbered fields txtPAN1 to txtPAN5 are separate from the txtPAN
-        ' field filled at the top from txtPAN.Text.
+        ' fill numbers 1 to 5, 6 to 10, 11 to 15 and 16 to 20 of them in turn. spr14iii fills
+        ' txtamt6 to txtamt10, after spr14i. The numbered fields txtPAN1 to txtPAN20 are separate
+        ' from the txtPAN field filled at the top from txtPAN.Text.
         If (spr14i_Sheet1.NonEmptyRowCount <= 5) Then
             SetCrText(cr6B, "txtDetailsAs1", "")
             For i = 0 To spr14i_Sheet1.NonEmptyRowCount - 1
@@ -274,9 +273,9 @@ Partial Public Class frm6B
         If (spr14ii_Sheet1.NonEmptyRowCount <= 5) Then
             SetCrText(cr6B, "txtDetailsAs1", "")
             For i = 0 To spr14ii_Sheet1.NonEmptyRowCount - 1
-                SetCrText(cr6B, "txtnmeofprty" & (i + 1).ToString, spr14ii_Sheet1.Cells(i, 0).Text)
-                SetCrText(cr6B, "txtPAN" & (i + 1).ToString, spr14ii_Sheet1.Cells(i, 1).Text)
-                SetCrText(cr6B, "txtdsectonundrwhchamtdedctble" & (i + 1).ToString, spr14ii_Sheet1.Cells(i, 2).Text)
+                SetCrText(cr6B, "txtnmeofprty" & (i + 6).ToString, spr14ii_Sheet1.Cells(i, 0).Text)
+                SetCrText(cr6B, "txtPAN" & (i + 6).ToString, spr14ii_Sheet1.Cells(i, 1).Text)
+                SetCrText(cr6B, "txtdsectonundrwhchamtdedctble" & (i + 6).ToString, spr14ii_Sheet1.Cells(i, 2).Text)
                 SetCrText(cr6B, "txtamtofshrtdeductn" & (i + 1).ToString, spr14ii_Sheet1.Cells(i, 3).Text)
             Next
         End If
@@ -284,21 +283,21 @@ Partial Public Class frm6B
         If (spr14iii_Sheet1.NonEmptyRowCount <= 5) Then
             SetCrText(cr6B, "txtDetailsAs1", "")
             For i = 0 To spr14iii_Sheet1.NonEmptyRowCount - 1
-                SetCrText(cr6B, "txtnmeofprty" & (i + 1).ToString, spr14iii_Sheet1.Cells(i, 0).Text)
-                SetCrText(cr6B, "txtPAN" & (i + 1).ToString, spr14iii_Sheet1.Cells(i, 1).Text)
-                SetCrText(cr6B, "txtdsectonundrwhchamtdedctble" & (i + 1).ToString, spr14iii_Sheet1.Cells(i, 2).Text)
+                SetCrText(cr6B, "txtnmeofprty" & (i + 11).ToString, spr14iii_Sheet1.Cells(i, 0).Text)
+                SetCrText(cr6B, "txtPAN" & (i + 11).ToString, spr14iii_Sheet1.Cells(i, 1).Text)
+                SetCrText(cr6B, "txtdsectonundrwhchamtdedctble" & (i + 11).ToString, spr14iii_Sheet1.Cells(i, 2).Text)
                 SetCrText(cr6B, "txtduedteofdeductn" & (i + 1).ToString, spr14iii_Sheet1.Cells(i, 3).Text)
                 SetCrText(cr6B, "txtactuldteofdeductn" & (i + 1).ToString, spr14iii_Sheet1.Cells(i, 4).Text)
-                SetCrText(cr6B, "txtamt" & (i + 1).ToString, spr14iii_Sheet1.Cells(i, 5).Text)
+                SetCrText(cr6B, "txtamt" & (i + 6).ToString, spr14iii_Sheet1.Cells(i, 5).Text)
             Next
         End If
 
         If (spr14iv_Sheet1.NonEmptyRowCount <= 5) Then
             SetCrText(cr6B, "txtDetailsAs1", "")
             For i = 0 To spr14iv_Sheet1.NonEmptyRowCount - 1
-                SetCrText(cr6B, "txtnmeofprty" & (i + 1).ToString, spr14iv_Sheet1.Cells(i, 0).Text)
-                SetCrText(cr6B, "txtPAN" & (i + 1).ToString, spr14iv_Sheet1.Cells(i, 1).Text)
-                SetCrText(cr6B, "txtdsectonundrwhchamtdedctble" & (i + 1).ToString, spr14iv_Sheet1.Cells(i, 2).Text)
+                SetCrText(cr6B, "txtnmeofprty" & (i + 16).ToString, spr14iv_Sheet1.Cells(i, 0).Text)
+                SetCrText(cr6B, "txtPAN" & (i + 16).ToString, spr14iv_Sheet1.Cells(i, 1).Text)
+                SetCrText(cr6B, "txtdsectonundrwhchamtdedctble" & (i + 16).ToString, spr14iv_Sheet1.Cells(i, 2).Text)
                 SetCrText(cr6B, "txtdteofdeductn" & (i + 1).ToString, spr14iv_Sheet1.Cells(i, 3).Text)
                 SetCrText(cr6B, "txtamtdeducted" & (i + 1).ToString, spr14iv_Sheet1.Cells(i, 4).Text)
                 SetCrText(cr6B, "txtreasonfrnopaymnt" & (i + 1).ToString, spr14iv_Sheet1.Cells(i, 5).Text)

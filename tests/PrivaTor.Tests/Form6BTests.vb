@@ -313,6 +313,12 @@ Public Class Form6BTests
         Dim objects = PrivaTor.cr6B.ReportDefinition.ReportObjects
         Assert.Equal("Nashik", CType(objects.Item("txtBranch"), CrystalDecisions.CrystalReports.Engine.TextObject).Text)
         Assert.Equal("300", CType(objects.Item("txtamtofshrtdeductn1"), CrystalDecisions.CrystalReports.Engine.TextObject).Text)
+        ' Grids that share a field name each keep their own rows: a later grid fills the numbers after the earlier one's.
+        For Each pair In {"txtitemnme1=Steel", "txtitemnme6=Rods", "txtitemnme11=Scrap", "txtnmeofcmpny1=Mr D", "txtnmeofcmpny6=Mrs R",
+                          "txtparticularpymnt1=Rent", "txtparticularpymnt6=Cash", "txtamount11=25000", "txtrmksany16=Received",
+                          "txtmaxamtstndngdurngyear1=100000", "txtmaxamtstndngdurngyear6=500000", "txtnmeofprty1=X", "txtnmeofprty16=W"}
+            Assert.Equal(pair.Split("="c)(1), CType(objects.Item(pair.Split("="c)(0)), CrystalDecisions.CrystalReports.Engine.TextObject).Text)
+        Next
     End Sub
 
     <Fact>
