@@ -57,7 +57,7 @@ Public Class frmCalender
                         Panel1.Controls.Item("D" & i).Focus()
                     End If
                 Else
-                    If Panel1.Controls.Item("D" & i).BackColor <> Color.DimGray Then Panel1.Controls.Item("D" & i).BackColor = Color.Coral
+                    If Panel1.Controls.Item("D" & i).BackColor <> Color.Coral Then Panel1.Controls.Item("D" & i).BackColor = Color.Coral
                 End If
             Next i
         End If

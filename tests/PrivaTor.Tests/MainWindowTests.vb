@@ -170,6 +170,12 @@ Public Class MainWindowTests
         Raise(frm, "D10_Click")
         Assert.Equal(frm.ToolTip1.GetToolTip(d10), frm.lbldate.Text)
         Assert.Equal(CInt(Mid(frm.lbldate.Text, 1, 2)).ToString, d10.Text)
+        ' March 2026 begins on a Sunday, December 2026 on a Tuesday: D1 shows a day of March, then one of November.
+        frm.cboYear.Text = "2026"
+        For Each intMonth In {2, 11, 2, 11}
+            frm.cboMonth.SelectedIndex = intMonth
+        Next
+        Assert.Equal(Drawing.Color.Coral, frm.Panel1.Controls("D1").BackColor)
         frm.btnCancel.PerformClick()
         Assert.True(frm.IsDisposed)
     End Sub
