@@ -15,7 +15,8 @@ Partial Public Class frm10B
     Private Sub GenerateXMLFile()
 
         ' Any failing statement is skipped and the next one runs. A date box that cannot be parsed
-        ' drops only that one element, and the success message still appears.
+        ' drops only that one element, and the success message still appears; the checks after it
+        ' then list the date and the validator is not started.
         On Error Resume Next
 
         Dim file As New SaveFileDialog
@@ -394,8 +395,9 @@ Partial Public Class frm10B
             iErrors = iErrors + 1
         End If
 
-        ' "  /  /" is what the date mask shows when nothing has been entered.
-        If txt1.Text = "  /  /" Then
+        ' A date box passes only when its text reads as a date the way the export reads it, so a
+        ' blank or partly typed date is listed here and the export's missing element is not missed.
+        If Not Date.TryParseExact(txt1.Text, "dd/MM/yyyy", System.Globalization.CultureInfo.CurrentCulture, System.Globalization.DateTimeStyles.None, Nothing) Then
             sprError_Sheet1.Cells(iErrors, 0).Text = "Please select the date as on which the B/S and P&L A/c has been prepared."
             blnStatus = True
             iErrors = iErrors + 1
@@ -407,13 +409,13 @@ Partial Public Class frm10B
             iErrors = iErrors + 1
         End If
 
-        If txt2.Text = "  /  /" Then
+        If Not Date.TryParseExact(txt2.Text, "dd/MM/yyyy", System.Globalization.CultureInfo.CurrentCulture, System.Globalization.DateTimeStyles.None, Nothing) Then
             sprError_Sheet1.Cells(iErrors, 0).Text = "Please select the date as on which B/S has been prepared."
             blnStatus = True
             iErrors = iErrors + 1
         End If
 
-        If txt3.Text = "  /  /" Then
+        If Not Date.TryParseExact(txt3.Text, "dd/MM/yyyy", System.Globalization.CultureInfo.CurrentCulture, System.Globalization.DateTimeStyles.None, Nothing) Then
             sprError_Sheet1.Cells(iErrors, 0).Text = "Please select the date as on which P&L A/c has been prepared."
             blnStatus = True
             iErrors = iErrors + 1
@@ -439,7 +441,7 @@ Partial Public Class frm10B
             blnStatus = True
             iErrors = iErrors + 1
         End If
-        If txtdate.Text = "  /  /" Then
+        If Not Date.TryParseExact(txtdate.Text, "dd/MM/yyyy", System.Globalization.CultureInfo.CurrentCulture, System.Globalization.DateTimeStyles.None, Nothing) Then
             sprError_Sheet1.Cells(iErrors, 0).Text = "Please enter the valid date of signing of the report."
             blnStatus = True
             iErrors = iErrors + 1

@@ -107,9 +107,9 @@ Partial Public Class frm10BB
             cnt = cnt + 1
         End If
 
-        ' Only this exact text counts as blank, so a partly typed date passes here and can fail
-        ' later when it is parsed.
-        If txt12.Text = "  /  /" Then
+        ' The date must read as the export reads it, so a blank or partly typed date is listed
+        ' here rather than left out of the file.
+        If Not Date.TryParseExact(txt12.Text, "dd/MM/yyyy", System.Globalization.CultureInfo.CurrentCulture, System.Globalization.DateTimeStyles.None, Nothing) Then
             sprError_Sheet1.Cells(cnt, 0).Text = "Please select the date as on which the B/S and P&L A/c has been prepared."
             blnErrorFound = True
             cnt = cnt + 1
@@ -140,7 +140,7 @@ Partial Public Class frm10BB
             cnt = cnt + 1
         End If
 
-        If txtdate.Text = "  /  /" Then
+        If Not Date.TryParseExact(txtdate.Text, "dd/MM/yyyy", System.Globalization.CultureInfo.CurrentCulture, System.Globalization.DateTimeStyles.None, Nothing) Then
             sprError_Sheet1.Cells(cnt, 0).Text = "Please enter a valid date of signing of the report."
             blnErrorFound = True
             cnt = cnt + 1
@@ -425,8 +425,8 @@ Partial Public Class frm10BB
     Private Sub GenerateXMLFile()
 
         ' Any statement that throws is skipped and writing carries on. For example, a blank or
-        ' unparsable date box fails to parse, and that element is simply left out, so the file
-        ' can be incomplete with no error shown.
+        ' unparsable date box fails to parse, and that element is simply left out. The checks run
+        ' after it list a B/S or signing date that does not read, and the validator is not started.
         On Error Resume Next
         Dim objSaveFileDialog As New SaveFileDialog
 

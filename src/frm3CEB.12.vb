@@ -63,8 +63,8 @@ Partial Public Class frm3CEB
             arrFields = SectionFields(strSection)
             For k = 0 To arrFields.Length - 1 Step 2
                 If arrFields(k) = "Date" Then
-                    ' The box shows dd/MM/yyyy whatever the culture; the file keeps yyyy-MM-dd.
-                    textWriter.WriteElementString("Date", Format(Date.ParseExact(txtdate.Text, "dd/MM/yyyy", Globalization.CultureInfo.InvariantCulture), "yyyy-MM-dd"))
+                    ' The box shows dd/MM/yyyy with the culture's date separator; the file keeps yyyy-MM-dd.
+                    textWriter.WriteElementString("Date", Format(Date.ParseExact(txtdate.Text, "dd/MM/yyyy", Globalization.CultureInfo.CurrentCulture), "yyyy-MM-dd"))
                 Else
                     textWriter.WriteElementString(arrFields(k), arrFields(k + 1).Text)
                 End If

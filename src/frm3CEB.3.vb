@@ -116,11 +116,11 @@ Partial Public Class frm3CEB
 
         '-------------------------------------------------------------------------------------------------------------------
 
-        If txtdate.Text = "  /  /" Then
+        If Not Date.TryParseExact(txtdate.Text, "dd/MM/yyyy", Globalization.CultureInfo.CurrentCulture, Globalization.DateTimeStyles.None, Nothing) Then
             ' We Have Found Error
             sprError_Sheet1.Cells(Private_intRowCntr, 0).Text = "Please enter a valid date of signing of the report."
-            ' The box is compared with its unfilled mask text, so only a date left fully blank is
-            ' caught. A partly typed date does not match this literal and passes this check.
+            ' The box must read as a date the way the export reads it, so a blank or partly typed
+            ' date is caught.
             ValidateFile = True
             Private_intRowCntr = CShort(Private_intRowCntr + 1)
         End If

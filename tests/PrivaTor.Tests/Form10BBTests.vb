@@ -178,6 +178,11 @@ Public Class Form10BBTests
         frm.TabControl1.SelectedIndex = 0
         frm.TabControl1.SelectedIndex = 4
         Assert.Empty(Errors())
+        ' A partly typed date is listed too: the export could not write it.
+        frm.txt12.Text = "31/03/20"
+        frm.TabControl1.SelectedIndex = 0
+        frm.TabControl1.SelectedIndex = 4
+        Assert.Equal({"Please select the date as on which the B/S and P&L A/c has been prepared."}, Errors())
     End Sub
 
     <Fact>

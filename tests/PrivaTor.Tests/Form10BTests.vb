@@ -288,6 +288,11 @@ Public Class Form10BTests
         f.TabControl1.SelectedIndex = 0
         f.TabControl1.SelectedIndex = 4
         Assert.DoesNotContain("Please enter the valid date of signing of the report.", Errors(f))
+        ' A partly typed date is listed too: the export could not write it.
+        f.txtdate.Text = "30/09/20"
+        f.TabControl1.SelectedIndex = 0
+        f.TabControl1.SelectedIndex = 4
+        Assert.Contains("Please enter the valid date of signing of the report.", Errors(f))
         Assert.DoesNotContain("Please enter 7 character/digit firm registration No or leave blank.", Errors(f))
         Assert.Contains("Please enter relevant amount in point 7 of Annexure-I as you have chosen Yes.", Errors(f))
     End Sub

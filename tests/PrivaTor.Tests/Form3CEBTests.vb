@@ -244,6 +244,28 @@ Public Class Form3CEBTests
                       "Please enter Aggregate value of specified domestic transactions as per books of accounts.",
                       "Point 11 A is compulsory. If there is no Information to be provided Select No from the Options.",
                       "Please enter Nature of transaction Row : 0 in point 12."}, Errors())
+        ' A partly typed signing date is listed: the export could not write it.
+        frm.txtdate.Text = "15/09/20"
+        frm.TabControl1.SelectedIndex = 0
+        frm.TabControl1.SelectedIndex = 5
+        Assert.Contains("Please enter a valid date of signing of the report.", Errors())
+    End Sub
+
+    <Fact>
+    Public Sub Generate_InACultureWithAnotherDateSeparator_WritesTheSigningDate()
+        Dim oldCulture = Threading.Thread.CurrentThread.CurrentCulture
+        frm.Close()
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("en-IN")
+        Try
+            Open()
+            frm.txtdate.Text = "01/04/2014"
+            Using New Dialogs(DialogResult.OK, strFile)
+                Raise(frm, "btnGenerateXML_Click")
+            End Using
+            Assert.Equal("2014-04-01", Xml.Linq.XDocument.Load(strFile).Descendants("{http://incometaxindiaefiling.gov.in/Form3CEB}Date").Single().Value)
+        Finally
+            Threading.Thread.CurrentThread.CurrentCulture = oldCulture
+        End Try
     End Sub
 
     <Fact>
